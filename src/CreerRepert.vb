@@ -1,0 +1,138 @@
+Public Class CreerRepert
+    Dim _FileName As String = ""
+
+    Private _DuplicateFileName As String
+
+    ''' <summary>
+    ''' An empty DuplicateFileName selects creation of an empty list; any other value selects
+    ''' duplication of that file.
+    ''' </summary>
+    Sub New(ByVal DuplicateFileName As String)
+
+        ' Cet appel est requis par le concepteur.
+        InitializeComponent()
+
+        ' Ajoutez une initialisation quelconque après l'appel InitializeComponent().
+        If Not DuplicateFileName = "" Then
+            _DuplicateFileName = DuplicateFileName
+            Me.Text = "Dupliquer une liste ..."
+        Else
+            Me.Text = "Créer une liste ..."
+        End If
+    End Sub
+
+    Private Sub CreerRepert_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        If My.Computer.FileSystem.DirectoryExists(("C:\LorriZo\" & Format(Now, "M/d/yyyy - H'h'mm ss"))) Then
+            TextBox1.Text = Format(Now, "M-d-yyyy - H'h'mm ss")
+        Else
+            TextBox1.Text = Format(Now, "M-d-yyyy - H'h'mm ss")
+        End If
+    End Sub
+
+    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        Dim FileName As String
+
+        ' Slashes become backslashes, so a name such as "a/b" creates the nested folders
+        ' C:\LorriZo\a\b.
+        FileName = TextBox1.Text.Replace("/", "\")
+
+
+        If _DuplicateFileName = "" Then
+
+
+            ' An existing folder is refused, so an earlier list is never overwritten.
+            If IO.Directory.Exists("C:\LorriZo\" & FileName) = False Then
+                Try
+                    My.Computer.FileSystem.CreateDirectory("C:\LorriZo\" & FileName)
+                    ' Must be set before CreateFile or DupkicateFile, which build the new file
+                    ' path from it.
+                    CurrentDirectoryPath = "C:\LorriZo\" & FileName
+                    ' CreateFile shows its own errors, so a failure there still closes with OK and
+                    ' FileName left empty.
+                    CreateFile()
+                    Me.DialogResult = DialogResult.OK
+                    Me.Close()
+                Catch ex As Exception
+                    MessageBox.Show(ex.Message)
+                End Try
+            Else
+                MessageBox.Show(("Le dossier " & TextBox1.Text & " existe déjà ..." & Chr(13) & "Veuillez choisir un autre nom."), "Enregistrement", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            End If
+        Else
+            Try
+                If IO.Directory.Exists("C:\LorriZo\" & FileName) = False Then
+                    My.Computer.FileSystem.CreateDirectory("C:\LorriZo\" & FileName)
+                    CurrentDirectoryPath = "C:\LorriZo\" & FileName
+                    DupkicateFile()
+                    Me.DialogResult = DialogResult.OK
+                    Me.Close()
+
+                Else
+                    MessageBox.Show(("Le dossier " & TextBox1.Text & " existe déjà ..." & Chr(13) & "Veuillez choisir un autre nom."), "Enregistrement", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                End If
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+            End Try
+
+        End If
+
+    End Sub
+
+    Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
+        Me.DialogResult = DialogResult.Cancel
+        Me.Close()
+    End Sub
+
+    Private Sub CreateFile()
+        Try
+
+            Dim FileName As String = CurrentDirectoryPath & "\Liste des DCI - " & Format(Now, "dd-MM-yyyy") & ".ini"
+            Dim Fichier As New IO.StreamWriter(FileName)
+            Fichier.Close()
+            _FileName = FileName
+            CurrentFilePath = FileName
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+
+
+    End Sub
+
+    Private Sub DupkicateFile()
+        Try
+            Dim FileName As String = CurrentDirectoryPath & "\Liste des DCI - " & Format(Now, "dd-MM-yyyy") & ".ini"
+            ' Blanking the last segment (the list file name) makes the loop rebuild only the
+            ' source folder, where the companion files are looked up.
+            Dim Path As String() = _DuplicateFileName.Split("\"c)
+            Path(Path.GetUpperBound(0)) = ""
+            Dim NewPath As String = ""
+
+            For i As Integer = 0 To Path.GetUpperBound(0)
+                NewPath = NewPath & Path(i) & "\"
+            Next
+            NewPath.Replace("\\", "\")
+            ' Copy does not overwrite; the target sits in the folder just created.
+            System.IO.File.Copy(_DuplicateFileName, FileName)
+            ' Companion files are optional and copied only when present.
+            If IO.File.Exists(NewPath & "Specifications.xml") Then System.IO.File.Copy(NewPath & "Specifications.xml", CurrentDirectoryPath & "\Specifications.xml")
+            If IO.File.Exists(NewPath & "Criteres.xml") Then System.IO.File.Copy(NewPath & "Criteres.xml", CurrentDirectoryPath & "\Criteres.xml")
+            If IO.File.Exists(NewPath & "Pourcent.txt") Then System.IO.File.Copy(NewPath & "Pourcent.txt", CurrentDirectoryPath & "\Pourcent.txt")
+            _FileName = FileName
+            CurrentFilePath = FileName
+
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' Stays empty until a list file has been created or copied.
+    ''' </summary>
+    Public ReadOnly Property FileName() As String
+        Get
+            Return _FileName
+        End Get
+    End Property
+
+End Class
