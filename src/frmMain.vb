@@ -19,7 +19,7 @@ Public Class frmMain
         Me.SplitterLeft.Visible = False
         
         'Affectation
-        App.frmIntro.MdiParent = Me
+        App.frmIntro.TopLevel = False
         App.frmIntro.Dock = DockStyle.Fill
         'Affichage
         PanelCenter.Controls.Add(App.frmIntro)
@@ -37,7 +37,7 @@ Public Class frmMain
         Me.SplitterLeft.Visible = False
         
         'Affectation
-        App.frmProblematique.MdiParent = Me
+        App.frmProblematique.TopLevel = False
         App.frmProblematique.Dock = DockStyle.Fill
         'Affichage
         PanelCenter.Controls.Add(App.frmProblematique)
@@ -55,7 +55,7 @@ Public Class frmMain
         Me.SplitterLeft.Visible = False
         
         'Affectation
-        App.frmContext.MdiParent = Me
+        App.frmContext.TopLevel = False
         App.frmContext.Dock = DockStyle.Fill
         'Affichage
         PanelCenter.Controls.Add(App.frmContext)
@@ -73,7 +73,7 @@ Public Class frmMain
         Me.SplitterLeft.Visible = False
         
         'Affectation
-        App.frmEnjeux.MdiParent = Me
+        App.frmEnjeux.TopLevel = False
         App.frmEnjeux.Dock = DockStyle.Fill
         'Affichage
         PanelCenter.Controls.Add(App.frmEnjeux)
@@ -91,7 +91,7 @@ Public Class frmMain
         Me.SplitterLeft.Visible = False
         
         'Affectation
-        App.frmConclusion.MdiParent = Me
+        App.frmConclusion.TopLevel = False
         App.frmConclusion.Dock = DockStyle.Fill
         'Affichage
         PanelCenter.Controls.Add(App.frmConclusion)
@@ -114,7 +114,7 @@ Public Class frmMain
         App.frmLists.SetUpdateMode(True)
 
         'Affectation de la valeur du Form courant à la liste des DCI
-        App.frmLists.MdiParent = Me
+        App.frmLists.TopLevel = False
         App.frmLists.Dock = DockStyle.Fill
         ' The list form is moved into PanelLeft again on every screen change, because the Clear
         ' above removed it.
@@ -122,7 +122,7 @@ Public Class frmMain
         App.frmLists.Show()
 
         'Affectation de la valeur du Form courant à la définition des DCI
-        App.frmDci.MdiParent = Me
+        App.frmDci.TopLevel = False
         App.frmDci.Dock = DockStyle.Fill
         PanelCenter.Controls.Add(App.frmDci)
         App.frmDci.Show()
@@ -143,7 +143,7 @@ Public Class frmMain
 
 
         'Affectation de la valeur du Form courant à la liste des DCI
-        App.frmLists.MdiParent = Me
+        App.frmLists.TopLevel = False
         App.frmLists.Dock = DockStyle.Fill
 
 
@@ -151,7 +151,7 @@ Public Class frmMain
         App.frmLists.Show()
 
         'Affectation de la valeur du Form courant à la gestion des volumes
-        App.frmVolumes.MdiParent = Me
+        App.frmVolumes.TopLevel = False
         App.frmVolumes.Dock = DockStyle.Fill
         PanelCenter.Controls.Add(App.frmVolumes)
         App.frmVolumes.Show()
@@ -171,7 +171,7 @@ Public Class frmMain
         App.frmLists.SetUpdateMode(False)
 
         'Affectation de la valeur du Form courant à la liste des DCI
-        App.frmLists.MdiParent = Me
+        App.frmLists.TopLevel = False
         App.frmLists.Dock = DockStyle.Fill
 
         PanelLeft.Controls.Add(App.frmLists)
@@ -179,7 +179,7 @@ Public Class frmMain
 
         'Affectation de la valeur du Form courant à la gestion des critères
         App.frmCriteras = New frmCriteras()
-        App.frmCriteras.MdiParent = Me
+        App.frmCriteras.TopLevel = False
         App.frmCriteras.Dock = DockStyle.Fill
         PanelCenter.Controls.Add(App.frmCriteras)
         App.frmCriteras.Show()
@@ -199,14 +199,14 @@ Public Class frmMain
         App.frmLists.SetImageDiagram(False)
 
         'Affectation de la valeur du Form courant à la liste des DCI
-        App.frmLists.MdiParent = Me
+        App.frmLists.TopLevel = False
         App.frmLists.Dock = DockStyle.Fill
 
         PanelLeft.Controls.Add(App.frmLists)
         App.frmLists.Show()
 
         'Affectation de la valeur du Form courant à la gestion de statistiques
-        App.frmStatistics.MdiParent = Me
+        App.frmStatistics.TopLevel = False
         App.frmStatistics.Dock = DockStyle.Fill
         PanelCenter.Controls.Add(App.frmStatistics)
         My.Forms.frmStatistics.ShowResult()
@@ -228,14 +228,14 @@ Public Class frmMain
         App.frmLists.SetImageDiagram(False)
 
         'Affectation de la valeur du Form courant à la liste des DCI
-        App.frmLists.MdiParent = Me
+        App.frmLists.TopLevel = False
         App.frmLists.Dock = DockStyle.Fill
 
         PanelLeft.Controls.Add(App.frmLists)
         App.frmLists.Show()
 
         'Affectation de la valeur du Form courant à la gestion des tarifications
-        App.frmTarifications.MdiParent = Me
+        App.frmTarifications.TopLevel = False
         App.frmTarifications.Dock = DockStyle.Fill
         PanelCenter.Controls.Add(App.frmTarifications)
         App.frmTarifications.Show()
@@ -260,14 +260,14 @@ Public Class frmMain
         App.frmLists.SetImageDiagram(False)
 
         'Affectation de la valeur du Form courant à la liste des DCI
-        App.frmLists.MdiParent = Me
+        App.frmLists.TopLevel = False
         App.frmLists.Dock = DockStyle.Fill
 
         PanelLeft.Controls.Add(App.frmLists)
         App.frmLists.Show()
 
         'Affectation de la valeur du Form courant
-        Value.MdiParent = Me
+        Value.TopLevel = False
         Value.Dock = DockStyle.Fill
         PanelCenter.Controls.Add(Value)
         Value.Show()
@@ -353,12 +353,12 @@ Public Class frmMain
         App.frmLists.SetImageDiagram(False)
         App.frmLists.SetUpdateMode(False)
         'Affectation de la valeur du Form courant à la liste des DCI
-        App.frmLists.MdiParent = Me
+        App.frmLists.TopLevel = False
         App.frmLists.Dock = DockStyle.Fill
         PanelLeft.Controls.Add(App.frmLists)
         App.frmLists.Show()
 
-        App.frmResultats.MdiParent = Me
+        App.frmResultats.TopLevel = False
         App.frmResultats.Dock = DockStyle.Fill
         PanelCenter.Controls.Add(App.frmResultats)
         App.frmResultats.Show()

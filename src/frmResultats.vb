@@ -32,7 +32,7 @@ Public Class frmResultats
     Public Sub PopulateResults()
         ' The same TableResultats feeds BuildDciGrid, which keeps grid rows and result rows
         ' aligned.
-        Calcresult(Criteras.TableCriteres, Specifications.TableResultats)
+        Calcresult(App.Criteras.TableCriteres, App.Specifications.TableResultats)
 
     End Sub
 
@@ -112,9 +112,9 @@ Public Class frmResultats
 
 
         'Ajout des lignes et des données à notre DataTable 
-        For i As Integer = 0 To Specifications.TableResultats.Rows.Count - 1
+        For i As Integer = 0 To App.Specifications.TableResultats.Rows.Count - 1
             Dim row As DataRow = DtDciForGrid.NewRow()
-            row("C3") = Specifications.TableResultats.Rows(i).Item("DCI")
+            row("C3") = App.Specifications.TableResultats.Rows(i).Item("DCI")
             DtDciForGrid.Rows.Add(row)
         Next
         dgvBar.DataSource = DtDciForGrid

@@ -2,10 +2,11 @@ Imports System.Windows.Forms.DataGridView
 Imports System.Drawing.Printing
 ''' <summary>
 ''' Prints column 0, then column m_intColVolfab if it is not 0, then columns m_intColInf to
-''' m_intColSup, through a print preview. Rows carry over pages through m_intRowsToPrint, so one
+''' m_intColSup, either through its own print preview (Print) or page by page from the caller's
+''' PrintPage handler (DrawDataGridView). Rows carry over pages through m_intRowsToPrint, so one
 ''' instance serves one document at a time.
 ''' </summary>
-Public Class dgvprint
+Public Class DataGridViewPrinter
     Private m_Pages As Integer = 0
     Dim m_intTotalWidth As Integer = 0
     Dim m_intPageHeight As Integer = 0
@@ -20,7 +21,49 @@ Public Class dgvprint
     Dim m_intColInf As Integer
     Dim m_intColSup As Integer
     Dim m_intColVolfab As Integer
+    Dim m_intLeft As Integer
+    Dim m_blnWithTitle As Boolean = True
+    Dim m_blnWithPaging As Boolean = True
+    Dim m_TitleBrush As Brush = Brushes.Black
     Public Sub New()
+    End Sub
+    ''' <summary>
+    ''' Prints on the caller's document the grid's visible columns: column 0 and the visible range
+    ''' after it. CenterOnPage centres the table between the page edges, WithTitle draws TitleText,
+    ''' WithPaging draws the page number and the date. ColumnWidth is the width, in hundredths of
+    ''' an inch, given to every printed column in place of the 150 the other constructor uses
+    ''' (120 fits the portrait screens, 80 the ten columns of a landscape page). Landscape turns the
+    ''' page and makes the paper width the height that decides when rows carry over.
+    ''' </summary>
+    Public Sub New(ByVal dgv As DataGridView, ByVal PrintDoc As PrintDocument, ByVal CenterOnPage As Boolean, ByVal WithTitle As Boolean, ByVal TitleText As String, ByVal TitleFont As Font, ByVal TitleColor As Color, ByVal WithPaging As Boolean, ByVal ColumnWidth As Integer, ByVal Landscape As Boolean)
+        Me.New(dgv, 0, 0, 0, TitleText)
+        m_PrintDoc = PrintDoc
+        AddHandler m_PrintDoc.EndPrint, AddressOf EndPrint
+        m_blnWithTitle = WithTitle
+        m_blnWithPaging = WithPaging
+        m_ftTitleFont = TitleFont
+        m_TitleBrush = New SolidBrush(TitleColor)
+        m_intColInf = dgv.ColumnCount
+        For col As Integer = 1 To dgv.ColumnCount - 1
+            If dgv.Columns(col).Visible Then
+                If col < m_intColInf Then m_intColInf = col
+                m_intColSup = col
+            End If
+        Next
+        For col As Integer = 0 To dgv.ColumnCount - 1
+            m_arColsWidth(col) = ColumnWidth
+            m_arHeaderText(col) = GetHeaderText(col)
+        Next
+        m_PrintDoc.DefaultPageSettings.Landscape = Landscape
+        If Landscape Then
+            m_intPageHeight = m_PrintDoc.DefaultPageSettings.PaperSize.Width
+        Else
+            m_intPageHeight = m_PrintDoc.DefaultPageSettings.PaperSize.Height
+        End If
+        m_intLeft = m_PrintDoc.DefaultPageSettings.Margins.Left
+        If CenterOnPage Then
+            m_intLeft = CInt((m_PrintDoc.DefaultPageSettings.Bounds.Width - ColumnWidth * (m_intColSup - m_intColInf + 2)) / 2)
+        End If
     End Sub
     ''' <summary>
     ''' The width and header arrays are sized to ColumnCount, so intColInf, intColSup and
@@ -42,7 +85,9 @@ Public Class dgvprint
     ''' </summary>
     Public Sub Print()
         m_PrintDoc = New PrintDocument
+        AddHandler m_PrintDoc.PrintPage, AddressOf m_PrintDoc_PrintPage
         AddHandler m_PrintDoc.EndPrint, AddressOf EndPrint
+        m_intLeft = m_PrintDoc.DefaultPageSettings.Margins.Left
         For i As Integer = 0 To 0
             m_arColsWidth(i) = GetColumnsSize(i)
             m_arHeaderText(i) = GetHeaderText(i)
@@ -98,30 +143,37 @@ Public Class dgvprint
         pv.Document = m_PrintDoc   ' m_PrintDoc est le Document
         pv.ShowDialog()
     End Sub
+    Private Sub m_PrintDoc_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs)
+        e.HasMorePages = DrawDataGridView(e.Graphics)
+    End Sub
     ''' <summary>
-    ''' PrintRows raises m_Pages, so the page number must be drawn after it. The title sits in the
-    ''' 50 units above the header band.
+    ''' Draws the next page of the grid and returns True while rows remain. PrintRows raises
+    ''' m_Pages, so the page number must be drawn after it. The title sits in the 50 units above
+    ''' the header band.
     ''' </summary>
-    Private Sub m_PrintDoc_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles m_PrintDoc.PrintPage
-        PrintHeader(e.Graphics)
-        PrintRows(e, e.Graphics)
+    Public Function DrawDataGridView(ByVal g As Graphics) As Boolean
+        PrintHeader(g)
+        Dim MorePages As Boolean = PrintRows(g)
         ' Print Title
         Dim str As String = m_strTitleText
-        e.Graphics.DrawString(str, m_ftTitleFont, Brushes.Black, m_PrintDoc.DefaultPageSettings.Margins.Left, m_PrintDoc.DefaultPageSettings.Margins.Top)
+        If m_blnWithTitle Then g.DrawString(str, m_ftTitleFont, m_TitleBrush, m_intLeft, m_PrintDoc.DefaultPageSettings.Margins.Top)
         ' Print Page number
-        str = "Page " + m_Pages.ToString
-        e.Graphics.DrawString(str, m_DataGridView.Font, Brushes.Blue, m_PrintDoc.DefaultPageSettings.Margins.Left, m_intPageHeight - 75)
-        str = Format(Now, "dd-MM-yyyy")
-        e.Graphics.DrawString(str, m_DataGridView.Font, Brushes.Blue, m_PrintDoc.DefaultPageSettings.Margins.Left + 80, m_intPageHeight - 75)
-    End Sub
+        If m_blnWithPaging Then
+            str = "Page " + m_Pages.ToString
+            g.DrawString(str, m_DataGridView.Font, Brushes.Blue, m_intLeft, m_intPageHeight - 75)
+            str = Format(Now, "dd-MM-yyyy")
+            g.DrawString(str, m_DataGridView.Font, Brushes.Blue, m_intLeft + 80, m_intPageHeight - 75)
+        End If
+        Return MorePages
+    End Function
     ''' <summary>
     ''' The header band runs from 50 to 100 below the top margin, and PrintRows starts its rows at
     ''' that lower edge. Titles for column 0 and the Inf..Sup columns wrap inside a 150 x 50 box.
     ''' </summary>
     Private Sub PrintHeader(ByVal g As Graphics)
-        Dim x As Integer = m_PrintDoc.DefaultPageSettings.Margins.Left
+        Dim x As Integer = m_intLeft
         Dim y As Integer = m_PrintDoc.DefaultPageSettings.Margins.Top + 50
-        Dim TapePasse As New Rectangle(x, y, 150, 50)
+        Dim TapePasse As New Rectangle(x, y, m_arColsWidth(0), 50)
 
         For i As Integer = 0 To 0
             g.DrawLine(Pens.Black, x, y, x, y + 50)
@@ -151,18 +203,21 @@ Public Class dgvprint
             g.DrawLine(Pens.Black, x, y, x + m_arColsWidth(col1), y)
             g.DrawLine(Pens.Black, x, y + 50, x + m_arColsWidth(col1), y + 50)
 
-            TapePasse = New Rectangle(x, y, 150, 50)
+            TapePasse = New Rectangle(x, y, m_arColsWidth(col1), 50)
             g.DrawString(m_arHeaderText(col1), m_ftHeaderFont, Brushes.Blue, TapePasse)
             x += m_arColsWidth(col1)
             g.DrawLine(Pens.Black, x, y, x, y + 50)
         Next
 
     End Sub
-    Private Sub PrintRows(ByVal e As PrintPageEventArgs, ByVal g As Graphics)
+    ''' <summary>
+    ''' Returns True when rows remain for another page.
+    ''' </summary>
+    Private Function PrintRows(ByVal g As Graphics) As Boolean
         Dim iCountCol As Integer = m_DataGridView.ColumnCount - 1
         Dim iCountrow As Integer = m_DataGridView.RowCount - 1
 
-        Dim x As Integer = m_PrintDoc.DefaultPageSettings.Margins.Left
+        Dim x As Integer = m_intLeft
         ' Each row is 30 high, drawn from the row left by the previous page.
         Dim y As Integer = m_PrintDoc.DefaultPageSettings.Margins.Top + 100
         Dim Text As String
@@ -178,7 +233,7 @@ Public Class dgvprint
                 g.DrawLine(Pens.Black, x, y + 30, x + m_arColsWidth(i), y + 30)
                 ' Every cell in a printed column needs a value; Nothing here raises an exception.
                 Text = m_DataGridView.Rows(r).Cells(i).Value.ToString
-                e.Graphics.DrawString(Text, m_DataGridView.Font, Brushes.Black, x, y)
+                g.DrawString(Text, m_DataGridView.Font, Brushes.Black, x, y)
                 ' Column 0 moves x by one and a half widths, and later columns draw their lines
                 ' half a width back. With width 150 and left margin L, the text is at L and the
                 ' separator at L+150. The next cell spans L+150 to L+300, and its text starts at
@@ -198,7 +253,7 @@ Public Class dgvprint
 
                     g.DrawLine(Pens.Black, x - CInt(m_arColsWidth(col) / 2), y + 30, x + m_arColsWidth(col) - CInt(m_arColsWidth(col) / 2), y + 30)
                     Text = m_DataGridView.Rows(r).Cells(col).Value.ToString
-                    e.Graphics.DrawString(Text, m_DataGridView.Font, Brushes.Black, x, y)
+                    g.DrawString(Text, m_DataGridView.Font, Brushes.Black, x, y)
                     x += m_arColsWidth(col)
                     g.DrawLine(Pens.Black, x - CInt(m_arColsWidth(col) / 2), y, x - CInt(m_arColsWidth(col) / 2), y + 30)
                 Next
@@ -212,26 +267,24 @@ Public Class dgvprint
 
                 g.DrawLine(Pens.Black, x - CInt(m_arColsWidth(col) / 2), y + 30, x + m_arColsWidth(col) - CInt(m_arColsWidth(col) / 2), y + 30)
                 Text = m_DataGridView.Rows(r).Cells(col).Value.ToString
-                e.Graphics.DrawString(Text, m_DataGridView.Font, Brushes.Black, x, y)
+                g.DrawString(Text, m_DataGridView.Font, Brushes.Black, x, y)
                 x += m_arColsWidth(col)
                 g.DrawLine(Pens.Black, x - CInt(m_arColsWidth(col) / 2), y, x - CInt(m_arColsWidth(col) / 2), y + 30)
             Next
 
-            x = m_PrintDoc.DefaultPageSettings.Margins.Left
+            x = m_intLeft
             y += 30
             ' The row that crosses the bottom margin has already been drawn, and the next page
             ' resumes after it. Setting the counter back to 0 at the end lets a new print start
             ' from the first row.
-            If y > m_intPageHeight - m_PrintDoc.DefaultPageSettings.Margins.Bottom Then
-                e.HasMorePages = True
+            If y > m_intPageHeight - m_PrintDoc.DefaultPageSettings.Margins.Bottom And r < iCountrow Then
                 m_intRowsToPrint = r + 1
-                Exit Sub
-            Else
-                e.HasMorePages = False
-                m_intRowsToPrint = 0
+                Return True
             End If
         Next
-    End Sub
+        m_intRowsToPrint = 0
+        Return False
+    End Function
     Private Function GetHeaderText(ByVal col As Integer) As String
         Return m_DataGridView.Columns(col).HeaderText
     End Function
