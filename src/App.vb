@@ -40,6 +40,17 @@ Module App
 #End Region
 
 #Region "PROPRIETES"
+    ''' <summary>
+    ''' Dossier des listes : C:\LorriZo sous Windows, ailleurs LorriZo dans le dossier de
+    ''' l'utilisateur.
+    ''' </summary>
+    ReadOnly Property DataFolder() As String
+        Get
+            If IO.Path.DirectorySeparatorChar = "\"c Then Return "C:\LorriZo"
+            Return IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "LorriZo")
+        End Get
+    End Property
+
     Public ReadOnly Property CurrentCritereItems() as SortedList
         Get
             Return _CurrentCritereItems
@@ -58,10 +69,10 @@ Module App
             _CurrentDirectoryPath = Value
             ' An empty path leaves the previous directory name in place.
             If Value <> "" Then
-                Dim PathArray() As String = Value.Split("\")
+                Dim PathArray() As String = Value.Split(IO.Path.DirectorySeparatorChar)
                 Dim Index As Integer
                 Dim shortname As String = ""
-                ' Scans from the end so a trailing backslash is skipped. For example,
+                ' Scans from the end so a trailing separator is skipped. For example,
                 ' "C:\Data\Work\" splits into "C:", "Data", "Work", "" and gives "Work".
                 For Index = PathArray.GetUpperBound(0) To 0 Step -1
                     If PathArray(Index).ToString <> "" Then

@@ -22,7 +22,7 @@ Public Class CreerRepert
     End Sub
 
     Private Sub CreerRepert_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        If My.Computer.FileSystem.DirectoryExists(("C:\LorriZo\" & Format(Now, "M/d/yyyy - H'h'mm ss"))) Then
+        If My.Computer.FileSystem.DirectoryExists(IO.Path.Combine(DataFolder, Format(Now, "M/d/yyyy - H'h'mm ss"))) Then
             TextBox1.Text = Format(Now, "M-d-yyyy - H'h'mm ss")
         Else
             TextBox1.Text = Format(Now, "M-d-yyyy - H'h'mm ss")
@@ -32,21 +32,21 @@ Public Class CreerRepert
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Dim FileName As String
 
-        ' Slashes become backslashes, so a name such as "a/b" creates the nested folders
-        ' C:\LorriZo\a\b.
-        FileName = TextBox1.Text.Replace("/", "\")
+        ' Slashes become the system's separator, so a name such as "a/b" creates the nested
+        ' folders a and b in the data folder.
+        FileName = TextBox1.Text.Replace("/"c, IO.Path.DirectorySeparatorChar)
 
 
         If _DuplicateFileName = "" Then
 
 
             ' An existing folder is refused, so an earlier list is never overwritten.
-            If IO.Directory.Exists("C:\LorriZo\" & FileName) = False Then
+            If IO.Directory.Exists(IO.Path.Combine(DataFolder, FileName)) = False Then
                 Try
-                    My.Computer.FileSystem.CreateDirectory("C:\LorriZo\" & FileName)
+                    My.Computer.FileSystem.CreateDirectory(IO.Path.Combine(DataFolder, FileName))
                     ' Must be set before CreateFile or DupkicateFile, which build the new file
                     ' path from it.
-                    CurrentDirectoryPath = "C:\LorriZo\" & FileName
+                    CurrentDirectoryPath = IO.Path.Combine(DataFolder, FileName)
                     ' CreateFile shows its own errors, so a failure there still closes with OK and
                     ' FileName left empty.
                     CreateFile()
@@ -60,9 +60,9 @@ Public Class CreerRepert
             End If
         Else
             Try
-                If IO.Directory.Exists("C:\LorriZo\" & FileName) = False Then
-                    My.Computer.FileSystem.CreateDirectory("C:\LorriZo\" & FileName)
-                    CurrentDirectoryPath = "C:\LorriZo\" & FileName
+                If IO.Directory.Exists(IO.Path.Combine(DataFolder, FileName)) = False Then
+                    My.Computer.FileSystem.CreateDirectory(IO.Path.Combine(DataFolder, FileName))
+                    CurrentDirectoryPath = IO.Path.Combine(DataFolder, FileName)
                     DupkicateFile()
                     Me.DialogResult = DialogResult.OK
                     Me.Close()
@@ -86,7 +86,7 @@ Public Class CreerRepert
     Private Sub CreateFile()
         Try
 
-            Dim FileName As String = CurrentDirectoryPath & "\Liste des DCI - " & Format(Now, "dd-MM-yyyy") & ".ini"
+            Dim FileName As String = IO.Path.Combine(CurrentDirectoryPath, "Liste des DCI - " & Format(Now, "dd-MM-yyyy") & ".ini")
             Dim Fichier As New IO.StreamWriter(FileName)
             Fichier.Close()
             _FileName = FileName
@@ -100,23 +100,23 @@ Public Class CreerRepert
 
     Private Sub DupkicateFile()
         Try
-            Dim FileName As String = CurrentDirectoryPath & "\Liste des DCI - " & Format(Now, "dd-MM-yyyy") & ".ini"
+            Dim FileName As String = IO.Path.Combine(CurrentDirectoryPath, "Liste des DCI - " & Format(Now, "dd-MM-yyyy") & ".ini")
             ' Blanking the last segment (the list file name) makes the loop rebuild only the
             ' source folder, where the companion files are looked up.
-            Dim Path As String() = _DuplicateFileName.Split("\"c)
+            Dim Path As String() = _DuplicateFileName.Split(IO.Path.DirectorySeparatorChar)
             Path(Path.GetUpperBound(0)) = ""
             Dim NewPath As String = ""
 
             For i As Integer = 0 To Path.GetUpperBound(0)
-                NewPath = NewPath & Path(i) & "\"
+                NewPath = NewPath & Path(i) & IO.Path.DirectorySeparatorChar
             Next
             NewPath.Replace("\\", "\")
             ' Copy does not overwrite; the target sits in the folder just created.
             System.IO.File.Copy(_DuplicateFileName, FileName)
             ' Companion files are optional and copied only when present.
-            If IO.File.Exists(NewPath & "Specifications.xml") Then System.IO.File.Copy(NewPath & "Specifications.xml", CurrentDirectoryPath & "\Specifications.xml")
-            If IO.File.Exists(NewPath & "Criteres.xml") Then System.IO.File.Copy(NewPath & "Criteres.xml", CurrentDirectoryPath & "\Criteres.xml")
-            If IO.File.Exists(NewPath & "Pourcent.txt") Then System.IO.File.Copy(NewPath & "Pourcent.txt", CurrentDirectoryPath & "\Pourcent.txt")
+            If IO.File.Exists(NewPath & "Specifications.xml") Then System.IO.File.Copy(NewPath & "Specifications.xml", IO.Path.Combine(CurrentDirectoryPath, "Specifications.xml"))
+            If IO.File.Exists(NewPath & "Criteres.xml") Then System.IO.File.Copy(NewPath & "Criteres.xml", IO.Path.Combine(CurrentDirectoryPath, "Criteres.xml"))
+            If IO.File.Exists(NewPath & "Pourcent.txt") Then System.IO.File.Copy(NewPath & "Pourcent.txt", IO.Path.Combine(CurrentDirectoryPath, "Pourcent.txt"))
             _FileName = FileName
             CurrentFilePath = FileName
 

@@ -23,7 +23,7 @@ Public Class frmDci
     Private Sub LabelOpenList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelOpenList.Click
         Dim OpenDialog As New OpenFileDialog
         OpenDialog.Filter = "ini files (*.ini)|*.ini"
-        OpenDialog.InitialDirectory = "C:\LorriZo"
+        OpenDialog.InitialDirectory = DataFolder
         If OpenDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             RaiseEvent ListSelected(OpenDialog.FileName)
         End If
@@ -76,7 +76,7 @@ Public Class frmDci
                     Next i
                     ' Windows refuses to delete the process's current directory, so the working
                     ' directory is moved out of the list first.
-                    Directory.SetCurrentDirectory("C:\LorriZo")
+                    Directory.SetCurrentDirectory(DataFolder)
                     Directory.Delete(CurrentDirectoryPath)
                     ' The current list is forgotten only after the directory is gone; on any
                     ' exception the state stays as it was and only the message is shown.

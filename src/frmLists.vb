@@ -48,7 +48,7 @@ Public Class frmLists
 
                 ' Recupere le chemin du dossier et du fichier en cours 
                 App.CurrentFilePath = FilePath
-                tableau = FilePath.Split("\"c)
+                tableau = FilePath.Split(IO.Path.DirectorySeparatorChar)
 
                 ' The directory keeps its trailing separator: "C:\LorriZo\a.txt" gives "C:\LorriZo\"
                 ' and the file name "a.txt".
@@ -173,8 +173,8 @@ Public Class frmLists
 
     Private Sub frmLists_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            If Not IO.Directory.Exists("C:\LorriZo") Then
-                IO.Directory.CreateDirectory("C:\LorriZo")
+            If Not IO.Directory.Exists(DataFolder) Then
+                IO.Directory.CreateDirectory(DataFolder)
             End If
 
         Catch ex As Exception
