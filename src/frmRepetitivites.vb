@@ -59,7 +59,7 @@ Public Class frmRepetitivites
         Dim sIV As Object
 
         ' With Cancel False the per-row check is skipped and the data is saved as it stands; only
-        ' the back step passes True.
+        ' the next step passes True.
         If Cancel Then
             For r As Integer = 0 To NumberRows - 1
                 sLocal = dtLocal.Rows.Item(r).Item(15)
@@ -177,13 +177,13 @@ Public Class frmRepetitivites
     End Sub
 
     Private Sub PictureBoxEtapePrec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxEtapePrec.Click
-        If ValidateData() Then
+        If ValidateData(False) Then
             RaiseEvent ShowBackStep()
         End If
     End Sub
 
     Private Sub PictureBoxEtapeSuiv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxEtapeSuiv.Click
-        If ValidateData(False) Then
+        If ValidateData() Then
             RaiseEvent ShowNextStep()
         End If
     End Sub

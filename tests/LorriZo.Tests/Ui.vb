@@ -1,0 +1,209 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+<Assembly: TestCollectionOrderer("LorriZo.Tests.ByName", "LorriZo.Tests")>
+
+''' <summary>
+''' The test classes share the one running program, so they run one after the other in the order
+''' of their names: Job01 … Job16, and Job17 last, since closing ends the program.
+''' </summary>
+Public Class ByName
+    Implements ITestCollectionOrderer
+
+    Public Function OrderTestCollections(ByVal Collections As IEnumerable(Of ITestCollection)) As IEnumerable(Of ITestCollection) Implements ITestCollectionOrderer.OrderTestCollections
+        Return Collections.OrderBy(Function(c) c.DisplayName, StringComparer.Ordinal)
+    End Function
+End Class
+
+''' <summary>
+''' Starts LorriZo once, as its own start does (My.Application.Run), on a UI thread of its own, and
+''' runs the tests' steps on that thread, answering the dialogs that the steps open.
+''' </summary>
+Friend Module Ui
+    Private UiThread As Thread
+    Public Program As Global.LorriZo.My.MyApplication
+
+    Public Function MainForm() As frmMain
+        If UiThread Is Nothing Then
+            UiThread = New Thread(Sub()
+                                      Program = Global.LorriZo.My.MyProject.Application
+                                      Program.Run(New String() {})
+                                  End Sub)
+            UiThread.SetApartmentState(ApartmentState.STA)
+            UiThread.IsBackground = True
+            UiThread.Start()
+        End If
+        Dim Limit As Date = Now.AddSeconds(60)
+        Do
+            Dim Main As frmMain = Application.OpenForms.OfType(Of frmMain)().FirstOrDefault()
+            If Main IsNot Nothing AndAlso Main.IsHandleCreated AndAlso Main.Visible Then Return Main
+            If Now > Limit Then Throw New TimeoutException("LorriZo n'a pas ouvert sa fenêtre principale.")
+            Thread.Sleep(100)
+        Loop
+    End Function
+
+    ''' <summary>
+    ''' Runs Action on the program's UI thread and throws here what it threw there.
+    ''' </summary>
+    Public Sub Run(ByVal Action As Action)
+        Dim Failure As Exception = Nothing
+        MainForm().Invoke(New MethodInvoker(Sub()
+                                                Try
+                                                    Action()
+                                                Catch ex As Exception
+                                                    Failure = ex
+                                                End Try
+                                            End Sub))
+        If Failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(Failure).Throw()
+    End Sub
+
+    ''' <summary>
+    ''' Runs Action on the UI thread and answers in turn each dialog it opens: a DialogResult answers
+    ''' a message box, an Action(Of Form) handles any other dialog. Returns the message boxes' texts.
+    ''' </summary>
+    Public Function Answering(ByVal Action As Action, ByVal ParamArray Answers() As Object) As List(Of String)
+        Dim Texts As New List(Of String)
+        Dim Queue As New Queue(Of Object)(Answers)
+        Run(Sub()
+                Dim Busy As Form = Nothing
+                Dim Answered As New HashSet(Of Form)
+                Dim Watch As New Windows.Forms.Timer With {.Interval = 50}
+                AddHandler Watch.Tick,
+                    Sub()
+                        Dim Dialog As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not Answered.Contains(f))
+                        If Dialog Is Nothing OrElse Dialog Is Busy Then Return
+                        Dim Answer As Object = If(Queue.Count > 0, Queue.Dequeue(), DialogResult.Cancel)
+                        Dim Text As FieldInfo = Dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                        If Text IsNot Nothing Then
+                            Texts.Add(CStr(Text.GetValue(Dialog)))
+                            Answered.Add(Dialog)
+                            Busy = Nothing
+                            Dialog.DialogResult = If(TypeOf Answer Is DialogResult, CType(Answer, DialogResult), DialogResult.Cancel)
+                        ElseIf TypeOf Answer Is Action(Of Form) Then
+                            Busy = Dialog
+                            Dialog.BeginInvoke(New MethodInvoker(Sub() CType(Answer, Action(Of Form))(Dialog)))
+                        Else
+                            Answered.Add(Dialog)
+                            Dialog.Close()
+                        End If
+                    End Sub
+                Watch.Start()
+                Try
+                    Action()
+                Finally
+                    Watch.Dispose()
+                End Try
+            End Sub)
+        Return Texts
+    End Function
+
+    ''' <summary>
+    ''' Raises a control's protected event method, as a click or key press of the user does.
+    ''' </summary>
+    Public Sub Raise(ByVal Target As Control, ByVal Method As String, ByVal Args As EventArgs)
+        Target.GetType().GetMethod(Method, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public, Nothing, New Type() {Args.GetType()}, Nothing).Invoke(Target, New Object() {Args})
+    End Sub
+
+    Public Sub Click(ByVal Target As Control)
+        Raise(Target, "OnClick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>
+    ''' Answer for the name dialog (CreerRepert): types the folder name and presses OK.
+    ''' </summary>
+    Public Function FolderName(ByVal Name As String) As Action(Of Form)
+        Return Sub(f)
+                   CType(f, CreerRepert).TextBox1.Text = Name
+                   CType(f, CreerRepert).OK_Button.PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>
+    ''' Answer for the open-list dialog: types the file's path and presses Open.
+    ''' </summary>
+    Public Function OpenFile(ByVal FilePath As String) As Action(Of Form)
+        Return Sub(f)
+                   Dim Flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+                   Dim Dialog As Object = f.GetType().GetField("owner", Flags).GetValue(f)
+                   CType(GetType(FileDialog).GetField("fileNameComboBox", Flags).GetValue(Dialog), ComboBox).Text = FilePath
+                   CType(GetType(FileDialog).GetField("openSaveButton", Flags).GetValue(Dialog), Button).PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>
+    ''' Answer for a print preview: renders its document's pages again through the screen's own
+    ''' PrintPage handler, keeps them in Pages and closes the preview.
+    ''' </summary>
+    Public Function Preview(ByVal Pages As List(Of Image)) As Action(Of Form)
+        Return Sub(f)
+                   Dim Document As Printing.PrintDocument = CType(f, PrintPreviewDialog).Document
+                   Dim Controller As New Printing.PreviewPrintController
+                   Document.PrintController = Controller
+                   Document.Print()
+                   Pages.AddRange(Controller.GetPreviewPageInfo().Select(Function(p) p.Image))
+                   f.Close()
+               End Sub
+    End Function
+
+    ''' <summary>
+    ''' True when the page holds a pixel of the given colour family (red or dark text).
+    ''' </summary>
+    Public Function Drawn(ByVal Page As Image, ByVal Test As Func(Of Color, Boolean)) As Boolean
+        Dim Picture As New Bitmap(Page)
+        For x As Integer = 0 To Picture.Width - 1 Step 2
+            For y As Integer = 0 To Picture.Height - 1 Step 2
+                If Test(Picture.GetPixel(x, y)) Then Return True
+            Next
+        Next
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' The form shown in the centre panel.
+    ''' </summary>
+    Public Function Center() As Control
+        Return MainForm().PanelCenter.Controls.Cast(Of Control)().Single()
+    End Function
+
+    ''' <summary>
+    ''' Answers the seven comparisons of the criteria screen (0 to 4 for each combo, in screen
+    ''' order) and goes on to the weights.
+    ''' </summary>
+    Public Sub Judge(ByVal ParamArray Answers() As Integer)
+        Run(Sub()
+                Click(App.frmDci.LabelJugement)
+                Dim Combos() As ComboBox = {App.frmCriteras.cboClientNature, App.frmCriteras.cboClientFinancier, App.frmCriteras.cboNatureFinancier, App.frmCriteras.cboVolumeRepetitivite, App.frmCriteras.cboVolumeHorizon, App.frmCriteras.cboRepetitiviteHorizon, App.frmCriteras.cboDifficulteStabilite}
+                For i As Integer = 0 To 6
+                    Combos(i).SelectedIndex = Answers(i)
+                Next
+                Click(App.frmCriteras.PictureBoxEtapeSuiv)
+            End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Types the annual volumes and the filter on the volumes screen and presses next; returns the
+    ''' messages shown.
+    ''' </summary>
+    Public Function EnterVolumes(ByVal Filter As String, ByVal ParamArray Volumes() As Object) As List(Of String)
+        Run(Sub()
+                MainForm().ShowFormVolumes()
+                For i As Integer = 0 To Volumes.Length - 1
+                    App.Specifications.DataSource.Rows(i)("C1") = Volumes(i)
+                Next
+                App.frmVolumes.TextBoxPourcent.Text = Filter
+            End Sub)
+        Return Answering(Sub() Click(App.frmVolumes.PictureBoxEtapeSuiv), DialogResult.OK)
+    End Function
+
+    ''' <summary>
+    ''' Creates a list from the DCI screen's "new list" and adds the DCI through frmLists.
+    ''' </summary>
+    Public Sub NewList(ByVal Name As String, ByVal ParamArray Dci() As String)
+        Run(Sub() MainForm().ShowFormDci())
+        Answering(Sub() Click(App.frmDci.LabelNewList), FolderName(Name))
+        For Each Item As String In Dci
+            Run(Sub()
+                    App.frmLists.TextBoxDci.Text = Item
+                    Click(App.frmLists.btnAddDci)
+                End Sub)
+        Next
+    End Sub
+End Module
