@@ -41,9 +41,17 @@ Friend Module Ui
     End Function
 
     ''' <summary>
-    ''' Runs Action on the program's UI thread and throws here what it threw there.
+    ''' Runs Action on the program's UI thread; a message box it shows fails the test.
     ''' </summary>
     Public Sub Run(ByVal Action As Action)
+        Dim Texts As List(Of String) = Answering(Action)
+        If Texts.Count > 0 Then Throw New Exception("Message inattendu : " & String.Join(" / ", Texts))
+    End Sub
+
+    ''' <summary>
+    ''' Runs Action on the program's UI thread and throws here what it threw there.
+    ''' </summary>
+    Private Sub RunThere(ByVal Action As Action)
         Dim Failure As Exception = Nothing
         MainForm().Invoke(New MethodInvoker(Sub()
                                                 Try
@@ -62,7 +70,7 @@ Friend Module Ui
     Public Function Answering(ByVal Action As Action, ByVal ParamArray Answers() As Object) As List(Of String)
         Dim Texts As New List(Of String)
         Dim Queue As New Queue(Of Object)(Answers)
-        Run(Sub()
+        RunThere(Sub()
                 Dim Busy As Form = Nothing
                 Dim Answered As New HashSet(Of Form)
                 Dim Watch As New Windows.Forms.Timer With {.Interval = 50}
@@ -179,19 +187,54 @@ Friend Module Ui
     End Sub
 
     ''' <summary>
-    ''' Types the annual volumes and the filter on the volumes screen and presses next; returns the
-    ''' messages shown.
+    ''' Types the annual volumes and the filter on the volumes screen (opened from the DCI screen
+    ''' when it is not the one shown) and presses next; returns the messages shown.
     ''' </summary>
     Public Function EnterVolumes(ByVal Filter As String, ByVal ParamArray Volumes() As Object) As List(Of String)
         Run(Sub()
-                MainForm().ShowFormVolumes()
+                If Center() IsNot App.frmVolumes Then
+                    MainForm().ShowFormDci()
+                    Click(App.frmDci.LabelCaracteristique)
+                End If
                 For i As Integer = 0 To Volumes.Length - 1
-                    App.Specifications.DataSource.Rows(i)("C1") = Volumes(i)
+                    Type(App.frmVolumes.dgvDci, i, 1, CStr(Volumes(i)))
                 Next
                 App.frmVolumes.TextBoxPourcent.Text = Filter
             End Sub)
         Return Answering(Sub() Click(App.frmVolumes.PictureBoxEtapeSuiv), DialogResult.OK)
     End Function
+
+    ''' <summary>
+    ''' Types Text in a grid cell and leaves it, as a user does (UI thread).
+    ''' </summary>
+    Public Sub Type(ByVal Grid As DataGridView, ByVal Row As Integer, ByVal Column As Integer, ByVal Text As String)
+        Grid.CurrentCell = Grid.Rows(Row).Cells(Column)
+        Grid.BeginEdit(True)
+        Grid.EditingControl.Text = Text
+        Grid.EndEdit()
+    End Sub
+
+    ''' <summary>
+    ''' On the prices screen (UI thread): row 0 costs 45 € for 60 mg at 100 mg/m², row 1 10 € for
+    ''' 100 mg at 2 mg/kg; every other row as row 0. Row NoStability is left without its stability.
+    ''' </summary>
+    Public Sub EnterPrices(Optional ByVal NoStability As Integer = -1)
+        Dim Grid As DataGridView = App.frmTarifications.dgvDci
+        For r As Integer = 0 To Grid.Rows.Count - 1
+            Type(Grid, r, 2, If(r = 1, "10", "45"))
+            Type(Grid, r, 3, If(r = 1, "100", "60"))
+            Type(Grid, r, If(r = 1, 6, 5), If(r = 1, "2", "100"))
+            If r <> NoStability Then Type(Grid, r, 8, CStr(24 * (r + 1)))
+            Type(Grid, r, 9, CStr(r + 1))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Moves the grid's current cell, as a click on a mark column does (UI thread).
+    ''' </summary>
+    Public Sub Mark(ByVal Grid As DataGridView, ByVal Row As Integer, ByVal Column As Integer)
+        Grid.CurrentCell = Grid.Rows(Row).Cells(Column)
+    End Sub
 
     ''' <summary>
     ''' Creates a list from the DCI screen's "new list" and adds the DCI through frmLists.

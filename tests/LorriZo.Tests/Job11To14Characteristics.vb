@@ -1,0 +1,119 @@
+Public Class Job11Volumes
+    <Fact>
+    Public Sub SetsAsideTheDciUnderTheFilterAndSaves()
+        NewList("Volumes", "Cisplatine", "Gemcitabine", "Oxaliplatine", "Paclitaxel")
+        Assert.Empty(EnterVolumes("2", 500, 300, 10, 200))
+
+        Dim Folder As String = Path.GetDirectoryName(App.CurrentFilePath)
+        Dim Saved As New DataSet
+        Saved.ReadXml(Path.Combine(Folder, "Specifications.xml"))
+        Assert.Equal({"500|1", "300|1", "10|0", "200|1"}, Saved.Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) r("C1") & "|" & r("Valide")))
+        Assert.True(File.Exists(Path.Combine(Folder, "Pourcent.txt")))
+        Run(Sub()
+                Assert.Same(App.frmTarifications, Center())
+                Assert.Equal({"Cisplatine", "Gemcitabine", "Paclitaxel"}, App.Specifications.DataCopy.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("DCI"))))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub KeepsTheUserOnTheScreenForAnEmptyCellOrABadFilter()
+        NewList("Volumes erronés", "Cisplatine", "Paclitaxel")
+        Assert.Equal("Veuillez compléter l'ensemble du tableau.", EnterVolumes("2", 100).Single())
+        Assert.Equal("La valeur du filtre doit être comprise entre 1 et 100", EnterVolumes("0", 100, 100).Single())
+        Assert.Equal("La valeur du filtre doit être comprise entre 1 et 100", EnterVolumes("cent", 100, 100).Single())
+        Assert.Equal("Le pourcentage de filtrage choisi ne permet pas de sélectionner de DCI", EnterVolumes("60", 100, 100).Single())
+        Run(Sub() Assert.Same(App.frmVolumes, Center()))
+    End Sub
+End Class
+
+Public Class Job12Prices
+    <Fact>
+    Public Sub ComputesThePricePerMgAndForATypicalPatient()
+        NewList("Prix", "Cisplatine", "Paclitaxel")
+        EnterVolumes("2", 100, 200)
+        Run(Sub()
+                EnterPrices()
+                Dim T As DataTable = App.Specifications.DataCopy
+                Assert.Equal(0.75, CDbl(T.Rows(0)("C4")))
+                Assert.Equal(137.25, CDbl(T.Rows(0)("C7")))
+                Assert.Equal(0.1, CDbl(T.Rows(1)("C4")))
+                Assert.Equal(14.0, CDbl(T.Rows(1)("C7")))
+                Click(App.frmTarifications.PictureBoxEtapeSuiv)
+                Assert.Same(App.frmManipulations, Center())
+            End Sub)
+        Dim Saved As New DataSet
+        Saved.ReadXml(Path.Combine(Path.GetDirectoryName(App.CurrentFilePath), "Specifications.xml"))
+        Assert.Equal({"137.25", "14"}, Saved.Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("C7"))))
+    End Sub
+
+    <Fact>
+    Public Sub RefusesAnIncompleteTable()
+        NewList("Prix incomplets", "Cisplatine", "Paclitaxel")
+        EnterVolumes("2", 100, 200)
+        Run(Sub()
+                EnterPrices(1)
+            End Sub)
+        Dim Texts = Answering(Sub() Click(App.frmTarifications.PictureBoxEtapeSuiv), DialogResult.OK)
+        Assert.Equal("Veuillez compléter l'ensemble du tableau.", Texts.Single())
+        Run(Sub() Assert.Same(App.frmTarifications, Center()))
+    End Sub
+End Class
+
+Public Class Job13Handling
+    <Fact>
+    Public Sub SavesOneMarkPerDciAndRefusesADciWithout()
+        NewList("Manipulation", "Cisplatine", "Paclitaxel")
+        EnterVolumes("2", 100, 200)
+        Run(Sub()
+                EnterPrices()
+                Click(App.frmTarifications.PictureBoxEtapeSuiv)
+                Mark(App.frmManipulations.dgvDci, 0, 13)
+            End Sub)
+        Dim Texts = Answering(Sub() Click(App.frmManipulations.PictureBoxEtapeSuiv), DialogResult.OK)
+        Assert.Equal("Veuillez cocher une réponse par DCI.", Texts.Single())
+        Run(Sub()
+                Assert.Same(App.frmManipulations, Center())
+                Mark(App.frmManipulations.dgvDci, 1, 10)
+                Click(App.frmManipulations.PictureBoxEtapeSuiv)
+                Assert.Same(App.frmRepetitivites, Center())
+            End Sub)
+        Dim Saved As New DataSet
+        Saved.ReadXml(Path.Combine(Path.GetDirectoryName(App.CurrentFilePath), "Specifications.xml"))
+        Assert.Equal({"C13", "C10"}, Saved.Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) Enumerable.Range(10, 5).Select(Function(c) "C" & c).Single(Function(c) CStr(r(c)) = "X")))
+    End Sub
+End Class
+
+Public Class Job14Repetitiveness
+    <Fact>
+    Public Sub SavesOuiOrNonAndScoresTheDciAndRefusesADciWithout()
+        NewList("Répétitivité", "Cisplatine", "Paclitaxel", "Gemcitabine")
+        Judge(2, 2, 2, 2, 2, 2, 2)
+        EnterVolumes("2", 100, 200, 300)
+        Run(Sub()
+                EnterPrices()
+                Click(App.frmTarifications.PictureBoxEtapeSuiv)
+                For r As Integer = 0 To 2
+                    Mark(App.frmManipulations.dgvDci, r, 11)
+                Next
+                Click(App.frmManipulations.PictureBoxEtapeSuiv)
+                Mark(App.frmRepetitivites.dgvDci, 0, 15)
+                Mark(App.frmRepetitivites.dgvDci, 1, 16)
+            End Sub)
+        Dim Texts = Answering(Sub() Click(App.frmRepetitivites.PictureBoxEtapeSuiv), DialogResult.OK)
+        Assert.Equal("Veuillez cocher une réponse par DCI.", Texts.Single())
+        Run(Sub()
+                Assert.Same(App.frmRepetitivites, Center())
+                Mark(App.frmRepetitivites.dgvDci, 2, 16)
+                Click(App.frmRepetitivites.PictureBoxEtapeSuiv)
+                Assert.Same(App.frmResultats, Center())
+                ' Oui against two Non: 1/9 against 9 in each pair.
+                Dim Scores = App.Specifications.TableResultats.Rows.Cast(Of DataRow)().Select(Function(r) CDbl(r("RepetitiviteDose"))).ToArray()
+                Assert.Equal(0.0526, Scores(0), 4)
+                Assert.Equal(Scores(1), Scores(2), 9)
+                Assert.Equal(1.0, Scores.Sum(), 9)
+            End Sub)
+        Dim Saved As New DataSet
+        Saved.ReadXml(Path.Combine(Path.GetDirectoryName(App.CurrentFilePath), "Specifications.xml"))
+        Assert.Equal({"X|", "|X", "|X"}, Saved.Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) r("C15") & "|" & r("C16")))
+    End Sub
+End Class
