@@ -237,6 +237,39 @@ Friend Module Ui
     End Sub
 
     ''' <summary>
+    ''' Fills in every screen for Cisplatine, Gemcitabine and Paclitaxel and ends on the results.
+    ''' </summary>
+    Public Sub FillAll(ByVal Name As String)
+        NewList(Name, "Cisplatine", "Paclitaxel", "Gemcitabine")
+        Judge(0, 1, 2, 3, 4, 1, 3)
+        EnterVolumes("2", 300, 200, 100)
+        Run(Sub()
+                EnterPrices()
+                Click(App.frmTarifications.PictureBoxEtapeSuiv)
+                For r As Integer = 0 To 2
+                    Mark(App.frmManipulations.dgvDci, r, 10 + 2 * r)
+                Next
+                Click(App.frmManipulations.PictureBoxEtapeSuiv)
+                For r As Integer = 0 To 2
+                    Mark(App.frmRepetitivites.dgvDci, r, If(r = 0, 15, 16))
+                Next
+                Click(App.frmRepetitivites.PictureBoxEtapeSuiv)
+            End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' A DCI's share in % of one criteria group (0 client, 1 nature, 2 price) or of all (-1), as
+    ''' AHP weighs the criteria scores of Specifications.TableResultats with the weights of
+    ''' Criteras.Array (UI thread).
+    ''' </summary>
+    Public Function Share(ByVal Row As Integer, ByVal Group As Integer) As Double
+        Dim W() As Double = App.Criteras.Array
+        Dim S As DataRow = App.Specifications.TableResultats.Rows(Row)
+        Dim Groups() As Double = {W(0) * (W(3) * S(1) + W(4) * S(2) + W(5) * S(3)), W(1) * (W(6) * S(4) + W(7) * S(5)), W(2) * W(8) * S(6)}
+        Return 100 * If(Group < 0, Groups.Sum(), Groups(Group))
+    End Function
+
+    ''' <summary>
     ''' Creates a list from the DCI screen's "new list" and adds the DCI through frmLists.
     ''' </summary>
     Public Sub NewList(ByVal Name As String, ByVal ParamArray Dci() As String)
