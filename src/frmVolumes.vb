@@ -20,6 +20,9 @@ Public Class frmVolumes
 
     Private Sub Form_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        ' Mono raises Load again each time the screen is put back in its panel; the table is read
+        ' once, on the first showing, as under Windows.
+        If dgvDci.DataSource IsNot Nothing Then Exit Sub
         Dim i As Integer
 
         'Chemin du répertoire de la famille

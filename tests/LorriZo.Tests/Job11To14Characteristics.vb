@@ -16,6 +16,21 @@ Public Class Job11Volumes
     End Sub
 
     <Fact>
+    Public Sub KeepsTheVolumesWhenTheUserComesBackToTheScreen()
+        NewList("Volumes revus", "Cisplatine", "Paclitaxel")
+        Judge(2, 2, 2, 2, 2, 2, 2)
+        Run(Sub()
+                Click(App.frmStatistics.PictureBoxEtapeSuiv)
+                Type(App.frmVolumes.dgvDci, 0, 1, "100")
+                Click(App.frmVolumes.PictureBoxEtapePrec)
+                Assert.Same(App.frmStatistics, Center())
+                Click(App.frmStatistics.PictureBoxEtapeSuiv)
+                Assert.Same(App.frmVolumes, Center())
+                Assert.Equal(100, App.Specifications.DataSource.Rows(0)("C1"))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub KeepsTheUserOnTheScreenForAnEmptyCellOrABadFilter()
         NewList("Volumes erronés", "Cisplatine", "Paclitaxel")
         Assert.Equal("Veuillez compléter l'ensemble du tableau.", EnterVolumes("2", 100).Single())
