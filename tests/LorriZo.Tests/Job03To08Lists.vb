@@ -6,6 +6,7 @@ Public Class Job03Create
         Assert.Equal(0, New FileInfo(File).Length)
         Run(Sub()
                 Assert.Equal(File, App.CurrentFilePath)
+                Assert.Equal("Création", App.CurrentDirectoryName)
                 Assert.Equal(Path.GetFileName(File), App.frmLists.LabelTitreDci.Text)
                 Assert.Same(App.frmDci, Center())
             End Sub)
