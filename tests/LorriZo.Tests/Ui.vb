@@ -19,6 +19,7 @@ End Class
 ''' </summary>
 Friend Module Ui
     Private UiThread As Thread
+    Private NeverOpened As Boolean
     Public Program As Global.LorriZo.My.MyApplication
 
     Public Function MainForm() As frmMain
@@ -31,11 +32,12 @@ Friend Module Ui
             UiThread.IsBackground = True
             UiThread.Start()
         End If
-        Dim Limit As Date = Now.AddSeconds(60)
+        Dim Limit As Date = Now.AddSeconds(If(NeverOpened, 0, 60))
         Do
             Dim Main As frmMain = Application.OpenForms.OfType(Of frmMain)().FirstOrDefault()
             If Main IsNot Nothing AndAlso Main.IsHandleCreated AndAlso Main.Visible Then Return Main
-            If Now > Limit Then Throw New TimeoutException("LorriZo n'a pas ouvert sa fenêtre principale.")
+            NeverOpened = Now > Limit
+            If NeverOpened Then Throw New TimeoutException("LorriZo n'a pas ouvert sa fenêtre principale.")
             Thread.Sleep(100)
         Loop
     End Function
