@@ -7,7 +7,7 @@ if ! command -v cupsd >/dev/null 2>&1 || [ ! -f /usr/share/ppd/cups-pdf/CUPS-PDF
     apt-get update -qq
     apt-get install -y -qq --no-install-recommends cups cups-pdf cups-client >/dev/null
 fi
-pgrep -x cupsd >/dev/null 2>&1 || cupsd
+pgrep -r R,S,D -x cupsd >/dev/null 2>&1 || cupsd
 for i in 1 2 3 4 5 6 7 8 9 10; do lpstat -r >/dev/null 2>&1 && break; sleep 1; done
 if ! lpstat -p PDF >/dev/null 2>&1; then
     lpadmin -p PDF -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd -E
