@@ -1,8 +1,4 @@
 Public Class Job02Slides
-    Private Shared Function Center() As Control
-        Return MainForm().PanelCenter.Controls.Cast(Of Control)().Single()
-    End Function
-
     <Fact>
     Public Sub WalksTheSlidesForwardAndBackAndTheTopButtons()
         Run(Sub()

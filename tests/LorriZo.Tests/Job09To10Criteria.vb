@@ -4,9 +4,7 @@ Public Class Job09Criteria
         NewList("Critères", "Cisplatine", "Paclitaxel", "Gemcitabine")
         Judge(0, 1, 2, 3, 4, 1, 3)
 
-        Dim Saved As New DataSet
-        Saved.ReadXml(Path.Combine(Path.GetDirectoryName(App.CurrentFilePath), "Criteres.xml"))
-        Assert.Equal({"0", "1", "2", "3", "4", "1", "3"}, Saved.Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Index"))))
+        Assert.Equal({"0", "1", "2", "3", "4", "1", "3"}, SavedRows("Criteres.xml").Select(Function(r) CStr(r("Index"))))
         Run(Sub()
                 Assert.Same(App.frmStatistics, Center())
                 Dim W() As Double = App.Criteras.Array

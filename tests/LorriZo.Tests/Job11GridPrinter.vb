@@ -42,6 +42,6 @@ Public Class Job11GridPrinter
         Run(Sub() Click(App.frmDci.LabelCaracteristique))
         Answering(Sub() Click(App.frmVolumes.PictureBoxPrint), Preview(Pages))
         Assert.Equal(2, Pages.Count)
-        Assert.True(Drawn(Pages(1), Function(c) c.R < 100 AndAlso c.G < 100 AndAlso c.B < 100))
+        Assert.True(Drawn(Pages(1), AddressOf Dark))
     End Sub
 End Class

@@ -5,9 +5,7 @@ Public Class Job11Volumes
         Assert.Empty(EnterVolumes("2", 500, 300, 10, 200))
 
         Dim Folder As String = Path.GetDirectoryName(App.CurrentFilePath)
-        Dim Saved As New DataSet
-        Saved.ReadXml(Path.Combine(Folder, "Specifications.xml"))
-        Assert.Equal({"500|1", "300|1", "10|0", "200|1"}, Saved.Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) r("C1") & "|" & r("Valide")))
+        Assert.Equal({"500|1", "300|1", "10|0", "200|1"}, SavedRows("Specifications.xml").Select(Function(r) r("C1") & "|" & r("Valide")))
         Assert.True(File.Exists(Path.Combine(Folder, "Pourcent.txt")))
         Run(Sub()
                 Assert.Same(App.frmTarifications, Center())
@@ -56,14 +54,12 @@ Public Class Job12Prices
             End Sub)
         Dim Pages As New List(Of Image)
         Answering(Sub() Click(App.frmTarifications.PictureBoxPrint), Preview(Pages))
-        Assert.True(Drawn(Pages.Single(), Function(c) c.R < 100 AndAlso c.G < 100 AndAlso c.B < 100))
+        Assert.True(Drawn(Pages.Single(), AddressOf Dark))
         Run(Sub()
                 Click(App.frmTarifications.PictureBoxEtapeSuiv)
                 Assert.Same(App.frmManipulations, Center())
             End Sub)
-        Dim Saved As New DataSet
-        Saved.ReadXml(Path.Combine(Path.GetDirectoryName(App.CurrentFilePath), "Specifications.xml"))
-        Assert.Equal({"137.25", "14"}, Saved.Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("C7"))))
+        Assert.Equal({"137.25", "14"}, SavedRows("Specifications.xml").Select(Function(r) CStr(r("C7"))))
     End Sub
 
     <Fact>
@@ -97,14 +93,12 @@ Public Class Job13Handling
             End Sub)
         Dim Pages As New List(Of Image)
         Answering(Sub() Click(App.frmManipulations.PictureBoxPrint), Preview(Pages))
-        Assert.True(Drawn(Pages.Single(), Function(c) c.R < 100 AndAlso c.G < 100 AndAlso c.B < 100))
+        Assert.True(Drawn(Pages.Single(), AddressOf Dark))
         Run(Sub()
                 Click(App.frmManipulations.PictureBoxEtapeSuiv)
                 Assert.Same(App.frmRepetitivites, Center())
             End Sub)
-        Dim Saved As New DataSet
-        Saved.ReadXml(Path.Combine(Path.GetDirectoryName(App.CurrentFilePath), "Specifications.xml"))
-        Assert.Equal({"C13", "C10"}, Saved.Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) Enumerable.Range(10, 5).Select(Function(c) "C" & c).Single(Function(c) CStr(r(c)) = "X")))
+        Assert.Equal({"C13", "C10"}, SavedRows("Specifications.xml").Select(Function(r) Enumerable.Range(10, 5).Select(Function(c) "C" & c).Single(Function(c) CStr(r(c)) = "X")))
     End Sub
 End Class
 
@@ -126,7 +120,7 @@ Public Class Job14Repetitiveness
             End Sub)
         Dim Pages As New List(Of Image)
         Answering(Sub() Click(App.frmRepetitivites.PictureBoxPrint), Preview(Pages))
-        Assert.True(Drawn(Pages.Single(), Function(c) c.R < 100 AndAlso c.G < 100 AndAlso c.B < 100))
+        Assert.True(Drawn(Pages.Single(), AddressOf Dark))
         Dim Texts = Answering(Sub() Click(App.frmRepetitivites.PictureBoxEtapeSuiv), DialogResult.OK)
         Assert.Equal("Veuillez cocher une réponse par DCI.", Texts.Single())
         Run(Sub()
@@ -140,8 +134,6 @@ Public Class Job14Repetitiveness
                 Assert.Equal(Scores(1), Scores(2), 9)
                 Assert.Equal(1.0, Scores.Sum(), 9)
             End Sub)
-        Dim Saved As New DataSet
-        Saved.ReadXml(Path.Combine(Path.GetDirectoryName(App.CurrentFilePath), "Specifications.xml"))
-        Assert.Equal({"X|", "|X", "|X"}, Saved.Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) r("C15") & "|" & r("C16")))
+        Assert.Equal({"X|", "|X", "|X"}, SavedRows("Specifications.xml").Select(Function(r) r("C15") & "|" & r("C16")))
     End Sub
 End Class

@@ -154,6 +154,13 @@ Friend Module Ui
     End Function
 
     ''' <summary>
+    ''' The colour family of dark text, as the grids print it.
+    ''' </summary>
+    Public Function Dark(ByVal c As Color) As Boolean
+        Return c.R < 100 AndAlso c.G < 100 AndAlso c.B < 100
+    End Function
+
+    ''' <summary>
     ''' True when the page holds a pixel of the given colour family (red or dark text).
     ''' </summary>
     Public Function Drawn(ByVal Page As Image, ByVal Test As Func(Of Color, Boolean)) As Boolean
@@ -230,6 +237,15 @@ Friend Module Ui
             Type(Grid, r, 9, CStr(r + 1))
         Next
     End Sub
+
+    ''' <summary>
+    ''' The rows of one of the current list's XML files (Criteres.xml, Specifications.xml), as saved.
+    ''' </summary>
+    Public Function SavedRows(ByVal FileName As String) As IEnumerable(Of DataRow)
+        Dim Saved As New DataSet
+        Saved.ReadXml(Path.Combine(Path.GetDirectoryName(App.CurrentFilePath), FileName))
+        Return Saved.Tables(0).Rows.Cast(Of DataRow)()
+    End Function
 
     ''' <summary>
     ''' Moves the grid's current cell, as a click on a mark column does (UI thread).
