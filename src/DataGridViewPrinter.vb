@@ -62,7 +62,7 @@ Public Class DataGridViewPrinter
         End If
         m_intLeft = m_PrintDoc.DefaultPageSettings.Margins.Left
         If CenterOnPage Then
-            m_intLeft = CInt((m_PrintDoc.DefaultPageSettings.Bounds.Width - ColumnWidth * (m_intColSup - m_intColInf + 2)) / 2)
+            m_intLeft = CInt((If(Landscape, m_PrintDoc.DefaultPageSettings.PaperSize.Height, m_PrintDoc.DefaultPageSettings.PaperSize.Width) - ColumnWidth * (m_intColSup - m_intColInf + 2)) / 2)
         End If
     End Sub
     ''' <summary>

@@ -83,7 +83,7 @@ Public Class frmLists
                 ' A duplicate throws so the Catch shows it as an error and the file is not
                 ' rewritten.
                 If Not App.CurrentCritereItems.Contains(TextBoxDci.Text.Trim) Then
-                    App.CurrentCritereItems.Add(TextBoxDci.Text, TextBoxDci.Text)
+                    App.CurrentCritereItems.Add(TextBoxDci.Text.Trim, TextBoxDci.Text.Trim)
                 Else
                     Throw New Exception("L'élément existe déjà dans la liste ...")
                 End If

@@ -306,9 +306,9 @@ Public Class frmTarifications
                     Case rowPrice.Item(strColDoseStdUnit) Is DBNull.Value
                         Dim valStd As Double = CDbl(rowPrice.Item(strColDoseStd))
                         dtLocal.Columns(7).ReadOnly = False
-                        ' Column 6 empty: price = column 4 x column 5 x 1.83, e.g. 0.5 x 100 x
-                        ' 1.83 = 91.50.
-                        rowPrice.Item(strColPriceCalc) = Format(Math.Round(doseStdPatientType * valStd * 1.83, 2), "0.00")
+                        ' Column 6 empty: price = column 4 x column 5 x 1.7, e.g. 0.5 x 100 x
+                        ' 1.7 = 85.00.
+                        rowPrice.Item(strColPriceCalc) = Format(Math.Round(doseStdPatientType * valStd * 1.7, 2), "0.00")
                         Exit Sub
 
                     ' Both columns filled: the price is left unchanged.

@@ -45,13 +45,13 @@ Public Class Job05AddRemove
         Run(Sub()
                 App.frmLists.TextBoxDci.Text = "Vinorelbine"
                 Click(App.frmLists.btnAddDci)
-                App.frmLists.TextBoxDci.Text = "Carboplatine"
+                App.frmLists.TextBoxDci.Text = "Carboplatine "
                 Raise(App.frmLists.TextBoxDci, "OnKeyDown", New KeyEventArgs(Keys.Enter))
             End Sub)
         Assert.Equal({"Carboplatine", "Vinorelbine"}, IO.File.ReadAllLines(File))
 
         Dim Texts = Answering(Sub()
-                                  App.frmLists.TextBoxDci.Text = "Vinorelbine"
+                                  App.frmLists.TextBoxDci.Text = "Carboplatine"
                                   Click(App.frmLists.btnAddDci)
                               End Sub, DialogResult.OK)
         Assert.Equal("L'élément existe déjà dans la liste ...", Texts.Single())

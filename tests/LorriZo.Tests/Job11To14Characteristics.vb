@@ -48,7 +48,7 @@ Public Class Job12Prices
                 EnterPrices()
                 Dim T As DataTable = App.Specifications.DataCopy
                 Assert.Equal(0.75, CDbl(T.Rows(0)("C4")))
-                Assert.Equal(137.25, CDbl(T.Rows(0)("C7")))
+                Assert.Equal(127.5, CDbl(T.Rows(0)("C7")))
                 Assert.Equal(0.1, CDbl(T.Rows(1)("C4")))
                 Assert.Equal(14.0, CDbl(T.Rows(1)("C7")))
             End Sub)
@@ -59,7 +59,7 @@ Public Class Job12Prices
                 Click(App.frmTarifications.PictureBoxEtapeSuiv)
                 Assert.Same(App.frmManipulations, Center())
             End Sub)
-        Assert.Equal({"137.25", "14"}, SavedRows("Specifications.xml").Select(Function(r) CStr(r("C7"))))
+        Assert.Equal({"127.5", "14"}, SavedRows("Specifications.xml").Select(Function(r) CStr(r("C7"))))
     End Sub
 
     <Fact>
@@ -93,7 +93,10 @@ Public Class Job13Handling
             End Sub)
         Dim Pages As New List(Of Image)
         Answering(Sub() Click(App.frmManipulations.PictureBoxPrint), Preview(Pages))
-        Assert.True(Drawn(Pages.Single(), AddressOf Dark))
+        ' The table is centred on the paper: as much blank on its left as on its right.
+        Dim Picture As New Bitmap(Pages.Single())
+        Dim Inked = Enumerable.Range(0, Picture.Width).Where(Function(x) Enumerable.Range(0, Picture.Height \ 2).Any(Function(y) Dark(Picture.GetPixel(x, 2 * y)))).ToList()
+        Assert.InRange(Inked.First() - (Picture.Width - 1 - Inked.Last()), -10, 10)
         Run(Sub()
                 Click(App.frmManipulations.PictureBoxEtapeSuiv)
                 Assert.Same(App.frmRepetitivites, Center())
