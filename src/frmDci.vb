@@ -48,6 +48,7 @@ Public Class frmDci
         If NewDirectory.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             RaiseEvent ListSelected(NewDirectory.FileName)
         End If
+        NewDirectory.Dispose()
     End Sub
 
     Private Sub LabeDuplicateList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabeDuplicateList.Click
@@ -59,6 +60,7 @@ Public Class frmDci
             If NewDirectory.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                 RaiseEvent ListSelected(NewDirectory.FileName)
             End If
+            NewDirectory.Dispose()
         End If
     End Sub
 

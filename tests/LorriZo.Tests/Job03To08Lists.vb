@@ -11,10 +11,17 @@ Public Class Job03Create
                 Assert.Same(App.frmDci, Center())
             End Sub)
 
-        Dim Cancel As Action(Of Form) = Sub(f) CType(f, CreerRepert).Cancel_Button.PerformClick()
+        Dim Dialog As Form = Nothing
+        Dim Cancel As Action(Of Form) = Sub(f)
+                                            Dialog = f
+                                            CType(f, CreerRepert).Cancel_Button.PerformClick()
+                                        End Sub
         Dim Texts = Answering(Sub() Click(App.frmDci.LabelNewList), FolderName("Création"), DialogResult.OK, Cancel)
         Assert.Contains("Le dossier Création existe déjà", Texts.Single())
-        Run(Sub() Assert.Equal(File, App.CurrentFilePath))
+        Run(Sub()
+                Assert.Equal(File, App.CurrentFilePath)
+                Assert.True(Dialog.IsDisposed)
+            End Sub)
     End Sub
 End Class
 
@@ -73,7 +80,12 @@ Public Class Job06Duplicate
         Judge(2, 2, 2, 2, 2, 2, 2)
         Assert.Empty(EnterVolumes("2", 100, 200, 300))
         Run(Sub() MainForm().ShowFormDci())
-        Answering(Sub() Click(App.frmDci.LabeDuplicateList), FolderName("Copie"))
+        Dim Dialog As Form = Nothing
+        Answering(Sub() Click(App.frmDci.LabeDuplicateList), New Action(Of Form)(Sub(f)
+                                                                                  Dialog = f
+                                                                                  FolderName("Copie")(f)
+                                                                              End Sub))
+        Run(Sub() Assert.True(Dialog.IsDisposed))
 
         Dim Copy As String = Path.Combine(App.DataFolder, "Copie")
         Run(Sub() Assert.Equal(Path.Combine(Copy, Path.GetFileName(App.CurrentFilePath)), App.CurrentFilePath))
