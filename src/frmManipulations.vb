@@ -16,6 +16,8 @@ Public Class frmManipulations
 
         Try
 
+            ' A binding of its own: the grid follows no other screen's current row.
+            Me.BindingContext = New BindingContext
             dgvDci.DataSource = App.Specifications.DataCopy
 
             For i = 0 To dgvDci.Columns.Count - 1

@@ -17,6 +17,8 @@ Public Class frmRepetitivites
         Dim CurrentDCI As String = App.CurrentDirectoryPath
 
         Try
+            ' A binding of its own: the grid follows no other screen's current row.
+            Me.BindingContext = New BindingContext
             ' Bind Grid
             dgvDci.DataSource = App.Specifications.DataCopy
             ' hide all columns

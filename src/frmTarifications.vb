@@ -13,6 +13,8 @@ Public Class frmTarifications
 
         Dim strPath As String = App.CurrentDirectoryPath
         Try
+            ' A binding of its own: the grid follows no other screen's current row.
+            Me.BindingContext = New BindingContext
             dgvDci.DataSource = App.Specifications.DataCopy
 
             For i As Integer = 0 To dgvDci.Columns.Count - 1

@@ -20,16 +20,15 @@ Public Class frmVolumes
 
     Private Sub Form_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' Mono raises Load again each time the screen is put back in its panel; the table is read
-        ' once, on the first showing, as under Windows.
-        If dgvDci.DataSource IsNot Nothing Then Exit Sub
         Dim i As Integer
 
         'Chemin du répertoire de la famille
         Dim Directory As String = App.CurrentDirectoryPath
         Try
             'Lecture du fichier des spécialités
-            App.Specifications.Read()
+            ' Mono raises Load again each time the screen is put back in its panel; the table is
+            ' read once, on the first showing, as under Windows, and the grid's columns set up again.
+            If dgvDci.DataSource Is Nothing Then App.Specifications.Read()
 
             dgvDci.DataSource = App.Specifications.DataSource
             ' Headers are copied by index, which requires the grid columns to follow the table's

@@ -26,6 +26,14 @@ Public Class Job11Volumes
                 Assert.Same(App.frmVolumes, Center())
                 Assert.Equal(100, App.Specifications.DataSource.Rows(0)("C1"))
             End Sub)
+        Assert.Empty(EnterVolumes("5", 100, 200))
+        Run(Sub()
+                Click(App.frmTarifications.PictureBoxEtapePrec)
+                Dim Shown = App.frmVolumes.dgvDci.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible)
+                Assert.Equal({"DCI", "Volume de fabrication"}, Shown.Select(Function(c) c.HeaderText))
+                Assert.Equal({"100", "200"}, App.frmVolumes.dgvDci.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(1).FormattedValue)))
+                Assert.Equal("5", App.frmVolumes.TextBoxPourcent.Text)
+            End Sub)
     End Sub
 
     <Fact>
@@ -138,5 +146,31 @@ Public Class Job14Repetitiveness
                 Assert.Equal(1.0, Scores.Sum(), 9)
             End Sub)
         Assert.Equal({"X|", "|X", "|X"}, SavedRows("Specifications.xml").Select(Function(r) r("C15") & "|" & r("C16")))
+    End Sub
+
+    <Fact>
+    Public Sub KeepsTheMarksOfEachScreenWhileRowsAreClickedOnTheOther()
+        NewList("Répétitivité revue", "Cisplatine", "Paclitaxel", "Gemcitabine")
+        Judge(2, 2, 2, 2, 2, 2, 2)
+        EnterVolumes("2", 100, 200, 300)
+        Run(Sub()
+                EnterPrices()
+                Click(App.frmTarifications.PictureBoxEtapeSuiv)
+                For r As Integer = 0 To 2
+                    Mark(App.frmManipulations.dgvDci, r, 10 + 2 * r)
+                Next
+                Click(App.frmManipulations.PictureBoxEtapeSuiv)
+                For r As Integer = 2 To 0 Step -1
+                    Mark(App.frmRepetitivites.dgvDci, r, 15 + r Mod 2)
+                Next
+                Click(App.frmRepetitivites.PictureBoxEtapePrec)
+                Mark(App.frmManipulations.dgvDci, 1, 12)
+                Click(App.frmManipulations.PictureBoxEtapeSuiv)
+                Click(App.frmRepetitivites.PictureBoxEtapeSuiv)
+                Assert.Same(App.frmResultats, Center())
+            End Sub)
+        Dim Saved = SavedRows("Specifications.xml")
+        Assert.Equal({"C10", "C12", "C14"}, Saved.Select(Function(r) Enumerable.Range(10, 5).Select(Function(c) "C" & c).Single(Function(c) CStr(r(c)) = "X")))
+        Assert.Equal({"X|", "|X", "X|"}, Saved.Select(Function(r) r("C15") & "|" & r("C16")))
     End Sub
 End Class
