@@ -27,7 +27,8 @@ Public Class frmVolumes
         Try
             'Lecture du fichier des spécialités
             ' Mono raises Load again each time the screen is put back in its panel; the table is
-            ' read once, on the first showing, as under Windows, and the grid's columns set up again.
+            ' read once, on the first showing, as under Windows, and the grid's columns, which Mono
+            ' has made again, are set up and sized again.
             If dgvDci.DataSource Is Nothing Then App.Specifications.Read()
 
             dgvDci.DataSource = App.Specifications.DataSource
@@ -36,6 +37,7 @@ Public Class frmVolumes
             For i = 0 To App.Specifications.DataSource.Columns.Count - 1
                 dgvDci.Columns(i).HeaderText = App.Specifications.DataSource.Columns(i).Caption
             Next
+            dgvDci.AutoResizeColumns()
 
             'Lecture du pourcentage
             If System.IO.File.Exists(App.CurrentDirectoryPath & "Pourcent.txt") = True Then
