@@ -150,27 +150,18 @@ Public Class Job14Repetitiveness
 
     <Fact>
     Public Sub KeepsTheMarksOfEachScreenWhileRowsAreClickedOnTheOther()
-        NewList("Répétitivité revue", "Cisplatine", "Paclitaxel", "Gemcitabine")
-        Judge(2, 2, 2, 2, 2, 2, 2)
-        EnterVolumes("2", 100, 200, 300)
+        FillAll("Répétitivité revue")
         Run(Sub()
-                EnterPrices()
-                Click(App.frmTarifications.PictureBoxEtapeSuiv)
-                For r As Integer = 0 To 2
-                    Mark(App.frmManipulations.dgvDci, r, 10 + 2 * r)
-                Next
-                Click(App.frmManipulations.PictureBoxEtapeSuiv)
-                For r As Integer = 2 To 0 Step -1
-                    Mark(App.frmRepetitivites.dgvDci, r, 15 + r Mod 2)
-                Next
+                Click(App.frmResultats.PictureBoxEtapePrec)
+                Mark(App.frmRepetitivites.dgvDci, 2, 16)
                 Click(App.frmRepetitivites.PictureBoxEtapePrec)
-                Mark(App.frmManipulations.dgvDci, 1, 12)
+                Mark(App.frmManipulations.dgvDci, 0, 10)
                 Click(App.frmManipulations.PictureBoxEtapeSuiv)
                 Click(App.frmRepetitivites.PictureBoxEtapeSuiv)
                 Assert.Same(App.frmResultats, Center())
             End Sub)
         Dim Saved = SavedRows("Specifications.xml")
         Assert.Equal({"C10", "C12", "C14"}, Saved.Select(Function(r) Enumerable.Range(10, 5).Select(Function(c) "C" & c).Single(Function(c) CStr(r(c)) = "X")))
-        Assert.Equal({"X|", "|X", "X|"}, Saved.Select(Function(r) r("C15") & "|" & r("C16")))
+        Assert.Equal({"X|", "|X", "|X"}, Saved.Select(Function(r) r("C15") & "|" & r("C16")))
     End Sub
 End Class
