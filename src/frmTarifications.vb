@@ -235,8 +235,7 @@ Public Class frmTarifications
                         Dim Col1Value As Double = CDbl(rowAuto.Item(strColCapacity1))
                         Dim Col2Value As Double = CDbl(rowAuto.Item(strColCapacity2))
                         rowAuto.Item(strColTotalCapacity) = Math.Round((Col1Value / Col2Value), 3)
-                        ' Returns before column 7 is touched. The price is recomputed only when
-                        ' column 5 or 6 changes, not when column 4 does.
+                        ' Storing column 4 raises this handler again, which recomputes column 7.
                         Exit Sub
 
                 End Select
@@ -292,7 +291,7 @@ Public Class frmTarifications
             End If
 
 
-            If e.Column.ColumnName = strColDoseStd Or e.Column.ColumnName = strColDoseStdUnit Then
+            If e.Column.ColumnName = strColDoseStd Or e.Column.ColumnName = strColDoseStdUnit Or e.Column.ColumnName = strColTotalCapacity Then
                 Select Case True
                     Case rowPrice.Item(strColDoseStd) & rowPrice.Item(strColDoseStdUnit) Is DBNull.Value
                         rowPrice.Item(strColPriceCalc) = DBNull.Value

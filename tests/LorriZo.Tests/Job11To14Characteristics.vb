@@ -59,6 +59,9 @@ Public Class Job12Prices
                 Assert.Equal(127.5, CDbl(T.Rows(0)("C7")))
                 Assert.Equal(0.1, CDbl(T.Rows(1)("C4")))
                 Assert.Equal(14.0, CDbl(T.Rows(1)("C7")))
+                ' A corrected price per pack carries on to the price for a typical patient.
+                Type(App.frmTarifications.dgvDci, 0, 2, "60")
+                Assert.Equal(170.0, CDbl(T.Rows(0)("C7")))
             End Sub)
         Dim Pages As New List(Of Image)
         Answering(Sub() Click(App.frmTarifications.PictureBoxPrint), Preview(Pages))
@@ -67,7 +70,7 @@ Public Class Job12Prices
                 Click(App.frmTarifications.PictureBoxEtapeSuiv)
                 Assert.Same(App.frmManipulations, Center())
             End Sub)
-        Assert.Equal({"127.5", "14"}, SavedRows("Specifications.xml").Select(Function(r) CStr(r("C7"))))
+        Assert.Equal({"170", "14"}, SavedRows("Specifications.xml").Select(Function(r) CStr(r("C7"))))
     End Sub
 
     <Fact>
