@@ -86,19 +86,22 @@ Public Class Specifications
                 ' A file without this table is ignored, and the rows keep their empty values.
                 If Not IsNothing(ds.Tables("dtSpecifications")) Then
 
-                    ' Values are merged by position into the row with the same DCI. This assumes
-                    ' the file has the column order written by Write.
+                    ' Values are merged by column name into the row with the same DCI. The file's
+                    ' columns come in the order ReadXml first meets them, which differs from
+                    ' Write's when the first row omits an empty value.
                     For I As Integer = 0 To ds.Tables(0).Rows.Count - 1
                         Ligne = ds.Tables(0).Rows(I)
                         ligneResult = _DataSource.Rows.Find(Ligne("DCI"))
                         If Not IsNothing(ligneResult) Then
-                            ' Starts at 1 so the DCI key is never overwritten.
+                            ' Starts at 1; the DCI column is column 0 of DataSource and is never
+                            ' overwritten.
                             For J As Integer = 1 To ds.Tables(0).Columns.Count - 1
+                                Dim K As Integer = _DataSource.Columns.IndexOf(ds.Tables(0).Columns(J).ColumnName)
                                 If Not IsDBNull(ds.Tables(0).Rows(I).Item(J)) Then
-                                    Select Case J
+                                    Select Case K
                                         Case 1
 
-                                            ligneResult(J) = CType(ds.Tables(0).Rows(I).Item(J), Integer)
+                                            ligneResult(K) = CType(ds.Tables(0).Rows(I).Item(J), Integer)
 
                                         Case 2 To 9
 
@@ -108,14 +111,14 @@ Public Class Specifications
                                             ' not numeric is skipped, and the cell stays DBNull.
                                             Dim stringvalue As String = ds.Tables(0).Rows(I).Item(J).Replace(".", ",")
                                             If IsNumeric(stringvalue) Then
-                                                ligneResult(J) = CType(stringvalue, Double)
+                                                ligneResult(K) = CType(stringvalue, Double)
                                             End If
 
 
                                         Case 10 To 17
 
                                             ' Marks and the Valide flag are copied as stored.
-                                            ligneResult(J) = ds.Tables(0).Rows(I).Item(J)
+                                            ligneResult(K) = ds.Tables(0).Rows(I).Item(J)
 
                                     End Select
 
@@ -249,8 +252,8 @@ Public Class Specifications
 
             .Columns.Add(New DataColumn("C10", GetType(String)))
             .Columns("C10").Caption = "Très facile"
-            ' C10–C16 default to "" rather than DBNull, so an unmarked cell never counts as
-            ' missing. A mark is the string "X".
+            ' C10–C16 default to "" rather than DBNull, so an unmarked cell alone never counts
+            ' as missing; Populate asks for one mark in each group. A mark is the string "X".
             .Columns(10).AllowDBNull = True
             .Columns(10).DefaultValue = ""
             .Columns.Add(New DataColumn("C11", GetType(String)))
@@ -320,6 +323,16 @@ Public Class Specifications
                 ' row missing both adds 2, once at each column.
                 If J = 5 Or J = 6 Then
                     If IsDBNull(_DataCopy.Rows.Item(I).Item(5)) And IsDBNull(_DataCopy.Rows.Item(I).Item(6)) Then
+                        ErrorCount = ErrorCount + 1
+                    End If
+                ElseIf J = 10 Or J = 15 Then
+                    ' The marks C10–C14 and C15–C16 are alternatives too: a row needs one "X" in
+                    ' each group, and an unmarked group counts once.
+                    Dim Marks As String = ""
+                    For K As Integer = J To If(J = 10, 14, 16)
+                        Marks = Marks & _DataCopy.Rows.Item(I).Item(K)
+                    Next
+                    If Marks = "" Then
                         ErrorCount = ErrorCount + 1
                     End If
                 Else

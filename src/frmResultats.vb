@@ -88,7 +88,10 @@ Public Class frmResultats
             Next
             ' For example, 12.345 is shown as "12.3 %".
             dgvBar.Rows.Item(RowIndex).Cells("C4").Value = Format(Math.Round(Value, 1), "0.0") & " %"
+            Dim OldBar As Object = dgvBar.Rows.Item(RowIndex).Cells("C5").Value
             dgvBar.Rows.Item(RowIndex).Cells("C5").Value = barProgress
+            ' The bar it replaces is shown no more.
+            If TypeOf OldBar Is Bitmap Then CType(OldBar, Bitmap).Dispose()
 
             '----------------------------------------------------
             '       *** In a datagridview... ***
@@ -298,9 +301,9 @@ Public Class frmResultats
         leftMargin = e.MarginBounds.Left
         topMargin = e.MarginBounds.Top
 
-        ' Example: a margin height of 900 and a font height of 18 give (900 - 100) / 18 ≈ 44.4
+        ' Rows are printed 27 apart, so a margin height of 900 gives (900 - 100) / 27 ≈ 29.6
         ' lines.
-        linesPerPage = (e.MarginBounds.Height - 100) / printFont.GetHeight(e.Graphics)
+        linesPerPage = (e.MarginBounds.Height - 100) / 27
         e.Graphics.DrawImage(My.Resources.header, 0, 0)
         Dim strDciDirectory As String = "DCI : " & CurrentDirectoryName
         Dim strDate As String = "Le : " & Format(Date.Today, "dd/MM/yyyy")
@@ -323,7 +326,7 @@ Public Class frmResultats
         leftMargin = 25
 
         ' p and count are form fields, so the position carries over from one PrintPage call to the
-        ' next.
+        ' next page of the same document.
         For y = p To dgvBar.Rows.Count - 1
             If count > linesPerPage Then
                 morePagesToPrint = True
@@ -356,13 +359,16 @@ Public Class frmResultats
         ' go to a new page
         ' else do not invoke this event again.
         If morePagesToPrint Then
-            ' The next PrintPage call resumes from p. HasMorePages makes the print system call
-            ' this handler again.
-            p = CShort(count)
+            ' The next PrintPage call resumes from p, the first row not printed. HasMorePages
+            ' makes the print system call this handler again.
+            p = CShort(y)
             count = 0
             yPosition = topMargin
             e.HasMorePages = True
         Else
+            ' The next preview or print starts again from the first row.
+            p = 0
+            count = 1
             e.HasMorePages = False
         End If
     End Sub
@@ -382,6 +388,8 @@ Public Class frmResultats
             ppd.Width = My.Computer.Screen.Bounds.Width
             ppd.Height = My.Computer.Screen.Bounds.Height
             ppd.ShowDialog(Me)
+            ppd.Dispose()
+            pd.Dispose()
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Impression", MessageBoxButtons.OK, MessageBoxIcon.Warning)

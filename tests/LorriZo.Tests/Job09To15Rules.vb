@@ -112,6 +112,25 @@ Public Class Job15ScoringRules
     End Function
 
     ''' <summary>
+    ''' An empty mark is no missing value, but a DCI with no "X" among C10–C14, or none in C15–C16,
+    ''' has one.
+    ''' </summary>
+    <Theory>
+    <InlineData("C10")>
+    <InlineData("C15")>
+    Public Sub CountsADciWithoutAMarkInAGroupAsMissing(ByVal Column As String)
+        Run(Sub()
+                Dim S As New Specifications
+                S.DataSource.Rows.Clear()
+                S.DataSource.Rows.Add("A", 10, 1, 1, 1, 1, 1, 1, 1, 1, "X", "", "", "", "", "X", "", "1")
+                S.DataSource.Rows.Add("B", 10, 1, 1, 1, 1, 1, 1, 1, 1, "X", "", "", "", "", "X", "", "1")
+                S.DataSource.Rows(1)(Column) = ""
+                S.Populate()
+                Assert.Equal(1, S.ErrorCount)
+            End Sub)
+    End Sub
+
+    ''' <summary>
     ''' With two DCI, a preference p for A over B gives A the score p / (p + 1).
     ''' </summary>
     <Theory>

@@ -54,6 +54,73 @@ Public Class Job15Results
     End Sub
 End Class
 
+Public Class Job15ResultsRules
+    <Fact>
+    Public Sub RefusesTheResultsWhileADciLacksARepetitivenessMark()
+        NewList("Marque manquante", "Cisplatine", "Paclitaxel")
+        Judge(2, 2, 2, 2, 2, 2, 2)
+        EnterVolumes("2", 100, 200)
+        Run(Sub()
+                EnterPrices()
+                Click(App.frmTarifications.PictureBoxEtapeSuiv)
+                Mark(App.frmManipulations.dgvDci, 0, 11)
+                Mark(App.frmManipulations.dgvDci, 1, 12)
+                Click(App.frmManipulations.PictureBoxEtapeSuiv)
+                Mark(App.frmRepetitivites.dgvDci, 0, 16)
+                Click(App.frmRepetitivites.PictureBoxEtapePrec)
+                Click(MainForm().PictureBoxSommaire)
+            End Sub)
+        Dim Texts = Answering(Sub() Click(App.frmDci.LabelResultat), DialogResult.No)
+        Assert.StartsWith("La rubrique ""Caractéristiques des DCI""", Texts.Single())
+    End Sub
+
+    ''' <summary>
+    ''' Prints the results through the screen's own PrintPage handler, twice, stopping at ten pages;
+    ''' the handler sets each bar it prints to 100 dpi, so a bar still at 96 dpi is a rank left out,
+    ''' and the bars set on a page are the ranks printed on it.
+    ''' </summary>
+    <Fact>
+    Public Sub PrintsEveryRankOnceOverSeveralPagesEachTime()
+        Dim Names() As String = Enumerable.Range(1, 55).Select(Function(i) "DCI " & i.ToString("00")).ToArray()
+        NewList("Résultats longs", Names)
+        Judge(0, 1, 2, 3, 4, 1, 3)
+        EnterVolumes("1", Names.Select(Function(n) CObj(100)).ToArray())
+        Run(Sub()
+                EnterPrices()
+                Click(App.frmTarifications.PictureBoxEtapeSuiv)
+                For r As Integer = 0 To Names.Length - 1
+                    Mark(App.frmManipulations.dgvDci, r, 10)
+                Next
+                Click(App.frmManipulations.PictureBoxEtapeSuiv)
+                For r As Integer = 0 To Names.Length - 1
+                    Mark(App.frmRepetitivites.dgvDci, r, 15)
+                Next
+                Click(App.frmRepetitivites.PictureBoxEtapeSuiv)
+                Dim Bars = App.frmResultats.dgvBar.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CType(r.Cells("C5").Value, Bitmap)).ToList()
+                Assert.Equal(Names.Length, Bars.Count)
+                Dim Handler As MethodInfo = GetType(frmResultats).GetMethod("printDoc_PrintPage", BindingFlags.NonPublic Or BindingFlags.Instance)
+                For Each Time As Integer In {1, 2}
+                    Bars.ForEach(Sub(b) b.SetResolution(96, 96))
+                    Dim Document As New Printing.PrintDocument With {.PrintController = New Printing.PreviewPrintController}
+                    Dim Pages As Integer = 0
+                    AddHandler Document.PrintPage, CType([Delegate].CreateDelegate(GetType(Printing.PrintPageEventHandler), App.frmResultats, Handler), Printing.PrintPageEventHandler)
+                    Dim Printed As Integer = 0
+                    AddHandler Document.PrintPage, Sub(s, e)
+                                                       Pages += 1
+                                                       Dim Done As Integer = Bars.Where(Function(b) b.HorizontalResolution = 100).Count()
+                                                       ' The ranks are 27 apart from y = 200: none may pass the paper's bottom.
+                                                       Assert.InRange(200 + 27 * (Done - Printed), 0, e.PageBounds.Bottom)
+                                                       Printed = Done
+                                                       If Pages = 10 Then e.HasMorePages = False
+                                                   End Sub
+                    Document.Print()
+                    Assert.InRange(Pages, 2, 9)
+                    Assert.All(Bars, Sub(b) Assert.Equal(100.0F, b.HorizontalResolution))
+                Next
+            End Sub)
+    End Sub
+End Class
+
 Public Class Job16Compare
     Private Shared Sub Check(ByVal Column As Integer, ByVal Row As Integer)
         Dim Args As New DataGridViewCellEventArgs(Column, Row)
