@@ -45,8 +45,9 @@ Public Class CreerRepert
                 Try
                     My.Computer.FileSystem.CreateDirectory(IO.Path.Combine(DataFolder, FileName))
                     ' Must be set before CreateFile or DupkicateFile, which build the new file
-                    ' path from it.
-                    CurrentDirectoryPath = IO.Path.Combine(DataFolder, FileName)
+                    ' path from it. It ends with a separator, as the readers of the list's files
+                    ' expect.
+                    CurrentDirectoryPath = IO.Path.Combine(DataFolder, FileName) & IO.Path.DirectorySeparatorChar
                     ' CreateFile shows its own errors, so a failure there still closes with OK and
                     ' FileName left empty.
                     CreateFile()
@@ -62,7 +63,7 @@ Public Class CreerRepert
             Try
                 If IO.Directory.Exists(IO.Path.Combine(DataFolder, FileName)) = False Then
                     My.Computer.FileSystem.CreateDirectory(IO.Path.Combine(DataFolder, FileName))
-                    CurrentDirectoryPath = IO.Path.Combine(DataFolder, FileName)
+                    CurrentDirectoryPath = IO.Path.Combine(DataFolder, FileName) & IO.Path.DirectorySeparatorChar
                     DupkicateFile()
                     Me.DialogResult = DialogResult.OK
                     Me.Close()

@@ -37,9 +37,9 @@ Public Class frmLists
 
                 Do
                     Temp = ReadInput.ReadLine
-                    If IsNothing(Temp) = False And Temp <> "" Then
-                        ' Each line is both key and value. A repeated line makes Add throw, which
-                        ' is reported by the Catch below.
+                    ' Each line is both key and value. A repeated line names the same DCI, which
+                    ' the list keeps once, so Add never throws while the file is open.
+                    If IsNothing(Temp) = False And Temp <> "" AndAlso Not App.CurrentCritereItems.Contains(Temp) Then
                         App.CurrentCritereItems.Add(Temp, Temp)
                     End If
                 Loop Until Temp Is Nothing
@@ -51,8 +51,8 @@ Public Class frmLists
                 tableau = FilePath.Split(IO.Path.DirectorySeparatorChar)
 
                 ' The directory keeps its trailing separator: "C:\LorriZo\a.txt" gives "C:\LorriZo\"
-                ' and the file name "a.txt".
-                App.CurrentDirectoryPath = FilePath.Replace(tableau(tableau.GetUpperBound(0)), "")
+                ' and the file name "a.txt". Only the last segment is cut off.
+                App.CurrentDirectoryPath = FilePath.Substring(0, FilePath.Length - tableau(tableau.GetUpperBound(0)).Length)
                 App.CurrentFileName = tableau(tableau.GetUpperBound(0))
 
                 LabelTitreDci.Text = tableau(tableau.GetUpperBound(0))

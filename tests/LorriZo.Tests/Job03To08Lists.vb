@@ -42,6 +42,38 @@ Public Class Job04Open
                 Assert.Equal(4, App.frmCriteras.cboVolumeHorizon.SelectedIndex)
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ReadsEachSavedValueIntoItsOwnColumnWhenOnlyTheVolumesWereSaved()
+        NewList("Volumes seuls", "Cisplatine", "Gemcitabine", "Paclitaxel")
+        Dim File As String = App.CurrentFilePath
+        Assert.Empty(EnterVolumes("2", 500, 300, 5))
+        Run(Sub() MainForm().ShowFormDci())
+        Answering(Sub() Click(App.frmDci.LabelOpenList), OpenFile(File))
+        Run(Sub()
+                Dim Rows = App.Specifications.DataSource.Rows.Cast(Of DataRow)()
+                Assert.Equal({"500|1", "300|1", "5|0"}, Rows.Select(Function(r) r("C1") & "|" & r("Valide")))
+                Assert.All(Rows, Sub(r) Assert.True(IsDBNull(r("C9"))))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OpensAFileWithARepeatedLineAndLeavesTheListOpenBeforeIntact()
+        NewList("Liste gardée", "Cisplatine")
+        Dim Kept As String = App.CurrentFilePath
+        Dim File As String = Path.Combine(App.DataFolder, "Doublon", "Liste des DCI.ini")
+        Directory.CreateDirectory(Path.GetDirectoryName(File))
+        IO.File.WriteAllLines(File, {"Paclitaxel", "Docetaxel", "Paclitaxel"})
+        Assert.Empty(Answering(Sub() Click(App.frmDci.LabelOpenList), OpenFile(File)))
+        Run(Sub()
+                Assert.Equal(File, App.CurrentFilePath)
+                Assert.Equal({"Docetaxel", "Paclitaxel"}, App.frmLists.ListBoxDci.Items.Cast(Of Object)().Select(Function(i) CStr(i)))
+                App.frmLists.TextBoxDci.Text = "Vinorelbine"
+                Click(App.frmLists.btnAddDci)
+            End Sub)
+        Assert.Equal({"Docetaxel", "Paclitaxel", "Vinorelbine"}, IO.File.ReadAllLines(File))
+        Assert.Equal({"Cisplatine"}, IO.File.ReadAllLines(Kept))
+    End Sub
 End Class
 
 Public Class Job05AddRemove
