@@ -95,11 +95,11 @@ Public Class frmTarifications
     Private Function ValidateData(Optional ByVal Cancel As Boolean = True) As Boolean
 
 
-        ' GridError is set only by dgvDci_DataError. If that handler fires while the selection
-        ' below moves the grid, validation stops here without the incomplete-table message. With
-        ' no rows, Rows(0) throws.
+        ' GridError is set only by dgvDci_DataError. If that handler fires while the move of the
+        ' current cell below commits a pending edit, validation stops here without the
+        ' incomplete-table message. With no rows, Rows(0) throws.
         GridError = False
-        dgvDci.Rows(0).Cells(0).Selected = True
+        dgvDci.CurrentCell = dgvDci.Rows(0).Cells(0)
         If GridError Then Return False
 
         Dim Err As Boolean = False
@@ -165,11 +165,15 @@ Public Class frmTarifications
 
             ' A new PrintDocument and printer are built on each click, so the PrintPage handler is
             ' attached only once per document.
-            dgvprint = New DataGridViewPrinter(Me.dgvDci, pDoc, False, True, "Tableau de synthèse", New Font("Arial", 9, FontStyle.Bold, GraphicsUnit.Point), Color.SlateGray, True, 80, True)
+            Dim TitleFont As New Font("Arial", 9, FontStyle.Bold, GraphicsUnit.Point)
+            dgvprint = New DataGridViewPrinter(Me.dgvDci, pDoc, False, True, "Tableau de synthèse", TitleFont, Color.SlateGray, True, 80, True)
 
             AddHandler pDoc.PrintPage, AddressOf PrintDoc_PrintPage
 
             ppvw.ShowDialog(Me)
+            ppvw.Dispose()
+            pDoc.Dispose()
+            TitleFont.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Impression", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
@@ -198,6 +202,7 @@ Public Class frmTarifications
 
         e.Graphics.DrawString(ProtocolName, fontFile, Brushes.SlateGray, e.MarginBounds.Right - X, 10)
         e.Graphics.DrawString(DateSorted, fontFile, Brushes.SlateGray, e.MarginBounds.Right - X, 30)
+        fontFile.Dispose()
 
         If dgvprint.DrawDataGridView(e.Graphics) Then
             e.HasMorePages = True

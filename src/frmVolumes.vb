@@ -7,7 +7,7 @@ Public Class frmVolumes
     Dim specialite As New DataColumn
     Private Counter As Integer = 0
     Dim Volumeannuel As Double
-    Dim minVolFab As Integer
+    Dim minVolFab As Double
 
     Private dtDatagrid As New DataTable("Datagrid")
     Private WithEvents dtLocal As System.Data.DataTable
@@ -81,7 +81,7 @@ Public Class frmVolumes
 
         ' Moving the current cell commits any pending edit. An unparsable value raises DataError,
         ' which sets GridError for the check below.
-        dgvDci.Rows(0).Cells(0).Selected = True
+        dgvDci.CurrentCell = dgvDci.Rows(0).Cells(0)
 
         If GridError Then Return False
 
@@ -92,8 +92,7 @@ Public Class frmVolumes
             Return False
         End If
 
-        ' The range is checked on the Double, but minVolFab later takes CInt of it, which rounds
-        ' half to even. So 2.5 becomes 2 and 3.5 becomes 4.
+        ' The range is checked on the Double that minVolFab then holds, so 2,5 filters at 2,5 %.
         If CDbl(TextBoxPourcent.Text) < 1 Or CDbl(TextBoxPourcent.Text) > 100 Then
             CellError = True
             MessageBox.Show("La valeur du filtre doit être comprise entre 1 et 100", "Erreur de saisie", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -123,7 +122,7 @@ Public Class frmVolumes
             App.Specifications.DataSource.AcceptChanges()
 
             'Calcul du volume minimum de fabrication
-            minVolFab = CInt(TextBoxPourcent.Text)
+            minVolFab = CDbl(TextBoxPourcent.Text)
 
             If Cancel Then
                 'Calcul du volume total de préparation
@@ -166,11 +165,15 @@ Public Class frmVolumes
 
             printDoc.DefaultPageSettings.Landscape = False
 
-            dgvprint = New DataGridViewPrinter(Me.dgvDci, printDoc, True, True, "Volume annuel de préparations", New Font("Arial", 13, FontStyle.Bold, GraphicsUnit.Point), Color.SlateGray, True, 120, False)
+            Dim TitleFont As New Font("Arial", 13, FontStyle.Bold, GraphicsUnit.Point)
+            dgvprint = New DataGridViewPrinter(Me.dgvDci, printDoc, True, True, "Volume annuel de préparations", TitleFont, Color.SlateGray, True, 120, False)
             ' A new PrintDocument on each click keeps handlers from stacking.
             AddHandler printDoc.PrintPage, AddressOf PrintDoc_PrintPage
 
             myPrintPreview.ShowDialog(Me)
+            myPrintPreview.Dispose()
+            printDoc.Dispose()
+            TitleFont.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Impression", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
@@ -199,6 +202,7 @@ Public Class frmVolumes
         Dim strDateSample As String = "Le : " & Format(Date.Today, "dd/MM/yyyy")
 
         e.Graphics.DrawString(strDateSample, fontNameSample, Brushes.SlateGray, e.MarginBounds.Right - titleX, 30)
+        fontNameSample.Dispose()
 
         ' True while rows remain, so another page is requested and gets the same header.
         If dgvprint.DrawDataGridView(e.Graphics) Then

@@ -37,6 +37,22 @@ Public Class Job11Volumes
     End Sub
 
     <Fact>
+    Public Sub SavesTheVolumeStillBeingTypedWhenNextIsClicked()
+        NewList("Volume en cours", "Cisplatine", "Paclitaxel")
+        Run(Sub()
+                Click(App.frmDci.LabelCaracteristique)
+                Dim Grid As DataGridView = App.frmVolumes.dgvDci
+                Type(Grid, 0, 1, "100")
+                Grid.CurrentCell = Grid.Rows(1).Cells(1)
+                Grid.BeginEdit(True)
+                Grid.EditingControl.Text = "200"
+                Click(App.frmVolumes.PictureBoxEtapeSuiv)
+                Assert.Same(App.frmTarifications, Center())
+            End Sub)
+        Assert.Equal({"100", "200"}, SavedRows("Specifications.xml").Select(Function(r) CStr(r("C1"))))
+    End Sub
+
+    <Fact>
     Public Sub KeepsTheUserOnTheScreenForAnEmptyCellOrABadFilter()
         NewList("Volumes erronés", "Cisplatine", "Paclitaxel")
         Assert.Equal("Veuillez compléter l'ensemble du tableau.", EnterVolumes("2", 100).Single())
