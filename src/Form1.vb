@@ -8,8 +8,8 @@ Public Class Form1
     Dim _Strings As New Collection
 
     ''' <summary>
-    ''' The flags hand off in order 1, 2, 3; a band's Paint draws nothing of its own while its flag
-    ''' is False.
+    ''' The flags hand off in order 1, 2, 3; a band's Paint draws nothing of its own before its
+    ''' turn, and its finished text once no flag up to its own is True.
     ''' </summary>
     Dim _Texy1Ready As Boolean = True
     Dim _Texy2Ready As Boolean = False
@@ -51,6 +51,10 @@ Public Class Form1
                 _X1 = 600
                 TimerText2.Enabled = True
             End If
+            newFont12.Dispose()
+        Else
+            ' The band has finished: a later repaint draws its text where it stopped.
+            DrawFinished(e.Graphics)
         End If
 
     End Sub
@@ -82,6 +86,9 @@ Public Class Form1
                 TimerText3.Enabled = True
                 _Texy2Ready = False
             End If
+            newFont12.Dispose()
+        ElseIf Not _Texy1Ready Then
+            DrawFinished(e.Graphics)
         End If
     End Sub
 
@@ -101,6 +108,7 @@ Public Class Form1
                     _Y1 = 17 * I
                     g.DrawString(_Strings(I), newFont12, Brushes.Gainsboro, _X1, _Y1)
                     Me.SuspendLayout()
+                    Me.ResumeLayout(False)
                 Next I
             Else
                 For I = 1 To _Strings.Count
@@ -111,7 +119,22 @@ Public Class Form1
                 _Texy3Ready = False
                 TimerText3.Stop()
             End If
+            newFont12.Dispose()
+        ElseIf Not _Texy1Ready And Not _Texy2Ready Then
+            DrawFinished(e.Graphics)
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Draws a finished band's text in SlateGray at x = 10; _Strings holds it from the band's
+    ''' last paint.
+    ''' </summary>
+    Private Sub DrawFinished(ByVal g As Graphics)
+        Dim newFont12 As New Font("ARIAL", 12.75, FontStyle.Bold, GraphicsUnit.Point)
+        For I = 1 To _Strings.Count
+            g.DrawString(_Strings(I), newFont12, Brushes.SlateGray, 10, 17 * I)
+        Next I
+        newFont12.Dispose()
     End Sub
 
     Private Sub TimerText1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerText1.Tick
