@@ -81,9 +81,10 @@ Public Class DataGridViewPrinter
         m_strTitleText = strTitleText
     End Sub
     ''' <summary>
-    ''' m_intTotalWidth is never reset here, so each call adds to the total left by earlier calls.
+    ''' m_intTotalWidth starts again from 0, so each call measures only its own columns.
     ''' </summary>
     Public Sub Print()
+        m_intTotalWidth = 0
         m_PrintDoc = New PrintDocument
         AddHandler m_PrintDoc.PrintPage, AddressOf m_PrintDoc_PrintPage
         AddHandler m_PrintDoc.EndPrint, AddressOf EndPrint
@@ -142,6 +143,7 @@ Public Class DataGridViewPrinter
         Dim pv As New PrintPreviewDialog   'PrintPreviewDialog for print preview
         pv.Document = m_PrintDoc   ' m_PrintDoc est le Document
         pv.ShowDialog()
+        pv.Dispose()
     End Sub
     Private Sub m_PrintDoc_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs)
         e.HasMorePages = DrawDataGridView(e.Graphics)
