@@ -169,6 +169,8 @@ Public Class frmCompare
             printPreview.Width = My.Computer.Screen.Bounds.Width
             printPreview.Height = My.Computer.Screen.Bounds.Height
             printPreview.ShowDialog(Me)
+            printPreview.Dispose()
+            printDoc.Dispose()
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Impression", MessageBoxButtons.OK, MessageBoxIcon.Warning)

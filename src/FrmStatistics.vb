@@ -58,6 +58,9 @@ Public Class frmStatistics
             ' per document.
             AddHandler printDoc.PrintPage, AddressOf printDoc_PrintPage
             printPreviewDlg.ShowDialog(Me)
+            printPreviewDlg.Dispose()
+            printDoc.Dispose()
+            printFont.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Impression", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
@@ -92,20 +95,23 @@ Public Class frmStatistics
 
         e.Graphics.DrawString(City, HeaderFont, Brushes.SlateGray, e.MarginBounds.Right - width, CSng(10))
         e.Graphics.DrawString(DateDoc, HeaderFont, Brushes.SlateGray, e.MarginBounds.Right - width, CSng(30))
+        HeaderFont.Dispose()
 
         Dim Middle As Integer = 100
         ' The offsets below are fixed to the diagram image, not to the text boxes on the form, so
         ' moving a box on screen does not move its printed value.
         e.Graphics.DrawImage(Me.PictureBox1.Image, PictureCenter, CSng(Middle + 100))
-        e.Graphics.DrawString(Me.TextBox1.Text, New Font("Arial", 10.75, FontStyle.Bold, GraphicsUnit.Point), Brushes.Red, PictureCenter + 105, Middle + 190)
-        e.Graphics.DrawString(Me.TextBox2.Text, New Font("Arial", 10.75, FontStyle.Bold, GraphicsUnit.Point), Brushes.Red, PictureCenter + 340, Middle + 190)
-        e.Graphics.DrawString(Me.TextBox3.Text, New Font("Arial", 10.75, FontStyle.Bold, GraphicsUnit.Point), Brushes.Red, PictureCenter + 520, Middle + 190)
-        e.Graphics.DrawString(Me.TextBox4.Text, New Font("Arial", 10.75, FontStyle.Bold, GraphicsUnit.Point), Brushes.Red, PictureCenter + 60, Middle + 275)
-        e.Graphics.DrawString(Me.TextBox5.Text, New Font("Arial", 10.75, FontStyle.Bold, GraphicsUnit.Point), Brushes.Red, PictureCenter + 60, Middle + 350)
-        e.Graphics.DrawString(Me.TextBox6.Text, New Font("Arial", 10.75, FontStyle.Bold, GraphicsUnit.Point), Brushes.Red, PictureCenter + 60, Middle + 425)
-        e.Graphics.DrawString(Me.TextBox7.Text, New Font("Arial", 10.75, FontStyle.Bold, GraphicsUnit.Point), Brushes.Red, PictureCenter + 285, Middle + 275)
-        e.Graphics.DrawString(Me.TextBox8.Text, New Font("Arial", 10.75, FontStyle.Bold, GraphicsUnit.Point), Brushes.Red, PictureCenter + 285, Middle + 350)
-        e.Graphics.DrawString(Me.TextBox9.Text, New Font("Arial", 10.75, FontStyle.Bold, GraphicsUnit.Point), Brushes.Red, PictureCenter + 525, Middle + 275)
+        Dim ValueFont As New Font("Arial", 10.75, FontStyle.Bold, GraphicsUnit.Point)
+        e.Graphics.DrawString(Me.TextBox1.Text, ValueFont, Brushes.Red, PictureCenter + 105, Middle + 190)
+        e.Graphics.DrawString(Me.TextBox2.Text, ValueFont, Brushes.Red, PictureCenter + 340, Middle + 190)
+        e.Graphics.DrawString(Me.TextBox3.Text, ValueFont, Brushes.Red, PictureCenter + 520, Middle + 190)
+        e.Graphics.DrawString(Me.TextBox4.Text, ValueFont, Brushes.Red, PictureCenter + 60, Middle + 275)
+        e.Graphics.DrawString(Me.TextBox5.Text, ValueFont, Brushes.Red, PictureCenter + 60, Middle + 350)
+        e.Graphics.DrawString(Me.TextBox6.Text, ValueFont, Brushes.Red, PictureCenter + 60, Middle + 425)
+        e.Graphics.DrawString(Me.TextBox7.Text, ValueFont, Brushes.Red, PictureCenter + 285, Middle + 275)
+        e.Graphics.DrawString(Me.TextBox8.Text, ValueFont, Brushes.Red, PictureCenter + 285, Middle + 350)
+        e.Graphics.DrawString(Me.TextBox9.Text, ValueFont, Brushes.Red, PictureCenter + 525, Middle + 275)
+        ValueFont.Dispose()
 
     End Sub
 

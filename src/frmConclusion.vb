@@ -65,11 +65,14 @@ Public Class frmConclusion
                 g.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias
                 MyBrush = New SolidBrush(Color.FromArgb(Alpha, Color.SlateGray))
 
+                Dim LineFont As New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point)
                 For i = 1 To sentence.Count
                     ' Lines are drawn 18 pixels apart from the label's top; text past the label's
                     ' bounds is cut off.
-                    g.DrawString(sentence(i), New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point), MyBrush, 0, 0 + (i - 1) * 18)
+                    g.DrawString(sentence(i), LineFont, MyBrush, 0, 0 + (i - 1) * 18)
                 Next
+                LineFont.Dispose()
+                MyBrush.Dispose()
             End If
         End If
     End Sub
@@ -99,9 +102,12 @@ Public Class frmConclusion
             g.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias
             MyBrush = New SolidBrush(Color.FromArgb(Alpha, Color.SlateGray))
 
+            Dim LineFont As New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point)
             For i = 1 To sentence.Count
-                g.DrawString(sentence(i), New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point), MyBrush, 0, 0 + (i - 1) * 18)
+                g.DrawString(sentence(i), LineFont, MyBrush, 0, 0 + (i - 1) * 18)
             Next
+            LineFont.Dispose()
+            MyBrush.Dispose()
 
         End If
     End Sub
@@ -133,9 +139,12 @@ Public Class frmConclusion
             g.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias
             MyBrush = New SolidBrush(Color.FromArgb(Alpha, Color.SlateGray))
 
+            Dim LineFont As New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point)
             For i = 1 To sentence.Count
-                g.DrawString(sentence(i), New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point), MyBrush, 0, 0 + (i - 1) * 18)
+                g.DrawString(sentence(i), LineFont, MyBrush, 0, 0 + (i - 1) * 18)
             Next
+            LineFont.Dispose()
+            MyBrush.Dispose()
 
         End If
     End Sub

@@ -55,11 +55,14 @@ Public Class frmContext
 
                     Dim brush As New SolidBrush(Color.FromArgb(alpha, Color.SlateGray))
 
+                    Dim LineFont As New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point)
                     For i = 1 To sentences.Count
                         ' Each extra line is drawn 18 px lower. The two-line labels are tall
                         ' enough for this.
-                        .DrawString(sentences.Item(i), New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point), brush, 0, 0 + ((i - 1) * 18))
+                        .DrawString(sentences.Item(i), LineFont, brush, 0, 0 + ((i - 1) * 18))
                     Next
+                    LineFont.Dispose()
+                    brush.Dispose()
                 End With
             End If
         End If
@@ -91,9 +94,12 @@ Public Class frmContext
 
                     Dim brush As New SolidBrush(Color.FromArgb(alpha, Color.SlateGray))
 
+                    Dim LineFont As New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point)
                     For i = 1 To sentences.Count
-                        .DrawString(sentences.Item(i), New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point), brush, 0, 0 + ((i - 1) * 18))
+                        .DrawString(sentences.Item(i), LineFont, brush, 0, 0 + ((i - 1) * 18))
                     Next
+                    LineFont.Dispose()
+                    brush.Dispose()
                 End With
             End If
         End If
@@ -124,9 +130,12 @@ Public Class frmContext
 
                     Dim brush As New SolidBrush(Color.FromArgb(alpha, Color.SlateGray))
 
+                    Dim LineFont As New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point)
                     For i = 1 To sentences.Count
-                        .DrawString(sentences.Item(i), New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point), brush, 0, 0 + ((i - 1) * 18))
+                        .DrawString(sentences.Item(i), LineFont, brush, 0, 0 + ((i - 1) * 18))
                     Next
+                    LineFont.Dispose()
+                    brush.Dispose()
                 End With
             End If
         End If
@@ -157,9 +166,12 @@ Public Class frmContext
 
                     Dim brush As New SolidBrush(Color.FromArgb(alpha, Color.SlateGray))
 
+                    Dim LineFont As New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point)
                     For i = 1 To sentences.Count
-                        .DrawString(sentences.Item(i), New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point), brush, 0, 0 + ((i - 1) * 18))
+                        .DrawString(sentences.Item(i), LineFont, brush, 0, 0 + ((i - 1) * 18))
                     Next
+                    LineFont.Dispose()
+                    brush.Dispose()
                 End With
             End If
         End If
@@ -200,9 +212,12 @@ Public Class frmContext
                         PictureBoxConclusion.Visible = True
                     End If
 
+                    Dim LineFont As New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point)
                     For i = 1 To sentences.Count
-                        .DrawString(sentences.Item(i), New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point), brush, 0, 0 + ((i - 1) * 18))
+                        .DrawString(sentences.Item(i), LineFont, brush, 0, 0 + ((i - 1) * 18))
                     Next
+                    LineFont.Dispose()
+                    brush.Dispose()
                 End With
             End If
         End If

@@ -100,12 +100,14 @@ Public Class frmIntro
                 Dim myPen As New SolidBrush(Color.FromArgb(TextAnimAlpha, Color.SlateGray))
                 ' Lines sit 18 px apart, so the label height must cover count × 18. For example, 4
                 ' lines take 72 px in a 75 px label, and 7 lines in LabelAnim4 take 126 of 127.
+                Dim LineFont As New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point)
                 For i = 1 To TextAnim.Count
                     g.DrawString(TextAnim.Item(i), _
-                    New Font("Arial)", 11, FontStyle.Bold, _
-                    GraphicsUnit.Point), _
+                    LineFont, _
                     myPen, 0, 0 + (i - 1) * 18)
                 Next
+                LineFont.Dispose()
+                myPen.Dispose()
             End If
         End If
     End Sub
@@ -131,12 +133,14 @@ Public Class frmIntro
         If SentenceDraw Then
             g.TextRenderingHint = System.Drawing.Text.TextRenderingHint.AntiAlias
             Dim myPen As New SolidBrush(Color.FromArgb(TextAnimAlpha, Color.SlateGray))
+            Dim LineFont As New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point)
             For i = 1 To TextAnim.Count
                 g.DrawString(TextAnim.Item(i), _
-                New Font("Arial)", 11, FontStyle.Bold, _
-                GraphicsUnit.Point), _
+                LineFont, _
                 myPen, 0, 0 + (i - 1) * 18)
             Next
+            LineFont.Dispose()
+            myPen.Dispose()
         End If
     End Sub
 
@@ -160,12 +164,14 @@ Public Class frmIntro
         If SentenceDraw Then
             g.TextRenderingHint = System.Drawing.Text.TextRenderingHint.AntiAlias
             Dim myPen As New SolidBrush(Color.FromArgb(TextAnimAlpha, Color.SlateGray))
+            Dim LineFont As New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point)
             For i = 1 To TextAnim.Count
                 g.DrawString(TextAnim.Item(i), _
-                New Font("Arial)", 11, FontStyle.Bold, _
-                GraphicsUnit.Point), _
+                LineFont, _
                 myPen, 0, 0 + (i - 1) * 18)
             Next
+            LineFont.Dispose()
+            myPen.Dispose()
         End If
     End Sub
 
@@ -193,12 +199,14 @@ Public Class frmIntro
         If SentenceDraw Then
             g.TextRenderingHint = System.Drawing.Text.TextRenderingHint.AntiAlias
             Dim myPen As New SolidBrush(Color.FromArgb(TextAnimAlpha, Color.SlateGray))
+            Dim LineFont As New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point)
             For i = 1 To TextAnim.Count
                 g.DrawString(TextAnim.Item(i), _
-                New Font("Arial)", 11, FontStyle.Bold, _
-                GraphicsUnit.Point), _
+                LineFont, _
                 myPen, 0, 0 + (i - 1) * 18)
             Next
+            LineFont.Dispose()
+            myPen.Dispose()
         End If
     End Sub
 

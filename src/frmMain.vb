@@ -178,6 +178,8 @@ Public Class frmMain
         App.frmLists.Show()
 
         'Affectation de la valeur du Form courant à la gestion des critères
+        ' The screen it replaces was taken out of the panel above and is shown no more.
+        App.frmCriteras.Dispose()
         App.frmCriteras = New frmCriteras()
         App.frmCriteras.TopLevel = False
         App.frmCriteras.Dock = DockStyle.Fill

@@ -112,11 +112,15 @@ Public Class frmManipulations
 
             pd.DefaultPageSettings.Landscape = False
 
-            Me.dgvprint = New DataGridViewPrinter(Me.dgvDci, pd, True, True, "Difficulté de manipulation des médicaments", New Font("Arial", 13, FontStyle.Bold, GraphicsUnit.Point), Color.SlateGray, True, 120, False)
+            Dim TitleFont As New Font("Arial", 13, FontStyle.Bold, GraphicsUnit.Point)
+            Me.dgvprint = New DataGridViewPrinter(Me.dgvDci, pd, True, True, "Difficulté de manipulation des médicaments", TitleFont, Color.SlateGray, True, 120, False)
 
             AddHandler pd.PrintPage, AddressOf PrintDoc_PrintPage
 
             ppvw.ShowDialog(Me)
+            ppvw.Dispose()
+            pd.Dispose()
+            TitleFont.Dispose()
         Catch Ex As Exception
             MessageBox.Show(Ex.Message, "Impression", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
@@ -147,6 +151,7 @@ Public Class frmManipulations
         Else
             e.HasMorePages = False
         End If
+        sampleFont.Dispose()
     End Sub
 
     Private Sub Table_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvDci.CurrentCellChanged

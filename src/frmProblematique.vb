@@ -50,11 +50,14 @@ Public Class frmProblematique
                     .TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias
                     Dim sb As New SolidBrush(Color.FromArgb(Alpha, Color.SlateGray))
 
+                    Dim LineFont As New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point)
                     For i = 1 To MyColl.Count
                         ' Each collection entry is one line, drawn 18 pixels below the previous
                         ' one.
-                        .DrawString(MyColl(i), New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point), sb, 0, 0 + ((i - 1) * 18))
+                        .DrawString(MyColl(i), LineFont, sb, 0, 0 + ((i - 1) * 18))
                     Next
+                    LineFont.Dispose()
+                    sb.Dispose()
 
                 End With
 
@@ -89,9 +92,12 @@ Public Class frmProblematique
                 .TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias
                 Dim sb As New SolidBrush(Color.FromArgb(Alpha, Color.SlateGray))
 
+                Dim LineFont As New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point)
                 For i = 1 To MyColl.Count
-                    .DrawString(MyColl(i), New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point), sb, 0, 0 + ((i - 1) * 18))
+                    .DrawString(MyColl(i), LineFont, sb, 0, 0 + ((i - 1) * 18))
                 Next
+                LineFont.Dispose()
+                sb.Dispose()
 
             End With
 
@@ -125,9 +131,12 @@ Public Class frmProblematique
                 .TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias
                 Dim sb As New SolidBrush(Color.FromArgb(Alpha, Color.SlateGray))
 
+                Dim LineFont As New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point)
                 For i = 1 To MyColl.Count
-                    .DrawString(MyColl(i), New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point), sb, 0, 0 + ((i - 1) * 18))
+                    .DrawString(MyColl(i), LineFont, sb, 0, 0 + ((i - 1) * 18))
                 Next
+                LineFont.Dispose()
+                sb.Dispose()
 
             End With
 

@@ -102,10 +102,14 @@ Public Class frmRepetitivites
 
             PrintOutput.DefaultPageSettings.Landscape = False
             ' A new printer per click restarts pagination at the first row.
-            dgvprint = New DataGridViewPrinter(dgvDci, PrintOutput, True, True, "Répetitivité de la dose", New Font("Arial", 13, FontStyle.Bold, GraphicsUnit.Point), Color.SlateGray, True, 120, False)
+            Dim TitleFont As New Font("Arial", 13, FontStyle.Bold, GraphicsUnit.Point)
+            dgvprint = New DataGridViewPrinter(dgvDci, PrintOutput, True, True, "Répetitivité de la dose", TitleFont, Color.SlateGray, True, 120, False)
             AddHandler PrintOutput.PrintPage, AddressOf PrintDoc_PrintPage
 
             PPV.ShowDialog(Me)
+            PPV.Dispose()
+            PrintOutput.Dispose()
+            TitleFont.Dispose()
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Impression", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -129,6 +133,7 @@ Public Class frmRepetitivites
 
         e.Graphics.DrawString(CurrentDCI, usrFont, Brushes.SlateGray, e.MarginBounds.Right - offset, 10)
         e.Graphics.DrawString(DateImpression, usrFont, Brushes.SlateGray, e.MarginBounds.Right - offset, 30)
+        usrFont.Dispose()
 
         ' DrawDataGridView returns True while rows remain, so the page is raised again and the
         ' header is redrawn on each page.
