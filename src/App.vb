@@ -148,7 +148,7 @@ Module App
     ''' <summary>
     ''' Jumps straight to volumes and skips the criteria and statistics steps.
     ''' </summary>
-    Private Sub frmDci_ShowCaracterisques() Handles frmDci.ShowCaracterisques
+    Private Sub frmDci_ShowCaracteristiques() Handles frmDci.ShowCaracteristiques
         frmMain.ShowFormVolumes()
     End Sub
 

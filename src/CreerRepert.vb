@@ -44,7 +44,7 @@ Public Class CreerRepert
             If IO.Directory.Exists(IO.Path.Combine(DataFolder, FileName)) = False Then
                 Try
                     My.Computer.FileSystem.CreateDirectory(IO.Path.Combine(DataFolder, FileName))
-                    ' Must be set before CreateFile or DupkicateFile, which build the new file
+                    ' Must be set before CreateFile or DuplicateFile, which build the new file
                     ' path from it. It ends with a separator, as the readers of the list's files
                     ' expect.
                     CurrentDirectoryPath = IO.Path.Combine(DataFolder, FileName) & IO.Path.DirectorySeparatorChar
@@ -64,7 +64,7 @@ Public Class CreerRepert
                 If IO.Directory.Exists(IO.Path.Combine(DataFolder, FileName)) = False Then
                     My.Computer.FileSystem.CreateDirectory(IO.Path.Combine(DataFolder, FileName))
                     CurrentDirectoryPath = IO.Path.Combine(DataFolder, FileName) & IO.Path.DirectorySeparatorChar
-                    DupkicateFile()
+                    DuplicateFile()
                     Me.DialogResult = DialogResult.OK
                     Me.Close()
 
@@ -99,7 +99,7 @@ Public Class CreerRepert
 
     End Sub
 
-    Private Sub DupkicateFile()
+    Private Sub DuplicateFile()
         Try
             Dim FileName As String = IO.Path.Combine(CurrentDirectoryPath, "Liste des DCI - " & Format(Now, "dd-MM-yyyy") & ".ini")
             ' Blanking the last segment (the list file name) makes the loop rebuild only the

@@ -103,14 +103,14 @@ Public Class DataGridViewPrinter
         Else
             m_intPageHeight = m_PrintDoc.DefaultPageSettings.PaperSize.Height
         End If
-        Dim starCol As Integer
+        Dim startCol As Integer
         Dim endCol As Integer
         Dim col As Integer
 
         If m_intColVolfab <> 0 Then
-            starCol = m_intColVolfab
+            startCol = m_intColVolfab
             endCol = m_intColVolfab
-            For col = starCol To endCol
+            For col = startCol To endCol
                 m_arColsWidth(col) = GetColumnsSize(col)
                 m_arHeaderText(col) = GetHeaderText(col)
                 m_intTotalWidth += m_arColsWidth(col)
@@ -123,9 +123,9 @@ Public Class DataGridViewPrinter
                 m_intPageHeight = m_PrintDoc.DefaultPageSettings.PaperSize.Height
             End If
         End If
-        starCol = m_intColInf
+        startCol = m_intColInf
         endCol = m_intColSup
-        For col = starCol To endCol
+        For col = startCol To endCol
             m_arColsWidth(col) = GetColumnsSize(col)
             m_arHeaderText(col) = GetHeaderText(col)
             m_intTotalWidth += m_arColsWidth(col)
@@ -175,38 +175,38 @@ Public Class DataGridViewPrinter
     Private Sub PrintHeader(ByVal g As Graphics)
         Dim x As Integer = m_intLeft
         Dim y As Integer = m_PrintDoc.DefaultPageSettings.Margins.Top + 50
-        Dim TapePasse As New Rectangle(x, y, m_arColsWidth(0), 50)
+        Dim HeaderBox As New Rectangle(x, y, m_arColsWidth(0), 50)
 
         For i As Integer = 0 To 0
             g.DrawLine(Pens.Black, x, y, x, y + 50)
             g.DrawLine(Pens.Black, x, y, x + m_arColsWidth(i), y)
             g.DrawLine(Pens.Black, x, y + 50, x + m_arColsWidth(i), y + 50)
-            g.DrawString(m_arHeaderText(i), m_ftHeaderFont, Brushes.Blue, TapePasse)
+            g.DrawString(m_arHeaderText(i), m_ftHeaderFont, Brushes.Blue, HeaderBox)
             x += m_arColsWidth(i)
         Next
         If m_intColVolfab <> 0 Then
-            Dim starCol As Integer = m_intColVolfab
+            Dim startCol As Integer = m_intColVolfab
             Dim endCol As Integer = m_intColVolfab
-            For col As Integer = starCol To endCol
+            For col As Integer = startCol To endCol
                 g.DrawLine(Pens.Black, x, y, x, y + 50)
                 g.DrawLine(Pens.Black, x, y, x + m_arColsWidth(col), y)
                 g.DrawLine(Pens.Black, x, y + 50, x + m_arColsWidth(col), y + 50)
-                TapePasse = New Rectangle(x, y, 150, 50)
+                HeaderBox = New Rectangle(x, y, 150, 50)
                 g.DrawString(m_arHeaderText(col), m_ftHeaderFont, Brushes.Blue, x, y)
                 x += m_arColsWidth(col)
             Next
         End If
         'Titre
-        Dim starCol1 As Integer = m_intColInf
+        Dim startCol1 As Integer = m_intColInf
         Dim endCol1 As Integer = m_intColSup
-        For col1 As Integer = starCol1 To endCol1
+        For col1 As Integer = startCol1 To endCol1
 
             g.DrawLine(Pens.Black, x, y, x, y + 50)
             g.DrawLine(Pens.Black, x, y, x + m_arColsWidth(col1), y)
             g.DrawLine(Pens.Black, x, y + 50, x + m_arColsWidth(col1), y + 50)
 
-            TapePasse = New Rectangle(x, y, m_arColsWidth(col1), 50)
-            g.DrawString(m_arHeaderText(col1), m_ftHeaderFont, Brushes.Blue, TapePasse)
+            HeaderBox = New Rectangle(x, y, m_arColsWidth(col1), 50)
+            g.DrawString(m_arHeaderText(col1), m_ftHeaderFont, Brushes.Blue, HeaderBox)
             x += m_arColsWidth(col1)
             g.DrawLine(Pens.Black, x, y, x, y + 50)
         Next
@@ -245,13 +245,13 @@ Public Class DataGridViewPrinter
             Next
             ' afin d'avoir un ligne graphique imaginaire quand la colonne retain est mise à visible = flase ou 0
             'pour qu'elle n'apparaisse pas sur  le report
-            Dim starCol As Integer
+            Dim startCol As Integer
             Dim endCol As Integer
             Dim col As Integer
             If m_intColVolfab <> 0 Then
-                starCol = m_intColVolfab
+                startCol = m_intColVolfab
                 endCol = m_intColVolfab
-                For col = starCol To endCol
+                For col = startCol To endCol
 
                     g.DrawLine(Pens.Black, x - CInt(m_arColsWidth(col) / 2), y + 30, x + m_arColsWidth(col) - CInt(m_arColsWidth(col) / 2), y + 30)
                     Text = m_DataGridView.Rows(r).Cells(col).Value.ToString
@@ -263,9 +263,9 @@ Public Class DataGridViewPrinter
 
             'impression des autres colonnes
 
-            starCol = m_intColInf
+            startCol = m_intColInf
             endCol = m_intColSup
-            For col = starCol To endCol
+            For col = startCol To endCol
 
                 g.DrawLine(Pens.Black, x - CInt(m_arColsWidth(col) / 2), y + 30, x + m_arColsWidth(col) - CInt(m_arColsWidth(col) / 2), y + 30)
                 Text = m_DataGridView.Rows(r).Cells(col).Value.ToString

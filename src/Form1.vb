@@ -11,15 +11,15 @@ Public Class Form1
     ''' The flags hand off in order 1, 2, 3; a band's Paint draws nothing of its own before its
     ''' turn, and its finished text once no flag up to its own is True.
     ''' </summary>
-    Dim _Texy1Ready As Boolean = True
-    Dim _Texy2Ready As Boolean = False
-    Dim _Texy3Ready As Boolean = False
-    Dim _Texy4Ready As Boolean = False
+    Dim _Text1Ready As Boolean = True
+    Dim _Text2Ready As Boolean = False
+    Dim _Text3Ready As Boolean = False
+    Dim _Text4Ready As Boolean = False
 
     Dim Alpha4 As Integer = 10
 
     Private Sub PanelText1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PanelText1.Paint
-        If _Texy1Ready Then
+        If _Text1Ready Then
             ' The step runs on every paint, not every tick, so any extra repaint also moves the
             ' text. From 600 it goes 500, 400, 300, 200, 100, then 0 is clamped to 10.
             _X1 = _X1 - 100
@@ -43,9 +43,9 @@ Public Class Form1
                     _Y1 = 17 * I
                     g.DrawString(_Strings(I), newFont12, Brushes.SlateGray, _X1, _Y1)
                 Next I
-                _Texy1Ready = False
+                _Text1Ready = False
                 TimerText1.Stop()
-                _Texy2Ready = True
+                _Text2Ready = True
                 ' Reset before enabling TimerText2; otherwise its first paint would start at 10
                 ' and finish at once.
                 _X1 = 600
@@ -60,7 +60,7 @@ Public Class Form1
     End Sub
 
     Private Sub PanelText2_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PanelText2.Paint
-        If _Texy2Ready Then
+        If _Text2Ready Then
             _X1 = _X1 - 100
             If _X1 < 10 Then _X1 = 10
             Dim g As Graphics = e.Graphics
@@ -82,18 +82,18 @@ Public Class Form1
                 Next I
                 _X1 = 600
                 TimerText2.Stop()
-                _Texy3Ready = True
+                _Text3Ready = True
                 TimerText3.Enabled = True
-                _Texy2Ready = False
+                _Text2Ready = False
             End If
             newFont12.Dispose()
-        ElseIf Not _Texy1Ready Then
+        ElseIf Not _Text1Ready Then
             DrawFinished(e.Graphics)
         End If
     End Sub
 
     Private Sub PanelText3_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PanelText3.Paint
-        If _Texy3Ready Then
+        If _Text3Ready Then
             _X1 = _X1 - 100
             If _X1 < 10 Then _X1 = 10
             Dim g As Graphics = e.Graphics
@@ -116,11 +116,11 @@ Public Class Form1
                     g.DrawString(_Strings(I), newFont12, Brushes.SlateGray, _X1, _Y1)
                 Next I
                 ' Last band, so no further timer is started.
-                _Texy3Ready = False
+                _Text3Ready = False
                 TimerText3.Stop()
             End If
             newFont12.Dispose()
-        ElseIf Not _Texy1Ready And Not _Texy2Ready Then
+        ElseIf Not _Text1Ready And Not _Text2Ready Then
             DrawFinished(e.Graphics)
         End If
     End Sub

@@ -55,7 +55,7 @@ Public Class frmCompare
             Dim count As Integer = dtComp.Rows.Count
 
             For i = 0 To count - 1
-                ShowProgessBar(1, i, CDbl(dtComp.Rows(i)(1)))
+                ShowProgressBar(1, i, CDbl(dtComp.Rows(i)(1)))
             Next
 
         Catch ex As Exception
@@ -69,7 +69,7 @@ Public Class frmCompare
             Dim count As Integer = dtComp.Rows.Count
 
             For i = 0 To count - 1
-                ShowProgessBar(2, i, CDbl(dtComp.Rows(i)(2)))
+                ShowProgressBar(2, i, CDbl(dtComp.Rows(i)(2)))
             Next
 
         Catch ex As Exception
@@ -77,7 +77,7 @@ Public Class frmCompare
         End Try
     End Sub
 
-    Private Sub ShowProgessBar(ByVal DciIndex As Integer, ByVal CritereIndex As Integer, ByVal Value As Double)
+    Private Sub ShowProgressBar(ByVal DciIndex As Integer, ByVal CritereIndex As Integer, ByVal Value As Double)
         Try
             Dim pbImage As Bitmap = My.Resources.barre300
             ' Number of filled pixels for the value, rounded when assigned to Integer. For an

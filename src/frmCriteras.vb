@@ -375,7 +375,7 @@ Public Class frmCriteras
     ''' This copies the three weighting matrices into App.Matrice, then rebuilds and writes the
     ''' saved rows. The diagonal cells are copied as they are, because no combo ever sets them.
     ''' </summary>
-    Private Sub BuidResult()
+    Private Sub BuildResult()
         With App.Criteras
 
             App.Matrice(0, 0) = .niveauI(0, 0)
@@ -511,7 +511,7 @@ Public Class frmCriteras
     Private Sub PictureBoxEtapeSuiv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxEtapeSuiv.Click
         ' The answers are saved before leaving in either direction, so going back keeps the
         ' choices too.
-        BuidResult()
+        BuildResult()
         RaiseEvent ShowNextStep()
 
 
@@ -519,7 +519,7 @@ Public Class frmCriteras
 
     Private Sub PictureBoxEtapePrec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxEtapePrec.Click
         ' Saves before going back, just as the next-step button does.
-        BuidResult()
+        BuildResult()
         RaiseEvent ShowBackStep()
     End Sub
 End Class

@@ -31,9 +31,9 @@ Partial Class frmDci
         Me.LabelJugement = New System.Windows.Forms.Label
         Me.GroupBoxDci = New System.Windows.Forms.GroupBox
         Me.Panel3 = New System.Windows.Forms.Panel
-        Me.LabeRemoveList = New System.Windows.Forms.Label
+        Me.LabelRemoveList = New System.Windows.Forms.Label
         Me.Panel4 = New System.Windows.Forms.Panel
-        Me.LabeDuplicateList = New System.Windows.Forms.Label
+        Me.LabelDuplicateList = New System.Windows.Forms.Label
         Me.Panel5 = New System.Windows.Forms.Panel
         Me.LabelOpenList = New System.Windows.Forms.Label
         Me.Panel1 = New System.Windows.Forms.Panel
@@ -192,49 +192,49 @@ Partial Class frmDci
         '
         'Panel3
         '
-        Me.Panel3.Controls.Add(Me.LabeRemoveList)
+        Me.Panel3.Controls.Add(Me.LabelRemoveList)
         Me.Panel3.Dock = System.Windows.Forms.DockStyle.Top
         Me.Panel3.Location = New System.Drawing.Point(10, 155)
         Me.Panel3.Name = "Panel3"
         Me.Panel3.Size = New System.Drawing.Size(608, 40)
         Me.Panel3.TabIndex = 2
         '
-        'LabeRemoveList
+        'LabelRemoveList
         '
-        Me.LabeRemoveList.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.LabeRemoveList.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.LabeRemoveList.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabeRemoveList.ForeColor = System.Drawing.Color.Black
-        Me.LabeRemoveList.Image = My.Resources.Resources.supprimer_liste
-        Me.LabeRemoveList.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.LabeRemoveList.Location = New System.Drawing.Point(0, 0)
-        Me.LabeRemoveList.Name = "LabeRemoveList"
-        Me.LabeRemoveList.Size = New System.Drawing.Size(608, 40)
-        Me.LabeRemoveList.TabIndex = 2
-        Me.LabeRemoveList.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LabelRemoveList.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.LabelRemoveList.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.LabelRemoveList.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelRemoveList.ForeColor = System.Drawing.Color.Black
+        Me.LabelRemoveList.Image = My.Resources.Resources.supprimer_liste
+        Me.LabelRemoveList.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LabelRemoveList.Location = New System.Drawing.Point(0, 0)
+        Me.LabelRemoveList.Name = "LabelRemoveList"
+        Me.LabelRemoveList.Size = New System.Drawing.Size(608, 40)
+        Me.LabelRemoveList.TabIndex = 2
+        Me.LabelRemoveList.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'Panel4
         '
-        Me.Panel4.Controls.Add(Me.LabeDuplicateList)
+        Me.Panel4.Controls.Add(Me.LabelDuplicateList)
         Me.Panel4.Dock = System.Windows.Forms.DockStyle.Top
         Me.Panel4.Location = New System.Drawing.Point(10, 115)
         Me.Panel4.Name = "Panel4"
         Me.Panel4.Size = New System.Drawing.Size(608, 40)
         Me.Panel4.TabIndex = 3
         '
-        'LabeDuplicateList
+        'LabelDuplicateList
         '
-        Me.LabeDuplicateList.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.LabeDuplicateList.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.LabeDuplicateList.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabeDuplicateList.ForeColor = System.Drawing.Color.Black
-        Me.LabeDuplicateList.Image = My.Resources.Resources.dupliquer_liste
-        Me.LabeDuplicateList.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.LabeDuplicateList.Location = New System.Drawing.Point(0, 0)
-        Me.LabeDuplicateList.Name = "LabeDuplicateList"
-        Me.LabeDuplicateList.Size = New System.Drawing.Size(608, 40)
-        Me.LabeDuplicateList.TabIndex = 2
-        Me.LabeDuplicateList.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LabelDuplicateList.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.LabelDuplicateList.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.LabelDuplicateList.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelDuplicateList.ForeColor = System.Drawing.Color.Black
+        Me.LabelDuplicateList.Image = My.Resources.Resources.dupliquer_liste
+        Me.LabelDuplicateList.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LabelDuplicateList.Location = New System.Drawing.Point(0, 0)
+        Me.LabelDuplicateList.Name = "LabelDuplicateList"
+        Me.LabelDuplicateList.Size = New System.Drawing.Size(608, 40)
+        Me.LabelDuplicateList.TabIndex = 2
+        Me.LabelDuplicateList.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'Panel5
         '
@@ -313,9 +313,9 @@ Partial Class frmDci
     Friend WithEvents PanelBackground As System.Windows.Forms.Panel
     Friend WithEvents GroupBoxDci As System.Windows.Forms.GroupBox
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
-    Friend WithEvents LabeRemoveList As System.Windows.Forms.Label
+    Friend WithEvents LabelRemoveList As System.Windows.Forms.Label
     Friend WithEvents Panel4 As System.Windows.Forms.Panel
-    Friend WithEvents LabeDuplicateList As System.Windows.Forms.Label
+    Friend WithEvents LabelDuplicateList As System.Windows.Forms.Label
     Friend WithEvents Panel5 As System.Windows.Forms.Panel
     Friend WithEvents LabelOpenList As System.Windows.Forms.Label
     Friend WithEvents Panel1 As System.Windows.Forms.Panel

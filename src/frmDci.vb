@@ -14,7 +14,7 @@ Public Class frmDci
     Public Event ListSelected(ByVal FilePath As String)
     Public Event ListRemoved()
     Public Event ShowNextStep()
-    Public Event ShowCaracterisques()
+    Public Event ShowCaracteristiques()
     Public Event ShowResultats()
 #End Region
 
@@ -51,7 +51,7 @@ Public Class frmDci
         NewDirectory.Dispose()
     End Sub
 
-    Private Sub LabeDuplicateList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabeDuplicateList.Click
+    Private Sub LabeDuplicateList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelDuplicateList.Click
         If CurrentFilePath = "" Then
             MessageBox.Show("Vous devez sélectionner une liste ...", "Information", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Else
@@ -64,7 +64,7 @@ Public Class frmDci
         End If
     End Sub
 
-    Private Sub LabeRemoveList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabeRemoveList.Click
+    Private Sub LabeRemoveList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelRemoveList.Click
         Dim SearchFile() As String
         If CurrentFileName <> "" Then
             If MessageBox.Show("Etes-vous sûr de vouloir effacer la liste " + CurrentFileName + " ?", "Suppression", MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = Windows.Forms.DialogResult.OK Then
@@ -117,7 +117,7 @@ Public Class frmDci
             Exit Sub
         Else
             If CurrentCritereItems.Count <> 0 Then
-                RaiseEvent ShowCaracterisques()
+                RaiseEvent ShowCaracteristiques()
             Else
                 MessageBox.Show("La liste des DCI ne contient aucun élément ...", "Attention", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If

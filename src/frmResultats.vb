@@ -46,16 +46,16 @@ Public Class frmResultats
             For i = 0 To dtResult.Rows.Count - 1
                 ' Assumes row i of dtResult is row i of dgvBar. Both are built from the same
                 ' table, in the same order, when called from PopulateResults.
-                ShowProgessBar(i, CDbl(dtResult.Rows(i).Item("Résultat")), ZoomFactor)
+                ShowProgressBar(i, CDbl(dtResult.Rows(i).Item("Résultat")), ZoomFactor)
             Next
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
     End Sub
-    ' Propriété: ShowProgessBar
+    ' Propriété: ShowProgressBar
     ' Description: Méthode qui affiche la barre de la progression dans le Datagridview
-    Private Sub ShowProgessBar(ByVal RowIndex As Integer, ByVal Value As Double, ByVal Zoom As Integer)
+    Private Sub ShowProgressBar(ByVal RowIndex As Integer, ByVal Value As Double, ByVal Zoom As Integer)
         Try
             Dim barProgress As Bitmap = My.Resources.barre500                  ' Initialize the image.
             ' Value is a percentage of the image width. For example, a 200-pixel image at 25 %
@@ -183,16 +183,16 @@ Public Class frmResultats
 
 
                     'Calcul coefficient global
-                    Dim tabcoeffElemGBlob(nn2 - 1) As Double
+                    Dim tabcoeffElemGlob(nn2 - 1) As Double
                     ' Level-2 weights 0-2 belong to level-1 group 0, weights 3-4 to group 1 and
                     ' weight 5 to group 2. Example: tabn1(0) = 0.5 and tab2Element(0) = 0.4 give a
                     ' coefficient of 0.2.
-                    tabcoeffElemGBlob(0) = tabn1(0) * tab2Element(0)
-                    tabcoeffElemGBlob(1) = tabn1(0) * tab2Element(1)
-                    tabcoeffElemGBlob(2) = tabn1(0) * tab2Element(2)
-                    tabcoeffElemGBlob(3) = tabn1(1) * tab2Element(3)
-                    tabcoeffElemGBlob(4) = tabn1(1) * tab2Element(4)
-                    tabcoeffElemGBlob(5) = tabn1(2) * tab2Element(5)
+                    tabcoeffElemGlob(0) = tabn1(0) * tab2Element(0)
+                    tabcoeffElemGlob(1) = tabn1(0) * tab2Element(1)
+                    tabcoeffElemGlob(2) = tabn1(0) * tab2Element(2)
+                    tabcoeffElemGlob(3) = tabn1(1) * tab2Element(3)
+                    tabcoeffElemGlob(4) = tabn1(1) * tab2Element(4)
+                    tabcoeffElemGlob(5) = tabn1(2) * tab2Element(5)
 
                     ' Calcul du Resultat final
 
@@ -202,7 +202,7 @@ Public Class frmResultats
                             ' Weighted sum over the six sub-criteria. For example, scores all 0.1
                             ' with coefficients summing to 1 give 0.1, which is later shown as 10
                             ' %.
-                            tabResElem(i) += tab3Element(i, j) * tabcoeffElemGBlob(j)
+                            tabResElem(i) += tab3Element(i, j) * tabcoeffElemGlob(j)
 
                         Next j
                     Next i
@@ -585,7 +585,7 @@ Public Class frmResultats
         varColor.Color = My.Settings.GraphBarColor
         If varColor.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             Me.Refresh()
-            ' The setting must be written before PaintBars, because ShowProgessBar reads the bar
+            ' The setting must be written before PaintBars, because ShowProgressBar reads the bar
             ' colour from My.Settings.
             My.Settings.Item("GraphBarColor") = varColor.Color
             LabelColor.BackColor = varColor.Color

@@ -113,7 +113,7 @@ Public Class Job06Duplicate
         Assert.Empty(EnterVolumes("2", 100, 200, 300))
         Run(Sub() MainForm().ShowFormDci())
         Dim Dialog As Form = Nothing
-        Answering(Sub() Click(App.frmDci.LabeDuplicateList), New Action(Of Form)(Sub(f)
+        Answering(Sub() Click(App.frmDci.LabelDuplicateList), New Action(Of Form)(Sub(f)
                                                                                   Dialog = f
                                                                                   FolderName("Copie")(f)
                                                                               End Sub))
@@ -132,7 +132,7 @@ Public Class Job07Delete
     Public Sub DeletesTheFolderAfterConfirmation()
         NewList("Suppression", "Cisplatine")
         Dim Folder As String = Path.GetDirectoryName(App.CurrentFilePath)
-        Dim Texts = Answering(Sub() Click(App.frmDci.LabeRemoveList), DialogResult.OK)
+        Dim Texts = Answering(Sub() Click(App.frmDci.LabelRemoveList), DialogResult.OK)
         Assert.StartsWith("Etes-vous sûr de vouloir effacer la liste", Texts.Single())
         Assert.False(Directory.Exists(Folder))
         Run(Sub()
@@ -167,11 +167,11 @@ Public Class Job08DciMenu
                                   Click(App.frmDci.LabelResultat)
                               End Sub, DialogResult.OK, DialogResult.OK)
         Assert.Equal({"La liste des DCI ne contient aucun élément ...", "La liste des DCI ne contient aucun élément ..."}, Texts)
-        Answering(Sub() Click(App.frmDci.LabeRemoveList), DialogResult.OK)
+        Answering(Sub() Click(App.frmDci.LabelRemoveList), DialogResult.OK)
 
         Texts = Answering(Sub()
                               Click(App.frmDci.LabelCaracteristique)
-                              Click(App.frmDci.LabeDuplicateList)
+                              Click(App.frmDci.LabelDuplicateList)
                           End Sub, DialogResult.OK, DialogResult.OK)
         Assert.Equal({"Vous devez choisir ou créer une liste de DCI", "Vous devez sélectionner une liste ..."}, Texts)
         Run(Sub() Assert.Same(App.frmDci, Center()))
