@@ -194,7 +194,7 @@ Public Class frmCompare
 
         Dim DateTitle As String
         Dim DCITitle As String
-        Dim titwidth As Integer = 200
+        Dim TitleWidth As Integer = 200
 
         Dim linesPerPage As Single = 0
 
@@ -216,14 +216,14 @@ Public Class frmCompare
 
         ' Widen the right-aligned title column to fit the DCI text so that it ends at the right
         ' margin.
-        If e.Graphics.MeasureString(DCITitle, printFont).Width > titwidth Then
-            titwidth = CInt(e.Graphics.MeasureString(DCITitle, printFont).Width)
+        If e.Graphics.MeasureString(DCITitle, printFont).Width > TitleWidth Then
+            TitleWidth = CInt(e.Graphics.MeasureString(DCITitle, printFont).Width)
         End If
 
         e.Graphics.DrawString(DCITitle, printFont, Brushes.SlateGray, _
-            e.MarginBounds.Right - titwidth, 10)
+            e.MarginBounds.Right - TitleWidth, 10)
         e.Graphics.DrawString(DateTitle, printFont, Brushes.SlateGray, _
-            e.MarginBounds.Right - titwidth, 30)
+            e.MarginBounds.Right - TitleWidth, 30)
 
         tempPos = CInt(left)
         tempPos += (recenter - (e.Graphics.MeasureString( _

@@ -81,20 +81,20 @@ Public Class frmStatistics
 
         Dim HeaderFont As New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point)
 
-        Dim City As String = "DCI : " & App.CurrentDirectoryName
-        Dim DateDoc As String = "Le : " & Format(DateTime.Today, "dd/MM/yyyy")
+        Dim DCITitle As String = "DCI : " & App.CurrentDirectoryName
+        Dim DateTitle As String = "Le : " & Format(DateTime.Today, "dd/MM/yyyy")
 
-        Dim width As Integer = 200
+        Dim TitleWidth As Integer = 200
 
 
         ' Both header lines are right-aligned on one shared x, at least 200 from the right margin,
         ' and pushed further left when the folder name is wider.
-        If (e.Graphics.MeasureString(City, HeaderFont)).Width > 200 Then
-            width = CInt((e.Graphics.MeasureString(City, HeaderFont)).Width)
+        If (e.Graphics.MeasureString(DCITitle, HeaderFont)).Width > 200 Then
+            TitleWidth = CInt((e.Graphics.MeasureString(DCITitle, HeaderFont)).Width)
         End If
 
-        e.Graphics.DrawString(City, HeaderFont, Brushes.SlateGray, e.MarginBounds.Right - width, CSng(10))
-        e.Graphics.DrawString(DateDoc, HeaderFont, Brushes.SlateGray, e.MarginBounds.Right - width, CSng(30))
+        e.Graphics.DrawString(DCITitle, HeaderFont, Brushes.SlateGray, e.MarginBounds.Right - TitleWidth, CSng(10))
+        e.Graphics.DrawString(DateTitle, HeaderFont, Brushes.SlateGray, e.MarginBounds.Right - TitleWidth, CSng(30))
         HeaderFont.Dispose()
 
         Dim Middle As Integer = 100

@@ -97,17 +97,17 @@ Public Class frmIntro
 
             If SentenceDraw Then
                 g.TextRenderingHint = System.Drawing.Text.TextRenderingHint.AntiAlias
-                Dim myPen As New SolidBrush(Color.FromArgb(TextAnimAlpha, Color.SlateGray))
+                Dim brush As New SolidBrush(Color.FromArgb(TextAnimAlpha, Color.SlateGray))
                 ' Lines sit 18 px apart, so the label height must cover count × 18. For example, 4
                 ' lines take 72 px in a 75 px label, and 7 lines in LabelAnim4 take 126 of 127.
                 Dim LineFont As New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point)
                 For i = 1 To TextAnim.Count
                     g.DrawString(TextAnim.Item(i), _
                     LineFont, _
-                    myPen, 0, 0 + (i - 1) * 18)
+                    brush, 0, 0 + (i - 1) * 18)
                 Next
                 LineFont.Dispose()
-                myPen.Dispose()
+                brush.Dispose()
             End If
         End If
     End Sub
@@ -132,15 +132,15 @@ Public Class frmIntro
 
         If SentenceDraw Then
             g.TextRenderingHint = System.Drawing.Text.TextRenderingHint.AntiAlias
-            Dim myPen As New SolidBrush(Color.FromArgb(TextAnimAlpha, Color.SlateGray))
+            Dim brush As New SolidBrush(Color.FromArgb(TextAnimAlpha, Color.SlateGray))
             Dim LineFont As New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point)
             For i = 1 To TextAnim.Count
                 g.DrawString(TextAnim.Item(i), _
                 LineFont, _
-                myPen, 0, 0 + (i - 1) * 18)
+                brush, 0, 0 + (i - 1) * 18)
             Next
             LineFont.Dispose()
-            myPen.Dispose()
+            brush.Dispose()
         End If
     End Sub
 
@@ -163,15 +163,15 @@ Public Class frmIntro
 
         If SentenceDraw Then
             g.TextRenderingHint = System.Drawing.Text.TextRenderingHint.AntiAlias
-            Dim myPen As New SolidBrush(Color.FromArgb(TextAnimAlpha, Color.SlateGray))
+            Dim brush As New SolidBrush(Color.FromArgb(TextAnimAlpha, Color.SlateGray))
             Dim LineFont As New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point)
             For i = 1 To TextAnim.Count
                 g.DrawString(TextAnim.Item(i), _
                 LineFont, _
-                myPen, 0, 0 + (i - 1) * 18)
+                brush, 0, 0 + (i - 1) * 18)
             Next
             LineFont.Dispose()
-            myPen.Dispose()
+            brush.Dispose()
         End If
     End Sub
 
@@ -198,15 +198,15 @@ Public Class frmIntro
 
         If SentenceDraw Then
             g.TextRenderingHint = System.Drawing.Text.TextRenderingHint.AntiAlias
-            Dim myPen As New SolidBrush(Color.FromArgb(TextAnimAlpha, Color.SlateGray))
+            Dim brush As New SolidBrush(Color.FromArgb(TextAnimAlpha, Color.SlateGray))
             Dim LineFont As New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point)
             For i = 1 To TextAnim.Count
                 g.DrawString(TextAnim.Item(i), _
                 LineFont, _
-                myPen, 0, 0 + (i - 1) * 18)
+                brush, 0, 0 + (i - 1) * 18)
             Next
             LineFont.Dispose()
-            myPen.Dispose()
+            brush.Dispose()
         End If
     End Sub
 

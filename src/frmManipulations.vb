@@ -60,7 +60,7 @@ Public Class frmManipulations
     Private Function ValidateData(Optional ByVal Cancel As Boolean = True) As Boolean
         ' Needs at least one row.
         Me.dgvDci.Rows(0).Cells(0).Selected = True
-        Dim tmp As Boolean = False
+        Dim MarkMissing As Boolean = False
 
         Dim RowCount As Integer = Me.dtLocal.Rows.Count
 
@@ -69,23 +69,23 @@ Public Class frmManipulations
 
             For i As Integer = 0 To RowCount - 1
 
-                Dim changed As Object = Me.dtLocal.Rows(i).Item(10)
-                Dim withoutChanged As Object = Me.dtLocal.Rows(i).Item(11)
-                Dim withChanged As Object = Me.dtLocal.Rows(i).Item(12)
-                Dim changedInfusePump As Object = Me.dtLocal.Rows(i).Item(13)
-                Dim changedInElast As Object = Me.dtLocal.Rows(i).Item(14)
+                Dim TresFacile As Object = Me.dtLocal.Rows(i).Item(10)
+                Dim Facile As Object = Me.dtLocal.Rows(i).Item(11)
+                Dim Moyen As Object = Me.dtLocal.Rows(i).Item(12)
+                Dim Difficile As Object = Me.dtLocal.Rows(i).Item(13)
+                Dim TresDifficile As Object = Me.dtLocal.Rows(i).Item(14)
 
                 ' A row is unanswered when its five answer cells join to an empty string; one such
                 ' row stops the save.
-                If (changed & withoutChanged & withChanged & changedInfusePump & changedInElast).ToString = "" Then
-                    tmp = True
+                If (TresFacile & Facile & Moyen & Difficile & TresDifficile).ToString = "" Then
+                    MarkMissing = True
                     Exit For
                 End If
             Next
 
         End If
 
-        If Not tmp Then
+        If Not MarkMissing Then
             App.Specifications.DataSource.AcceptChanges()
             App.Specifications.Write(True)
 
@@ -130,28 +130,28 @@ Public Class frmManipulations
     Private Sub PrintDoc_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs)
         e.Graphics.DrawImage(My.Resources.header, 0, 0)
 
-        Dim sampleFont As New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point)
-        Dim textDCI As String = "DCI : " & App.CurrentDirectoryName
-        Dim textDate As String = "Le : " & Format(Date.Today, "dd/MM/yyyy")
-        Dim length As Integer = 200
+        Dim HeaderFont As New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point)
+        Dim DCITitle As String = "DCI : " & App.CurrentDirectoryName
+        Dim DateTitle As String = "Le : " & Format(Date.Today, "dd/MM/yyyy")
+        Dim TitleWidth As Integer = 200
 
-        Dim measure As SizeF = e.Graphics.MeasureString(textDCI, sampleFont)
+        Dim TitleSize As SizeF = e.Graphics.MeasureString(DCITitle, HeaderFont)
         ' At least 200 units are reserved at the right margin; longer text moves left so it still
         ' ends there, e.g. width 250 gives x = Right - 250.
-        If measure.Width > 200 Then
-            length = e.Graphics.MeasureString(textDCI, sampleFont).Width
+        If TitleSize.Width > 200 Then
+            TitleWidth = e.Graphics.MeasureString(DCITitle, HeaderFont).Width
         End If
 
-        e.Graphics.DrawString(textDCI, sampleFont, Brushes.SlateGray, CType(e.MarginBounds.Right - length, Single), 10)
+        e.Graphics.DrawString(DCITitle, HeaderFont, Brushes.SlateGray, CType(e.MarginBounds.Right - TitleWidth, Single), 10)
         ' Same x as the DCI line so both lines start aligned.
-        e.Graphics.DrawString(textDate, sampleFont, Brushes.SlateGray, CType(e.MarginBounds.Right - length, Single), 30)
+        e.Graphics.DrawString(DateTitle, HeaderFont, Brushes.SlateGray, CType(e.MarginBounds.Right - TitleWidth, Single), 30)
         ' True means rows remain, so another page is requested.
         If Me.dgvprint.DrawDataGridView(e.Graphics) Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False
         End If
-        sampleFont.Dispose()
+        HeaderFont.Dispose()
     End Sub
 
     Private Sub Table_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvDci.CurrentCellChanged

@@ -22,8 +22,8 @@ Public Class frmProblematique
 
     Private Sub LabelAnim1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles LabelAnim1.Paint
 
-        Dim MyColl As Collection
-        Dim AC As Boolean
+        Dim sentences As Collection
+        Dim authorizeToWrite As Boolean
         Dim Alpha As Integer
         Dim i As Integer
 
@@ -31,33 +31,33 @@ Public Class frmProblematique
         ' would otherwise draw the first line faintly too early.
         If _TimeWait = 0 Then
 
-            MyColl = New Collection
-            AC = False
+            sentences = New Collection
+            authorizeToWrite = False
 
-            MyColl.Add("- Optimiser le temps de travail")
+            sentences.Add("- Optimiser le temps de travail")
 
             If _Step = 1 Then
                 Alpha = _Alpha
-                AC = True
+                authorizeToWrite = True
             ElseIf _Step > 1 Then
-                AC = True
+                authorizeToWrite = True
                 Alpha = _MaxAlpha
             End If
 
-            If AC = True Then
+            If authorizeToWrite = True Then
 
                 With e.Graphics
                     .TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias
-                    Dim sb As New SolidBrush(Color.FromArgb(Alpha, Color.SlateGray))
+                    Dim brush As New SolidBrush(Color.FromArgb(Alpha, Color.SlateGray))
 
                     Dim LineFont As New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point)
-                    For i = 1 To MyColl.Count
+                    For i = 1 To sentences.Count
                         ' Each collection entry is one line, drawn 18 pixels below the previous
                         ' one.
-                        .DrawString(MyColl(i), LineFont, sb, 0, 0 + ((i - 1) * 18))
+                        .DrawString(sentences(i), LineFont, brush, 0, 0 + ((i - 1) * 18))
                     Next
                     LineFont.Dispose()
-                    sb.Dispose()
+                    brush.Dispose()
 
                 End With
 
@@ -67,37 +67,37 @@ Public Class frmProblematique
     End Sub
 
     Private Sub LabelAnim2_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles LabelAnim2.Paint
-        Dim MyColl As Collection
-        Dim AC As Boolean
+        Dim sentences As Collection
+        Dim authorizeToWrite As Boolean
         Dim Alpha As Integer
         Dim i As Integer
 
-        MyColl = New Collection
-        AC = False
+        sentences = New Collection
+        authorizeToWrite = False
 
-        MyColl.Add("- Minimiser le stress des équipes pharmaceutiques provoqué par les pics")
-        MyColl.Add("de travail impactant fort le plan de la gestion des risques.")
+        sentences.Add("- Minimiser le stress des équipes pharmaceutiques provoqué par les pics")
+        sentences.Add("de travail impactant fort le plan de la gestion des risques.")
 
         If _Step = 2 Then
             Alpha = _Alpha
-            AC = True
+            authorizeToWrite = True
         ElseIf _Step > 2 Then
-            AC = True
+            authorizeToWrite = True
             Alpha = _MaxAlpha
         End If
 
-        If AC = True Then
+        If authorizeToWrite = True Then
 
             With e.Graphics
                 .TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias
-                Dim sb As New SolidBrush(Color.FromArgb(Alpha, Color.SlateGray))
+                Dim brush As New SolidBrush(Color.FromArgb(Alpha, Color.SlateGray))
 
                 Dim LineFont As New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point)
-                For i = 1 To MyColl.Count
-                    .DrawString(MyColl(i), LineFont, sb, 0, 0 + ((i - 1) * 18))
+                For i = 1 To sentences.Count
+                    .DrawString(sentences(i), LineFont, brush, 0, 0 + ((i - 1) * 18))
                 Next
                 LineFont.Dispose()
-                sb.Dispose()
+                brush.Dispose()
 
             End With
 
@@ -105,38 +105,38 @@ Public Class frmProblematique
     End Sub
 
     Private Sub LabelAnim3_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles LabelAnim3.Paint
-        Dim MyColl As Collection
-        Dim AC As Boolean
+        Dim sentences As Collection
+        Dim authorizeToWrite As Boolean
         Dim Alpha As Integer
         Dim i As Integer
 
 
-        MyColl = New Collection
-        AC = False
+        sentences = New Collection
+        authorizeToWrite = False
 
-        MyColl.Add("- Planifier et de lisser la charge de travail au niveau des unités de")
-        MyColl.Add("préparation et de contrôle des pharmacies à usage intérieur.")
+        sentences.Add("- Planifier et de lisser la charge de travail au niveau des unités de")
+        sentences.Add("préparation et de contrôle des pharmacies à usage intérieur.")
 
         If _Step = 3 Then
             Alpha = _Alpha
-            AC = True
+            authorizeToWrite = True
         ElseIf _Step > 3 Then
-            AC = True
+            authorizeToWrite = True
             Alpha = _MaxAlpha
         End If
 
-        If AC = True Then
+        If authorizeToWrite = True Then
 
             With e.Graphics
                 .TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias
-                Dim sb As New SolidBrush(Color.FromArgb(Alpha, Color.SlateGray))
+                Dim brush As New SolidBrush(Color.FromArgb(Alpha, Color.SlateGray))
 
                 Dim LineFont As New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point)
-                For i = 1 To MyColl.Count
-                    .DrawString(MyColl(i), LineFont, sb, 0, 0 + ((i - 1) * 18))
+                For i = 1 To sentences.Count
+                    .DrawString(sentences(i), LineFont, brush, 0, 0 + ((i - 1) * 18))
                 Next
                 LineFont.Dispose()
-                sb.Dispose()
+                brush.Dispose()
 
             End With
 

@@ -57,19 +57,19 @@ Public Class frmRepetitivites
 
         Dim bControlsMissing As Boolean = False
         Dim NumberRows As Integer = dtLocal.Rows.Count
-        Dim sLocal As Object
-        Dim sIV As Object
+        Dim Oui As Object
+        Dim Non As Object
 
         ' With Cancel False the per-row check is skipped and the data is saved as it stands; only
         ' the next step passes True.
         If Cancel Then
             For r As Integer = 0 To NumberRows - 1
-                sLocal = dtLocal.Rows.Item(r).Item(15)
-                sIV = dtLocal.Rows.Item(r).Item(16)
+                Oui = dtLocal.Rows.Item(r).Item(15)
+                Non = dtLocal.Rows.Item(r).Item(16)
 
                 ' Concatenating the two cells gives an empty string only when both answers are
                 ' blank, so a row passes as soon as either column holds a mark.
-                If (sLocal & sIV).ToString = "" Then
+                If (Oui & Non).ToString = "" Then
                     bControlsMissing = True
                     Exit For
                 End If
@@ -119,21 +119,21 @@ Public Class frmRepetitivites
     Private Sub PrintDoc_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
 
         e.Graphics.DrawImage(My.Resources.header, 0, 0)
-        Dim usrFont As New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point)
-        Dim CurrentDCI As String = "DCI : " & App.CurrentDirectoryName
-        Dim DateImpression As String = "Le : " & Format(Date.Today, "dd/MM/yyyy")
-        Dim offset As Integer = 200
-        Dim sz As SizeF = e.Graphics.MeasureString(CurrentDCI, usrFont)
+        Dim HeaderFont As New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point)
+        Dim DCITitle As String = "DCI : " & App.CurrentDirectoryName
+        Dim DateTitle As String = "Le : " & Format(Date.Today, "dd/MM/yyyy")
+        Dim TitleWidth As Integer = 200
+        Dim TitleSize As SizeF = e.Graphics.MeasureString(DCITitle, HeaderFont)
 
         ' The header text ends at the right margin and starts at least 200 px left of it; text 260
         ' px wide starts at Right - 260.
-        If sz.Width > 200 Then
-            offset = CInt(e.Graphics.MeasureString(CurrentDCI, usrFont).Width)
+        If TitleSize.Width > 200 Then
+            TitleWidth = CInt(e.Graphics.MeasureString(DCITitle, HeaderFont).Width)
         End If
 
-        e.Graphics.DrawString(CurrentDCI, usrFont, Brushes.SlateGray, e.MarginBounds.Right - offset, 10)
-        e.Graphics.DrawString(DateImpression, usrFont, Brushes.SlateGray, e.MarginBounds.Right - offset, 30)
-        usrFont.Dispose()
+        e.Graphics.DrawString(DCITitle, HeaderFont, Brushes.SlateGray, e.MarginBounds.Right - TitleWidth, 10)
+        e.Graphics.DrawString(DateTitle, HeaderFont, Brushes.SlateGray, e.MarginBounds.Right - TitleWidth, 30)
+        HeaderFont.Dispose()
 
         ' DrawDataGridView returns True while rows remain, so the page is raised again and the
         ' header is redrawn on each page.

@@ -288,7 +288,7 @@ Public Class frmResultats
     ' Propriété: printDoc_PrintPage
     ' Description: Procedure d'impression
     Private Sub printDoc_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
-        Dim maxWidth As Integer
+        Dim TitleWidth As Integer
         Dim linesPerPage As Single = 0
         Dim yPosition As Single = 0
         Dim leftMargin As Single
@@ -305,20 +305,20 @@ Public Class frmResultats
         ' lines.
         linesPerPage = (e.MarginBounds.Height - 100) / 27
         e.Graphics.DrawImage(My.Resources.header, 0, 0)
-        Dim strDciDirectory As String = "DCI : " & CurrentDirectoryName
-        Dim strDate As String = "Le : " & Format(Date.Today, "dd/MM/yyyy")
+        Dim DCITitle As String = "DCI : " & CurrentDirectoryName
+        Dim DateTitle As String = "Le : " & Format(Date.Today, "dd/MM/yyyy")
 
 
-        maxWidth = 200
+        TitleWidth = 200
 
         ' Directory and date share one left edge, at least 200 units in from the right margin and
         ' wider if the directory text is longer.
-        If e.Graphics.MeasureString(strDciDirectory, printFont).Width > 200 Then
-            maxWidth = CInt(e.Graphics.MeasureString(strDciDirectory, printFont).Width)
+        If e.Graphics.MeasureString(DCITitle, printFont).Width > 200 Then
+            TitleWidth = CInt(e.Graphics.MeasureString(DCITitle, printFont).Width)
         End If
 
-        e.Graphics.DrawString(strDciDirectory, printFont, Brushes.SlateGray, e.MarginBounds.Right - maxWidth, 10)
-        e.Graphics.DrawString(strDate, printFont, Brushes.SlateGray, e.MarginBounds.Right - maxWidth, 30)
+        e.Graphics.DrawString(DCITitle, printFont, Brushes.SlateGray, e.MarginBounds.Right - TitleWidth, 10)
+        e.Graphics.DrawString(DateTitle, printFont, Brushes.SlateGray, e.MarginBounds.Right - TitleWidth, 30)
 
         e.Graphics.DrawString(Label1.Text, printFont, Brushes.SlateGray, 25, 100)
 

@@ -30,16 +30,16 @@ Public Class frmTarifications
             Next
             ' Only columns 0 to 9 are shown. These indices are used throughout the form and by
             ' ValidateData.
-            dgvDci.Columns(0).Visible = True 'med
-            dgvDci.Columns(1).Visible = True 'dci
-            dgvDci.Columns(2).Visible = True 'NB Unitaire
-            dgvDci.Columns(3).Visible = True 'NB par protocole
+            dgvDci.Columns(0).Visible = True 'DCI
+            dgvDci.Columns(1).Visible = True 'Volume
+            dgvDci.Columns(2).Visible = True 'Prix par conditionnement
+            dgvDci.Columns(3).Visible = True 'Dose du conditionnement
             dgvDci.Columns(4).Visible = True 'Prix / mg
-            dgvDci.Columns(5).Visible = True 'Dose prot standard
-            dgvDci.Columns(6).Visible = True 'Unité prot std
-            dgvDci.Columns(7).Visible = True 'Prix
+            dgvDci.Columns(5).Visible = True 'Dose prot standard (mg/m²)
+            dgvDci.Columns(6).Visible = True 'Dose prot standard (mg/kg)
+            dgvDci.Columns(7).Visible = True 'Prix pour un patient type
             dgvDci.Columns(8).Visible = True 'Stabilité
-            dgvDci.Columns(9).Visible = True 'Dose/Patient type
+            dgvDci.Columns(9).Visible = True 'Intervalle prescription/administration
 
 
             Dim colGray As New DataGridViewCellStyle
@@ -188,21 +188,21 @@ Public Class frmTarifications
 
         e.Graphics.DrawImage(My.Resources.header, 0, 0)
 
-        Dim fontFile As New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point)
-        Dim ProtocolName As String = "DCI : " & App.CurrentDirectoryName
-        Dim DateSorted As String = "Le : " & Format(Date.Today, "dd/MM/yyyy")
-        Dim X As Integer = 200
+        Dim HeaderFont As New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point)
+        Dim DCITitle As String = "DCI : " & App.CurrentDirectoryName
+        Dim DateTitle As String = "Le : " & Format(Date.Today, "dd/MM/yyyy")
+        Dim TitleWidth As Integer = 200
 
-        Dim xcount As System.Drawing.SizeF = e.Graphics.MeasureString(ProtocolName, fontFile)
+        Dim TitleSize As System.Drawing.SizeF = e.Graphics.MeasureString(DCITitle, HeaderFont)
         ' The header text sits at least 200 left of the right margin: a DCI line measuring 260
-        ' starts at Right - 260. The date reuses the same X, so both lines start together.
-        If xcount.Width > 200 Then
-            X = CInt(e.Graphics.MeasureString(ProtocolName, fontFile).Width)
+        ' starts at Right - 260. The date reuses the same TitleWidth, so both lines start together.
+        If TitleSize.Width > 200 Then
+            TitleWidth = CInt(e.Graphics.MeasureString(DCITitle, HeaderFont).Width)
         End If
 
-        e.Graphics.DrawString(ProtocolName, fontFile, Brushes.SlateGray, e.MarginBounds.Right - X, 10)
-        e.Graphics.DrawString(DateSorted, fontFile, Brushes.SlateGray, e.MarginBounds.Right - X, 30)
-        fontFile.Dispose()
+        e.Graphics.DrawString(DCITitle, HeaderFont, Brushes.SlateGray, e.MarginBounds.Right - TitleWidth, 10)
+        e.Graphics.DrawString(DateTitle, HeaderFont, Brushes.SlateGray, e.MarginBounds.Right - TitleWidth, 30)
+        HeaderFont.Dispose()
 
         If dgvprint.DrawDataGridView(e.Graphics) Then
             e.HasMorePages = True
@@ -222,24 +222,24 @@ Public Class frmTarifications
             dtLocal.Columns(4).ReadOnly = False 'prix des mg
 
             Dim rowAuto As DataRow = e.Row
-            Dim strColCapacity1 As String = dtLocal.Columns(2).ColumnName 'nb unitaire par proto
-            Dim strColCapacity2 As String = dtLocal.Columns(3).ColumnName 'nb unitaire total
-            Dim strColTotalCapacity As String = dtLocal.Columns(4).ColumnName ' prix du mg calculé
+            Dim strColPackPrice As String = dtLocal.Columns(2).ColumnName 'prix par conditionnement
+            Dim strColPackDose As String = dtLocal.Columns(3).ColumnName 'dose du conditionnement
+            Dim strColPricePerMg As String = dtLocal.Columns(4).ColumnName ' prix du mg calculé
 
             ' Column 4 is column 2 divided by column 3, rounded to 3 places: 45 / 60 gives 0.75.
             ' Both values are Double, so a 0 in column 3 gives Infinity or NaN, not an exception.
-            If e.Column.ColumnName = strColCapacity1 Or e.Column.ColumnName = strColCapacity2 Then
+            If e.Column.ColumnName = strColPackPrice Or e.Column.ColumnName = strColPackDose Then
                 Select Case True
-                    Case rowAuto.Item(strColCapacity1) Is DBNull.Value
-                        rowAuto.Item(strColTotalCapacity) = DBNull.Value
+                    Case rowAuto.Item(strColPackPrice) Is DBNull.Value
+                        rowAuto.Item(strColPricePerMg) = DBNull.Value
 
-                    Case rowAuto.Item(strColCapacity2) Is DBNull.Value
-                        rowAuto.Item(strColTotalCapacity) = DBNull.Value
+                    Case rowAuto.Item(strColPackDose) Is DBNull.Value
+                        rowAuto.Item(strColPricePerMg) = DBNull.Value
 
                     Case Else
-                        Dim Col1Value As Double = CDbl(rowAuto.Item(strColCapacity1))
-                        Dim Col2Value As Double = CDbl(rowAuto.Item(strColCapacity2))
-                        rowAuto.Item(strColTotalCapacity) = Math.Round((Col1Value / Col2Value), 3)
+                        Dim Col1Value As Double = CDbl(rowAuto.Item(strColPackPrice))
+                        Dim Col2Value As Double = CDbl(rowAuto.Item(strColPackDose))
+                        rowAuto.Item(strColPricePerMg) = Math.Round((Col1Value / Col2Value), 3)
                         ' Storing column 4 raises this handler again, which recomputes column 7.
                         Exit Sub
 
@@ -286,17 +286,17 @@ Public Class frmTarifications
 
             Dim strColPriceCalc As String = dtLocal.Columns(7).ColumnName 'Prix du médicament
 
-            ' Despite its name, this holds column 4, the price per mg. An empty column 4 counts as
-            ' 0, which gives a price of 0.00.
-            Dim doseStdPatientType As Double
+            ' Column 4, the price per mg. An empty column 4 counts as 0, which gives a price of
+            ' 0.00.
+            Dim PricePerMg As Double
             If rowPrice.Item(4) IsNot DBNull.Value Then
-                doseStdPatientType = CDbl(rowPrice.Item(4))
+                PricePerMg = CDbl(rowPrice.Item(4))
             Else
-                doseStdPatientType = 0
+                PricePerMg = 0
             End If
 
 
-            If e.Column.ColumnName = strColDoseStd Or e.Column.ColumnName = strColDoseStdUnit Or e.Column.ColumnName = strColTotalCapacity Then
+            If e.Column.ColumnName = strColDoseStd Or e.Column.ColumnName = strColDoseStdUnit Or e.Column.ColumnName = strColPricePerMg Then
                 Select Case True
                     Case rowPrice.Item(strColDoseStd) & rowPrice.Item(strColDoseStdUnit) Is DBNull.Value
                         rowPrice.Item(strColPriceCalc) = DBNull.Value
@@ -306,7 +306,7 @@ Public Class frmTarifications
                         dtLocal.Columns(7).ReadOnly = False
                         ' Column 5 empty: price = column 4 x column 6 x 70, e.g. 0.5 x 2 x 70 =
                         ' 70.00. Format stores it as text with two decimals.
-                        rowPrice.Item(strColPriceCalc) = Format(Math.Round(doseStdPatientType * valStdUnit * 70, 2), "0.00")
+                        rowPrice.Item(strColPriceCalc) = Format(Math.Round(PricePerMg * valStdUnit * 70, 2), "0.00")
                         Exit Sub
 
                     Case rowPrice.Item(strColDoseStdUnit) Is DBNull.Value
@@ -314,7 +314,7 @@ Public Class frmTarifications
                         dtLocal.Columns(7).ReadOnly = False
                         ' Column 6 empty: price = column 4 x column 5 x 1.7, e.g. 0.5 x 100 x
                         ' 1.7 = 85.00.
-                        rowPrice.Item(strColPriceCalc) = Format(Math.Round(doseStdPatientType * valStd * 1.7, 2), "0.00")
+                        rowPrice.Item(strColPriceCalc) = Format(Math.Round(PricePerMg * valStd * 1.7, 2), "0.00")
                         Exit Sub
 
                     ' Both columns filled: the price is left unchanged.

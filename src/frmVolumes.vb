@@ -184,25 +184,25 @@ Public Class frmVolumes
 
         e.Graphics.DrawImage(My.Resources.header, 0, 0)
 
-        Dim fontNameSample As Font = New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point)
+        Dim HeaderFont As Font = New Font("Arial", 11, FontStyle.Bold, GraphicsUnit.Point)
 
-        Dim strNameSample As String = "DCI : " & App.CurrentDirectoryName
-        Dim titleX As Integer = 200
+        Dim DCITitle As String = "DCI : " & App.CurrentDirectoryName
+        Dim TitleWidth As Integer = 200
 
-        Dim comparisonSize As SizeF = e.Graphics.MeasureString(strNameSample, fontNameSample)
+        Dim TitleSize As SizeF = e.Graphics.MeasureString(DCITitle, HeaderFont)
 
-        ' titleX is at least 200. Wider text starts further left so it ends at the right margin,
+        ' TitleWidth is at least 200. Wider text starts further left so it ends at the right margin,
         ' e.g. width 260 is drawn from Right - 260.
-        If comparisonSize.Width > 200 Then
-            titleX = CInt(e.Graphics.MeasureString(strNameSample, fontNameSample).Width)
+        If TitleSize.Width > 200 Then
+            TitleWidth = CInt(e.Graphics.MeasureString(DCITitle, HeaderFont).Width)
         End If
 
-        e.Graphics.DrawString(strNameSample, fontNameSample, Brushes.SlateGray, e.MarginBounds.Right - titleX, 10)
+        e.Graphics.DrawString(DCITitle, HeaderFont, Brushes.SlateGray, e.MarginBounds.Right - TitleWidth, 10)
 
-        Dim strDateSample As String = "Le : " & Format(Date.Today, "dd/MM/yyyy")
+        Dim DateTitle As String = "Le : " & Format(Date.Today, "dd/MM/yyyy")
 
-        e.Graphics.DrawString(strDateSample, fontNameSample, Brushes.SlateGray, e.MarginBounds.Right - titleX, 30)
-        fontNameSample.Dispose()
+        e.Graphics.DrawString(DateTitle, HeaderFont, Brushes.SlateGray, e.MarginBounds.Right - TitleWidth, 30)
+        HeaderFont.Dispose()
 
         ' True while rows remain, so another page is requested and gets the same header.
         If dgvprint.DrawDataGridView(e.Graphics) Then
