@@ -89,7 +89,7 @@ Public Class frmStatistics
 
         ' Both header lines are right-aligned on one shared x, at least 200 from the right margin,
         ' and pushed further left when the folder name is wider.
-        If (e.Graphics.MeasureString(DCITitle, HeaderFont)).Width > 200 Then
+        If (e.Graphics.MeasureString(DCITitle, HeaderFont)).Width > TitleWidth Then
             TitleWidth = CInt((e.Graphics.MeasureString(DCITitle, HeaderFont)).Width)
         End If
 

@@ -202,10 +202,10 @@ Public Class frmContext
                     .TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias
 
                     Dim brush As SolidBrush
-                    ' The 253 here must match _MaxAlpha. At 253 or above the conclusion turns
-                    ' orange and the arrow appears. That happens at 254 during its own fade, and
-                    ' on every repaint once _Step passes 5.
-                    If alpha < 253 Then
+                    ' At _MaxAlpha or above the conclusion turns orange and the arrow appears.
+                    ' That happens at 254 during its own fade, and on every repaint once _Step
+                    ' passes 5.
+                    If alpha < _MaxAlpha Then
                         brush = New SolidBrush(Color.FromArgb(alpha, Color.SlateGray))
                     Else
                         brush = New SolidBrush(Color.FromArgb(255, Color.DarkOrange))

@@ -138,7 +138,7 @@ Public Class frmManipulations
         Dim TitleSize As SizeF = e.Graphics.MeasureString(DCITitle, HeaderFont)
         ' At least 200 units are reserved at the right margin; longer text moves left so it still
         ' ends there, e.g. width 250 gives x = Right - 250.
-        If TitleSize.Width > 200 Then
+        If TitleSize.Width > TitleWidth Then
             TitleWidth = e.Graphics.MeasureString(DCITitle, HeaderFont).Width
         End If
 

@@ -127,7 +127,7 @@ Public Class frmRepetitivites
 
         ' The header text ends at the right margin and starts at least 200 px left of it; text 260
         ' px wide starts at Right - 260.
-        If TitleSize.Width > 200 Then
+        If TitleSize.Width > TitleWidth Then
             TitleWidth = CInt(e.Graphics.MeasureString(DCITitle, HeaderFont).Width)
         End If
 

@@ -313,7 +313,7 @@ Public Class frmResultats
 
         ' Directory and date share one left edge, at least 200 units in from the right margin and
         ' wider if the directory text is longer.
-        If e.Graphics.MeasureString(DCITitle, printFont).Width > 200 Then
+        If e.Graphics.MeasureString(DCITitle, printFont).Width > TitleWidth Then
             TitleWidth = CInt(e.Graphics.MeasureString(DCITitle, printFont).Width)
         End If
 

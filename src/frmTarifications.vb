@@ -196,7 +196,7 @@ Public Class frmTarifications
         Dim TitleSize As System.Drawing.SizeF = e.Graphics.MeasureString(DCITitle, HeaderFont)
         ' The header text sits at least 200 left of the right margin: a DCI line measuring 260
         ' starts at Right - 260. The date reuses the same TitleWidth, so both lines start together.
-        If TitleSize.Width > 200 Then
+        If TitleSize.Width > TitleWidth Then
             TitleWidth = CInt(e.Graphics.MeasureString(DCITitle, HeaderFont).Width)
         End If
 

@@ -193,7 +193,7 @@ Public Class frmVolumes
 
         ' TitleWidth is at least 200. Wider text starts further left so it ends at the right margin,
         ' e.g. width 260 is drawn from Right - 260.
-        If TitleSize.Width > 200 Then
+        If TitleSize.Width > TitleWidth Then
             TitleWidth = CInt(e.Graphics.MeasureString(DCITitle, HeaderFont).Width)
         End If
 
