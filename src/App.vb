@@ -71,12 +71,11 @@ Module App
             If Value <> "" Then
                 Dim PathArray() As String = Value.Split(IO.Path.DirectorySeparatorChar)
                 Dim Index As Integer
-                Dim shortname As String = ""
                 ' Scans from the end so a trailing separator is skipped. For example,
                 ' "C:\Data\Work\" splits into "C:", "Data", "Work", "" and gives "Work".
                 For Index = PathArray.GetUpperBound(0) To 0 Step -1
-                    If PathArray(Index).ToString <> "" Then
-                        _CurrentDirectoryName = PathArray(Index).ToString
+                    If PathArray(Index) <> "" Then
+                        _CurrentDirectoryName = PathArray(Index)
                         Exit For
                     End If
                 Next

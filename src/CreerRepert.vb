@@ -22,11 +22,7 @@ Public Class CreerRepert
     End Sub
 
     Private Sub CreerRepert_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        If My.Computer.FileSystem.DirectoryExists(IO.Path.Combine(DataFolder, Format(Now, "M/d/yyyy - H'h'mm ss"))) Then
-            TextBox1.Text = Format(Now, "M-d-yyyy - H'h'mm ss")
-        Else
-            TextBox1.Text = Format(Now, "M-d-yyyy - H'h'mm ss")
-        End If
+        TextBox1.Text = Format(Now, "M-d-yyyy - H'h'mm ss")
     End Sub
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
@@ -111,7 +107,6 @@ Public Class CreerRepert
             For i As Integer = 0 To Path.GetUpperBound(0)
                 NewPath = NewPath & Path(i) & IO.Path.DirectorySeparatorChar
             Next
-            NewPath.Replace("\\", "\")
             ' Copy does not overwrite; the target sits in the folder just created.
             System.IO.File.Copy(_DuplicateFileName, FileName)
             ' Companion files are optional and copied only when present.

@@ -259,49 +259,45 @@ Public Class Criteras
             Next
 
             'matrice niveau 1, 2_1 et 2_2
-            With App.Criteras
+            App.Matrice(0, 0) = niveauI(0, 0)
+            App.Matrice(0, 1) = niveauI(0, 1)
+            App.Matrice(0, 2) = niveauI(0, 2)
+            App.Matrice(1, 0) = niveauI(1, 0)
+            App.Matrice(1, 1) = niveauI(1, 1)
+            App.Matrice(1, 2) = niveauI(1, 2)
+            App.Matrice(2, 0) = niveauI(2, 0)
+            App.Matrice(2, 1) = niveauI(2, 1)
+            App.Matrice(2, 2) = niveauI(2, 2)
+            App.Matrice.CalcNivI()
 
-                App.Matrice(0, 0) = niveauI(0, 0)
-                App.Matrice(0, 1) = niveauI(0, 1)
-                App.Matrice(0, 2) = niveauI(0, 2)
-                App.Matrice(1, 0) = niveauI(1, 0)
-                App.Matrice(1, 1) = niveauI(1, 1)
-                App.Matrice(1, 2) = niveauI(1, 2)
-                App.Matrice(2, 0) = niveauI(2, 0)
-                App.Matrice(2, 1) = niveauI(2, 1)
-                App.Matrice(2, 2) = niveauI(2, 2)
-                App.Matrice.CalcNivI()
+            App.Matrice.armatriceII_1(0, 0) = niveauII_1(0, 0)
+            App.Matrice.armatriceII_1(0, 1) = niveauII_1(0, 1)
+            App.Matrice.armatriceII_1(0, 2) = niveauII_1(0, 2)
+            App.Matrice.armatriceII_1(1, 0) = niveauII_1(1, 0)
+            App.Matrice.armatriceII_1(1, 1) = niveauII_1(1, 1)
+            App.Matrice.armatriceII_1(1, 2) = niveauII_1(1, 2)
+            App.Matrice.armatriceII_1(2, 0) = niveauII_1(2, 0)
+            App.Matrice.armatriceII_1(2, 1) = niveauII_1(2, 1)
+            App.Matrice.armatriceII_1(2, 2) = niveauII_1(2, 2)
+            App.Matrice.CalcNivII_1()
 
-                App.Matrice.armatriceII_1(0, 0) = niveauII_1(0, 0)
-                App.Matrice.armatriceII_1(0, 1) = niveauII_1(0, 1)
-                App.Matrice.armatriceII_1(0, 2) = niveauII_1(0, 2)
-                App.Matrice.armatriceII_1(1, 0) = niveauII_1(1, 0)
-                App.Matrice.armatriceII_1(1, 1) = niveauII_1(1, 1)
-                App.Matrice.armatriceII_1(1, 2) = niveauII_1(1, 2)
-                App.Matrice.armatriceII_1(2, 0) = niveauII_1(2, 0)
-                App.Matrice.armatriceII_1(2, 1) = niveauII_1(2, 1)
-                App.Matrice.armatriceII_1(2, 2) = niveauII_1(2, 2)
-                App.Matrice.CalcNivII_1()
+            App.Matrice.armatriceII_2(0, 0) = niveauII_2(0, 0)
+            App.Matrice.armatriceII_2(0, 1) = niveauII_2(0, 1)
+            App.Matrice.armatriceII_2(1, 0) = niveauII_2(1, 0)
+            App.Matrice.armatriceII_2(1, 1) = niveauII_2(1, 1)
+            App.Matrice.CalcNivII_2()
 
-                App.Matrice.armatriceII_2(0, 0) = niveauII_2(0, 0)
-                App.Matrice.armatriceII_2(0, 1) = niveauII_2(0, 1)
-                App.Matrice.armatriceII_2(1, 0) = niveauII_2(1, 0)
-                App.Matrice.armatriceII_2(1, 1) = niveauII_2(1, 1)
-                App.Matrice.CalcNivII_2()
-
-                ' Each result array is read only after its Calc call above, and the setters place
-                ' it at its offset in Array.
-                Me.ImportRelI(0) = App.Matrice.arCritImpI(0)
-                Me.ImportRelI(1) = App.Matrice.arCritImpI(1)
-                Me.ImportRelI(2) = App.Matrice.arCritImpI(2)
-                Me.ImportRelII_1(0) = App.Matrice.arCritImpII_1(0)
-                Me.ImportRelII_1(1) = App.Matrice.arCritImpII_1(1)
-                Me.ImportRelII_1(2) = App.Matrice.arCritImpII_1(2)
-                Me.ImportRelII_2(0) = App.Matrice.arCritImpII_2(0)
-                Me.ImportRelII_2(1) = App.Matrice.arCritImpII_2(1)
-                Me.ImportRelII_3(0) = App.Matrice.arCritImpII_3(0)
-
-            End With
+            ' Each result array is read only after its Calc call above, and the setters place
+            ' it at its offset in Array.
+            Me.ImportRelI(0) = App.Matrice.arCritImpI(0)
+            Me.ImportRelI(1) = App.Matrice.arCritImpI(1)
+            Me.ImportRelI(2) = App.Matrice.arCritImpI(2)
+            Me.ImportRelII_1(0) = App.Matrice.arCritImpII_1(0)
+            Me.ImportRelII_1(1) = App.Matrice.arCritImpII_1(1)
+            Me.ImportRelII_1(2) = App.Matrice.arCritImpII_1(2)
+            Me.ImportRelII_2(0) = App.Matrice.arCritImpII_2(0)
+            Me.ImportRelII_2(1) = App.Matrice.arCritImpII_2(1)
+            Me.ImportRelII_3(0) = App.Matrice.arCritImpII_3(0)
         Else
             ' With no answers the matrices are not recomputed, but the table is still refreshed
             ' from whatever Array already holds.
@@ -353,7 +349,7 @@ Public Class Criteras
         ' Rows 0-8 come from BuildTableCriteres, so slot i appears beside the criterion added
         ' i-th.
         For intcount = 0 To 8
-            TableCriteres.Rows(intcount).Item(1) = CDbl(Array(intcount))
+            TableCriteres.Rows(intcount).Item(1) = Array(intcount)
         Next
     End Sub
 End Class

@@ -1,4 +1,3 @@
-Imports System.Windows.Forms.DataGridView
 Imports System.Drawing.Printing
 ''' <summary>
 ''' Prints column 0, then column m_intColVolfab if it is not 0, then columns m_intColInf to

@@ -83,7 +83,6 @@ Public Class frmCompare
             ' Number of filled pixels for the value, rounded when assigned to Integer. For an
             ' image 300 wide, 40 gives 120 pixels, or 240 once multiplied by ZoomFactor 2.
             Dim intValue As Integer = (Value * pbImage.Width) / 100
-            Dim bytValue As Integer = (intValue * 100) / 255
             Dim color As Color = Color.FromArgb(200, My.Settings.GraphBarColor)
 
             ' The right-hand substance fills from the bitmap's left edge and the left-hand one
@@ -187,8 +186,6 @@ Public Class frmCompare
         Dim left As Single
         Dim top As Single
         Dim width As Integer
-        Dim right As Integer
-        Dim decalage As Integer
         Dim recenter As Integer
         Dim tempPos As Integer
 
@@ -196,16 +193,12 @@ Public Class frmCompare
         Dim DCITitle As String
         Dim TitleWidth As Integer = 200
 
-        Dim linesPerPage As Single = 0
-
         left = e.MarginBounds.Left
         top = e.MarginBounds.Top
         width = e.MarginBounds.Width
-        right = e.MarginBounds.Right
-        ' decalage is still 0 here, so this is half of width minus the left margin. With Left 100
-        ' and Width 900, recenter is 400. Positions on the page are in hundredths of an inch.
-        recenter = (width - decalage - left) / 2
-        linesPerPage = e.MarginBounds.Height / printFont.GetHeight(e.Graphics)
+        ' Half of width minus the left margin. With Left 100 and Width 900, recenter is 400.
+        ' Positions on the page are in hundredths of an inch.
+        recenter = (width - left) / 2
 
         ' The header is drawn at the page origin, outside the margins. The DCI and date lines at y
         ' 10 and 30 are drawn over it.

@@ -5,8 +5,6 @@ Public Class frmStatistics
 
     Private dtCrit As New DataTable("Résultats des critères")
 
-    Private printFont As Font
-
     Dim count As Integer = 1
     Dim p As Short = 0
 
@@ -40,8 +38,6 @@ Public Class frmStatistics
 
     Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
         Try
-            printFont = New Font("Arial", 10)
-
             Dim printDoc As New PrintDocument
             Dim printPreviewDlg As PrintPreviewDialog
             printPreviewDlg = New PrintPreviewDialog()
@@ -60,21 +56,15 @@ Public Class frmStatistics
             printPreviewDlg.ShowDialog(Me)
             printPreviewDlg.Dispose()
             printDoc.Dispose()
-            printFont.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Impression", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
     End Sub
 
     Private Sub printDoc_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs)
-        Dim x As Single = 0
-        Dim y As Single = 0
-
-        Dim PictureCenter = CSng(e.MarginBounds.Left)
-        Dim marginYBody = CSng(e.MarginBounds.Top)
         ' Centres the diagram between the margins, e.g. left 100, width 900, image 747 gives 100 +
         ' 450 - 373.5 = 176.5.
-        PictureCenter = CSng(e.MarginBounds.Left + ((e.MarginBounds.Width / 2) - (PictureBox1.Image.Width / 2)))
+        Dim PictureCenter As Single = CSng(e.MarginBounds.Left + ((e.MarginBounds.Width / 2) - (PictureBox1.Image.Width / 2)))
         ' DRAW HEADER IMAGE
         e.Graphics.DrawImage(My.Resources.Resources.header, 0, 0)
         ' DRAW HEADER DIRECTORY & DATE
@@ -93,8 +83,8 @@ Public Class frmStatistics
             TitleWidth = CInt((e.Graphics.MeasureString(DCITitle, HeaderFont)).Width)
         End If
 
-        e.Graphics.DrawString(DCITitle, HeaderFont, Brushes.SlateGray, e.MarginBounds.Right - TitleWidth, CSng(10))
-        e.Graphics.DrawString(DateTitle, HeaderFont, Brushes.SlateGray, e.MarginBounds.Right - TitleWidth, CSng(30))
+        e.Graphics.DrawString(DCITitle, HeaderFont, Brushes.SlateGray, e.MarginBounds.Right - TitleWidth, 10)
+        e.Graphics.DrawString(DateTitle, HeaderFont, Brushes.SlateGray, e.MarginBounds.Right - TitleWidth, 30)
         HeaderFont.Dispose()
 
         Dim Middle As Integer = 100

@@ -226,8 +226,6 @@ Public Class Specifications
     End Sub
 
     Private Sub BuildDataColumns()
-        Dim Col As DataColumn()
-
         With _DataSource
             .Columns.Add(New DataColumn("DCI", GetType(Object)))
 
@@ -287,11 +285,8 @@ Public Class Specifications
             .Columns("Valide").DefaultValue = "1"
             .Columns(17).AllowDBNull = True
 
-            Dim Col1(0) As DataColumn
-            Col1(0) = .Columns("DCI")
-            Col = Col1
             ' The primary key enables Rows.Find by DCI and rejects duplicate DCI values.
-            _DataSource.PrimaryKey = Col
+            _DataSource.PrimaryKey = New DataColumn() {.Columns("DCI")}
 
 
         End With
@@ -380,15 +375,12 @@ Public Class Specifications
             .ReadOnly = True
         End With
         dtResult.Columns.Add(dcResult)
-        Dim dci As Object
         countrow = mdt.Rows.Count
 
 
         For I As Integer = 0 To countrow - 1
-            dci = mdt.Rows(I)("DCI")
-
             drResult = dtResult.NewRow
-            drResult("DCI") = dci
+            drResult("DCI") = mdt.Rows(I)("DCI")
 
             dtResult.Rows.Add(drResult)
         Next
@@ -487,7 +479,7 @@ Public Class Specifications
                 moysomcol(J) = moysomcol(J) + a(J, I)
             Next
             ' The average of a drug's normalized row is its weight for this criterion.
-            moysomcol(J) = moysomcol(J) / CDbl(countrow)
+            moysomcol(J) = moysomcol(J) / countrow
         Next
 
 
@@ -577,7 +569,7 @@ Public Class Specifications
             For I = 0 To countrow - 1
                 moysomcol(J) = moysomcol(J) + a(J, I)
             Next
-            moysomcol(J) = moysomcol(J) / CDbl(countrow)
+            moysomcol(J) = moysomcol(J) / countrow
         Next
 
         dtResult.Columns.Add(New DataColumn("RepetitiviteDose", GetType(Double)))
@@ -678,7 +670,7 @@ Public Class Specifications
             For I = 0 To countrow - 1
                 moysomcol(J) = moysomcol(J) + a(J, I)
             Next
-            moysomcol(J) = moysomcol(J) / CDbl(countrow)
+            moysomcol(J) = moysomcol(J) / countrow
         Next
 
         dtResult.Columns.Add(New DataColumn("HorizonPrescription", GetType(Double)))
@@ -778,7 +770,7 @@ Public Class Specifications
             For I = 0 To countrow - 1
                 moysomcol(J) = moysomcol(J) + a(J, I)
             Next
-            moysomcol(J) = moysomcol(J) / CDbl(countrow)
+            moysomcol(J) = moysomcol(J) / countrow
         Next
 
         dtResult.Columns.Add(New DataColumn("Stabilite", GetType(Double)))
@@ -879,7 +871,7 @@ Public Class Specifications
             For I = 0 To countrow - 1
                 moysomcol(J) = moysomcol(J) + a(J, I)
             Next
-            moysomcol(J) = moysomcol(J) / CDbl(countrow)
+            moysomcol(J) = moysomcol(J) / countrow
         Next
 
         dtResult.Columns.Add(New DataColumn("Prix", GetType(Double)))
@@ -997,7 +989,7 @@ Public Class Specifications
             For I = 0 To countrow - 1
                 moysomcol(J) = moysomcol(J) + a(J, I)
             Next
-            moysomcol(J) = moysomcol(J) / CDbl(countrow)
+            moysomcol(J) = moysomcol(J) / countrow
         Next
 
         dtResult.Columns.Add(New DataColumn("DifficulteManipulation", GetType(Double)))

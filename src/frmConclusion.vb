@@ -1,6 +1,3 @@
-Imports System.Windows.Forms
-Imports Microsoft.VisualBasic
-
 ''' <summary>
 ''' Closing screen that fades in three labels in turn and reports the back and finish clicks through
 ''' events to whoever hosts it.
@@ -41,9 +38,9 @@ Public Class frmConclusion
         ' _Step is already 1 then.
         If _TimeWait = 0 Then
 
-            sentence.Add("- Choix d’un service clinique particulier (modification du nombre de prescripteurs, nouvelles", Nothing, Nothing, Nothing)
-            sentence.Add("orientations prises par l’établissement…),", Nothing, Nothing, Nothing)
-            sentence.Add("modification des pratiques de prescription (délai par rapport à l’administration…)", Nothing, Nothing, Nothing)
+            sentence.Add("- Choix d’un service clinique particulier (modification du nombre de prescripteurs, nouvelles")
+            sentence.Add("orientations prises par l’établissement…),")
+            sentence.Add("modification des pratiques de prescription (délai par rapport à l’administration…)")
 
             ' A label stays blank before its step, fades with _Alpha during it, and is drawn at
             ' _MaxAlpha afterwards.
@@ -81,7 +78,7 @@ Public Class frmConclusion
         Dim visibility As Boolean = False
         Dim Alpha As Integer
 
-        sentence.Add("- Innovation thérapeutique", Nothing, Nothing, Nothing)
+        sentence.Add("- Innovation thérapeutique")
 
 
         If _Step = 2 Then
@@ -116,10 +113,10 @@ Public Class frmConclusion
         Dim visibility As Boolean = False
         Dim Alpha As Integer
 
-        sentence.Add("- Modification des données attenantes à la DCI: nombre de préparations ", Nothing, Nothing, Nothing)
-        sentence.Add("réalisées, stabilité, changement de présentations ou de conditionnements,", Nothing, Nothing, Nothing)
-        sentence.Add("doses protocolaires , prix (innovation, durant la vie du médicament,", Nothing, Nothing, Nothing)
-        sentence.Add("générique) …", Nothing, Nothing, Nothing)
+        sentence.Add("- Modification des données attenantes à la DCI: nombre de préparations ")
+        sentence.Add("réalisées, stabilité, changement de présentations ou de conditionnements,")
+        sentence.Add("doses protocolaires , prix (innovation, durant la vie du médicament,")
+        sentence.Add("générique) …")
 
         If _Step = 3 Then
             Alpha = _Alpha
@@ -156,7 +153,6 @@ Public Class frmConclusion
         Const MAX_STEP As Integer = 3
         If _TimeWait = 0 Then
             If _Alpha > _MaxAlpha Then
-                _Alpha = _MaxAlpha
                 _Step += 1
                 _Alpha = 0
 

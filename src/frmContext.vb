@@ -226,10 +226,8 @@ Public Class frmContext
     Private Sub TimerText_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerText.Tick
         If _TimeWait = 0 Then
             If _Alpha > _MaxAlpha Then
-                _Alpha = _MaxAlpha
                 _Step = _Step + 1
-                ' The next sentence's fade starts from 0, so the earlier assignment from _MaxAlpha
-                ' has no effect.
+                ' The next sentence's fade starts from 0.
                 _Alpha = 0
 
                 ' The timer stops after the fifth sentence. From then on, every Paint handler

@@ -23,7 +23,6 @@ Public Class frmIntro
     Private Sub TimerText_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerText.Tick
         If _TimeWait = 0 Then
             If _Alpha > _MaxAlpha Then
-                _Alpha = _MaxAlpha
                 _Step += 1
                 _Alpha = 0
                 If _Step > 4 Then
@@ -60,11 +59,7 @@ Public Class frmIntro
             _AnimLabels.Add(LabelAnim2, "2")
             _AnimLabels.Add(LabelAnim3, "3")
             _AnimLabels.Add(LabelAnim4, "4")
-            If frmSplash.Visible Then
-                _TimeWait = 20
-            Else
-                _TimeWait = 20
-            End If
+            _TimeWait = 20
             _Alpha = 1
             _Step = 1
             TimerText.Enabled = True

@@ -1,8 +1,3 @@
-Imports System.Data.OleDb 'Provider OLEDB pour windows
-Imports System.Windows
-Imports System.Windows.Forms
-Imports Microsoft.VisualBasic
-
 Public Class frmMain
 
     Public Sub ShowFormIntro()
@@ -211,7 +206,6 @@ Public Class frmMain
         App.frmStatistics.TopLevel = False
         App.frmStatistics.Dock = DockStyle.Fill
         PanelCenter.Controls.Add(App.frmStatistics)
-        My.Forms.frmStatistics.ShowResult()
         App.frmStatistics.Show()
         App.frmStatistics.ShowResult()
 
@@ -341,8 +335,6 @@ Public Class frmMain
                     Exit Sub
                 End If
             End If
-        End If
-        If App.Specifications.TableResultats.Rows.Count = 0 Then
         End If
 
         'Nettoyage

@@ -12,7 +12,6 @@ Public Class frmManipulations
 
     Private Sub Form_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim i As Integer
-        Dim currentFolder As String = App.CurrentDirectoryPath
 
         Try
 
@@ -139,12 +138,12 @@ Public Class frmManipulations
         ' At least 200 units are reserved at the right margin; longer text moves left so it still
         ' ends there, e.g. width 250 gives x = Right - 250.
         If TitleSize.Width > TitleWidth Then
-            TitleWidth = e.Graphics.MeasureString(DCITitle, HeaderFont).Width
+            TitleWidth = CInt(TitleSize.Width)
         End If
 
-        e.Graphics.DrawString(DCITitle, HeaderFont, Brushes.SlateGray, CType(e.MarginBounds.Right - TitleWidth, Single), 10)
+        e.Graphics.DrawString(DCITitle, HeaderFont, Brushes.SlateGray, e.MarginBounds.Right - TitleWidth, 10)
         ' Same x as the DCI line so both lines start aligned.
-        e.Graphics.DrawString(DateTitle, HeaderFont, Brushes.SlateGray, CType(e.MarginBounds.Right - TitleWidth, Single), 30)
+        e.Graphics.DrawString(DateTitle, HeaderFont, Brushes.SlateGray, e.MarginBounds.Right - TitleWidth, 30)
         ' True means rows remain, so another page is requested.
         If Me.dgvprint.DrawDataGridView(e.Graphics) Then
             e.HasMorePages = True
@@ -158,10 +157,8 @@ Public Class frmManipulations
         If dgvDci.CurrentCell Is Nothing Then
             Exit Sub
         End If
-        Dim tmp = dgvDci.CurrentCell
-        Dim iColumn As Integer = tmp.ColumnIndex
-        Dim iRow As Integer = tmp.RowIndex
-        tmp = Nothing
+        Dim iColumn As Integer = dgvDci.CurrentCell.ColumnIndex
+        Dim iRow As Integer = dgvDci.CurrentCell.RowIndex
 
         ' Any visible column other than 0 is an answer column (10 to 14), so moving onto it clears
         ' the row's five answers and marks the new one, keeping one "X" per row.

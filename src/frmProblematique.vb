@@ -156,7 +156,6 @@ Public Class frmProblematique
             ' passes _MaxAlpha. The last value drawn is therefore 255 or 254, so a _MaxAlpha above
             ' 253 would pass Color.FromArgb a value over 255.
             If _Alpha > _MaxAlpha Then
-                _Alpha = _MaxAlpha
                 _Step = _Step + 1
                 _Alpha = 0
                 ' Stopping the timer at step 4 keeps the next tick from looking up key "4", which

@@ -1,5 +1,4 @@
 Option Explicit On
-Imports System.Data
 Imports System.Drawing.Printing
 
 
@@ -13,8 +12,6 @@ Public Class frmRepetitivites
     Public Event ShowBackStep()
 
     Private Sub Form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
-        Dim CurrentDCI As String = App.CurrentDirectoryPath
 
         Try
             ' A binding of its own: the grid follows no other screen's current row.
@@ -128,7 +125,7 @@ Public Class frmRepetitivites
         ' The header text ends at the right margin and starts at least 200 px left of it; text 260
         ' px wide starts at Right - 260.
         If TitleSize.Width > TitleWidth Then
-            TitleWidth = CInt(e.Graphics.MeasureString(DCITitle, HeaderFont).Width)
+            TitleWidth = CInt(TitleSize.Width)
         End If
 
         e.Graphics.DrawString(DCITitle, HeaderFont, Brushes.SlateGray, e.MarginBounds.Right - TitleWidth, 10)
@@ -139,7 +136,6 @@ Public Class frmRepetitivites
         ' header is redrawn on each page.
         If dgvprint.DrawDataGridView(e.Graphics) = True Then
             e.HasMorePages = True
-            Return
         Else
             e.HasMorePages = False
         End If
@@ -178,10 +174,6 @@ Public Class frmRepetitivites
     Private mDV As DataView
 
     Private dgvprint As DataGridViewPrinter
-
-    Private Sub PictureBoxPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxPrint.Click
-
-    End Sub
 
     Private Sub PictureBoxEtapePrec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxEtapePrec.Click
         If ValidateData(False) Then

@@ -177,7 +177,7 @@ Public Class frmResultats
                         For j As Integer = 0 To Nn3 - 1 Step 1
                             ' A null score makes CDbl throw before any column is added.
                             ' passageCalc stays False, so a later call can try again.
-                            tab3Element(j, i - 1) = CDbl(dtNivIII.Rows(j).Item(CInt(i)))
+                            tab3Element(j, i - 1) = CDbl(dtNivIII.Rows(j).Item(i))
                         Next j
                     Next i
 
@@ -218,14 +218,11 @@ Public Class frmResultats
                     End With
                     Me.dtResult.Columns.Add(_column)
 
-                    Dim v As Object
                     Dim row As DataRow
                     'Ajout des lignes et des données à notre DataTable 
                     For i As Integer = 0 To Nn3 - 1
-                        v = dtNivIII.Rows(i).Item(0)
                         row = dtResult.NewRow()
-                        row("DCI") = v
-                        '============== Construct DataGridView Columns
+                        row("DCI") = dtNivIII.Rows(i).Item(0)
                         dtResult.Rows.Add(row)
                     Next
 
@@ -244,7 +241,7 @@ Public Class frmResultats
                         ' maximum used for bar contrast, and since it starts at 0, a negative
                         ' score never becomes the maximum.
                         tabResElem(i) = tabResElem(i) * 100
-                        dtResult.Rows(CInt(i)).Item("Résultat") = Math.Round(tabResElem(i), 2)
+                        dtResult.Rows(i).Item("Résultat") = Math.Round(tabResElem(i), 2)
                         If tabResElem(i) > MaxPourcent Then
                             MaxPourcent = tabResElem(i)
                         End If
@@ -252,7 +249,7 @@ Public Class frmResultats
                     PaintBars()
                     For i As Integer = 0 To dgvBar.Rows.Count - 1
                         ' Taller rows than the default leave room for the bar image.
-                        dgvBar.Rows(CInt(i)).MinimumHeight = 35
+                        dgvBar.Rows(i).MinimumHeight = 35
 
                     Next
                     passageCalc = True
@@ -290,16 +287,11 @@ Public Class frmResultats
     Private Sub printDoc_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
         Dim TitleWidth As Integer
         Dim linesPerPage As Single = 0
-        Dim yPosition As Single = 0
         Dim leftMargin As Single
-        Dim topMargin As Single
         Dim morePagesToPrint As Boolean = False
         Dim Barreimage As Bitmap
         Dim y As Integer
 
-
-        leftMargin = e.MarginBounds.Left
-        topMargin = e.MarginBounds.Top
 
         ' Rows are printed 27 apart, so a margin height of 900 gives (900 - 100) / 27 ≈ 29.6
         ' lines.
@@ -363,7 +355,6 @@ Public Class frmResultats
             ' makes the print system call this handler again.
             p = CShort(y)
             count = 0
-            yPosition = topMargin
             e.HasMorePages = True
         Else
             ' The next preview or print starts again from the first row.
@@ -419,7 +410,7 @@ Public Class frmResultats
         Dim tab3Element(nn3 - 1, nn2 - 1) As Double
         For i As Integer = 1 To nn2 Step 1
             For j As Integer = 0 To nn3 - 1 Step 1
-                tab3Element(j, i - 1) = CDbl(dtNivIII.Rows(j).Item(CInt(i)))
+                tab3Element(j, i - 1) = CDbl(dtNivIII.Rows(j).Item(i))
             Next j
         Next i
         'Calcul coefficient global

@@ -11,7 +11,6 @@ Public Class frmTarifications
 
     Private Sub frmTarifications_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Dim strPath As String = App.CurrentDirectoryPath
         Try
             ' A binding of its own: the grid follows no other screen's current row.
             Me.BindingContext = New BindingContext
@@ -138,7 +137,6 @@ Public Class frmTarifications
                 End If
             Next
 
-            Temp = Nothing
             ' AcceptChanges marks every row as unchanged before Write is called.
             App.Specifications.DataCopy.AcceptChanges()
             App.Specifications.Write(True)
@@ -197,7 +195,7 @@ Public Class frmTarifications
         ' The header text sits at least 200 left of the right margin: a DCI line measuring 260
         ' starts at Right - 260. The date reuses the same TitleWidth, so both lines start together.
         If TitleSize.Width > TitleWidth Then
-            TitleWidth = CInt(e.Graphics.MeasureString(DCITitle, HeaderFont).Width)
+            TitleWidth = CInt(TitleSize.Width)
         End If
 
         e.Graphics.DrawString(DCITitle, HeaderFont, Brushes.SlateGray, e.MarginBounds.Right - TitleWidth, 10)
@@ -246,7 +244,7 @@ Public Class frmTarifications
                 End Select
             End If
             If Not dgvDci.CurrentRow Is Nothing Then
-                dgvDci.InvalidateRow((dgvDci.CurrentRow.Index))
+                dgvDci.InvalidateRow(dgvDci.CurrentRow.Index)
             End If
 
             dtLocal.Columns(7).ReadOnly = False
@@ -324,7 +322,7 @@ Public Class frmTarifications
                 End Select
             End If
             If Not dgvDci.CurrentRow Is Nothing Then
-                dgvDci.InvalidateRow((dgvDci.CurrentRow.Index))
+                dgvDci.InvalidateRow(dgvDci.CurrentRow.Index)
             End If
 
         Catch ex As Exception

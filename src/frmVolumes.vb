@@ -22,8 +22,6 @@ Public Class frmVolumes
 
         Dim i As Integer
 
-        'Chemin du répertoire de la famille
-        Dim Directory As String = App.CurrentDirectoryPath
         Try
             'Lecture du fichier des spécialités
             ' Mono raises Load again each time the screen is put back in its panel; the table is
@@ -194,7 +192,7 @@ Public Class frmVolumes
         ' TitleWidth is at least 200. Wider text starts further left so it ends at the right margin,
         ' e.g. width 260 is drawn from Right - 260.
         If TitleSize.Width > TitleWidth Then
-            TitleWidth = CInt(e.Graphics.MeasureString(DCITitle, HeaderFont).Width)
+            TitleWidth = CInt(TitleSize.Width)
         End If
 
         e.Graphics.DrawString(DCITitle, HeaderFont, Brushes.SlateGray, e.MarginBounds.Right - TitleWidth, 10)
@@ -207,10 +205,8 @@ Public Class frmVolumes
         ' True while rows remain, so another page is requested and gets the same header.
         If dgvprint.DrawDataGridView(e.Graphics) Then
             e.HasMorePages = True
-            Return
         Else
             e.HasMorePages = False
-            Return
         End If
 
     End Sub
@@ -219,7 +215,6 @@ Public Class frmVolumes
 
         'Calcul du volume annuel de préparations
         Dim i As Integer = 0
-        Dim somme As Double = 0
         Volumeannuel = 0
 
         Dim dtex As DataTable
@@ -229,10 +224,7 @@ Public Class frmVolumes
         ' nothing to the total.
         For i = 0 To Counter - 1 Step 1
             If Not IsDBNull(dtex.Rows(i).Item(1)) Then
-                somme = CDbl(dtex.Rows(i).Item(1))
-                Volumeannuel += somme
-            Else
-                Volumeannuel += 0
+                Volumeannuel += CDbl(dtex.Rows(i).Item(1))
             End If
         Next i
 
@@ -261,7 +253,7 @@ Public Class frmVolumes
 
             ' Percentage of the yearly total for this row, e.g. 30 of 1500 preparations is 2%. A
             ' total of 0 gives NaN or Infinity rather than an exception.
-            pourcentagefab = CDbl(fab / Volumeannuel) * 100
+            pourcentagefab = fab / Volumeannuel * 100
 
             ' Written as Not (>=) so that a NaN percentage, from a zero total, also marks the row
             ' "0".
