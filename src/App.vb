@@ -29,14 +29,14 @@ Module App
     Private _CurrentFileName As String = ""                             'Nom du fichier courrant
 
     'ITEMS DE TRAVAIL COURANT
-    Private _CurrentCritereItems as SortedList                          'Ori - 2 - Items utilisés dans la liste pour le criteres de repartition
+    Private _CurrentCritereItems as SortedList                          'Items utilisés dans la liste pour le criteres de repartition
     ''' <summary>
     ''' Nothing until a list is selected, so Criteras.Read in the next step handlers would fail
     ''' before that.
     ''' </summary>
     Public  Criteras    As Criteras                                     'Elements de classification CER
-    Public  Specifications As Specifications                            'Ori - 16 - Specifications projevctée 
-    Public  Matrice     As New Matrice                                  'Ori - 18 - Matrice des tarifications par manipulation
+    Public  Specifications As Specifications                            'Specifications projevctée 
+    Public  Matrice     As New Matrice                                  'Matrice des tarifications par manipulation
 #End Region
 
 #Region "PROPRIETES"
