@@ -51,7 +51,7 @@ Public Class frmDci
         NewDirectory.Dispose()
     End Sub
 
-    Private Sub LabeDuplicateList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelDuplicateList.Click
+    Private Sub LabelDuplicateList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelDuplicateList.Click
         If CurrentFilePath = "" Then
             MessageBox.Show("Vous devez sélectionner une liste ...", "Information", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Else
@@ -64,7 +64,7 @@ Public Class frmDci
         End If
     End Sub
 
-    Private Sub LabeRemoveList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelRemoveList.Click
+    Private Sub LabelRemoveList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelRemoveList.Click
         Dim SearchFile() As String
         If CurrentFileName <> "" Then
             If MessageBox.Show("Etes-vous sûr de vouloir effacer la liste " + CurrentFileName + " ?", "Suppression", MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = Windows.Forms.DialogResult.OK Then
