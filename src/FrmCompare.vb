@@ -209,8 +209,9 @@ Public Class frmCompare
 
         ' Widen the right-aligned title column to fit the DCI text so that it ends at the right
         ' margin.
-        If e.Graphics.MeasureString(DCITitle, printFont).Width > TitleWidth Then
-            TitleWidth = CInt(e.Graphics.MeasureString(DCITitle, printFont).Width)
+        Dim TitleSize As SizeF = e.Graphics.MeasureString(DCITitle, printFont)
+        If TitleSize.Width > TitleWidth Then
+            TitleWidth = CInt(TitleSize.Width)
         End If
 
         e.Graphics.DrawString(DCITitle, printFont, Brushes.SlateGray, _

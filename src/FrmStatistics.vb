@@ -79,8 +79,9 @@ Public Class frmStatistics
 
         ' Both header lines are right-aligned on one shared x, at least 200 from the right margin,
         ' and pushed further left when the folder name is wider.
-        If (e.Graphics.MeasureString(DCITitle, HeaderFont)).Width > TitleWidth Then
-            TitleWidth = CInt((e.Graphics.MeasureString(DCITitle, HeaderFont)).Width)
+        Dim TitleSize As SizeF = e.Graphics.MeasureString(DCITitle, HeaderFont)
+        If TitleSize.Width > TitleWidth Then
+            TitleWidth = CInt(TitleSize.Width)
         End If
 
         e.Graphics.DrawString(DCITitle, HeaderFont, Brushes.SlateGray, e.MarginBounds.Right - TitleWidth, 10)

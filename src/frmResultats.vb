@@ -305,8 +305,9 @@ Public Class frmResultats
 
         ' Directory and date share one left edge, at least 200 units in from the right margin and
         ' wider if the directory text is longer.
-        If e.Graphics.MeasureString(DCITitle, printFont).Width > TitleWidth Then
-            TitleWidth = CInt(e.Graphics.MeasureString(DCITitle, printFont).Width)
+        Dim TitleSize As SizeF = e.Graphics.MeasureString(DCITitle, printFont)
+        If TitleSize.Width > TitleWidth Then
+            TitleWidth = CInt(TitleSize.Width)
         End If
 
         e.Graphics.DrawString(DCITitle, printFont, Brushes.SlateGray, e.MarginBounds.Right - TitleWidth, 10)
